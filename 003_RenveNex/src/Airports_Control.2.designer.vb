@@ -1,0 +1,49 @@
+Partial Class airports_control
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents pnl_taxiways As System.Windows.Forms.Panel
+    Friend WithEvents btn_twyasphalt_Previous As HiFiSimControls.HiFiButton
+    Friend WithEvents btn_twyasphalt_next As HiFiSimControls.HiFiButton
+    Friend WithEvents btn_detail1_Previous As HiFiSimControls.HiFiButton
+    Friend WithEvents btn_detail1_next As HiFiSimControls.HiFiButton
+    Friend WithEvents btn_aptsigns_Previous As HiFiSimControls.HiFiButton
+    Friend WithEvents btn_aptsigns_next As HiFiSimControls.HiFiButton
+    Friend WithEvents btn_airport_clutter_Previous As HiFiSimControls.HiFiButton
+    Friend WithEvents btn_airport_clutter_next As HiFiSimControls.HiFiButton
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents lbl_detail1 As System.Windows.Forms.Label
+    Friend WithEvents lbl_aptsign As System.Windows.Forms.Label
+    Friend WithEvents lbl_airport_clutter As System.Windows.Forms.Label
+    Friend WithEvents pic_twy11 As System.Windows.Forms.PictureBox
+    Friend WithEvents pic_detail1 As System.Windows.Forms.PictureBox
+    Friend WithEvents pic_aptsign As System.Windows.Forms.PictureBox
+    Friend WithEvents pic_airport_clutter As System.Windows.Forms.PictureBox
+    Friend WithEvents pnl_runways As System.Windows.Forms.Panel
+    Friend WithEvents btn_rwy12hw_Previous As HiFiSimControls.HiFiButton
+    Friend WithEvents btn_rwy12hw_next As HiFiSimControls.HiFiButton
+    Friend WithEvents lbl_runway12_hw As System.Windows.Forms.Label
+    Friend WithEvents pic_rwy12_hw As System.Windows.Forms.PictureBox
+    Friend WithEvents btn_rwy12_Previous As HiFiSimControls.HiFiButton
+    Friend WithEvents btn_rwy12_next As HiFiSimControls.HiFiButton
+    Friend WithEvents lbl_runway12 As System.Windows.Forms.Label
+    Friend WithEvents pic_rwy12 As System.Windows.Forms.PictureBox
+    Friend WithEvents btn_rwybump_Previous As HiFiSimControls.HiFiButton
+    Friend WithEvents btn_rwybump_next As HiFiSimControls.HiFiButton
+    Friend WithEvents lbl_runwayBump As System.Windows.Forms.Label
+    Friend WithEvents pic_rwybump As System.Windows.Forms.PictureBox
+    Friend WithEvents btn_rwy11_previous As HiFiSimControls.HiFiButton
+    Friend WithEvents btn_rwy11_next As HiFiSimControls.HiFiButton
+    Friend WithEvents lbl_runway11 As System.Windows.Forms.Label
+    Friend WithEvents pic_rwy11 As System.Windows.Forms.PictureBox
+    Friend WithEvents btn_rwymarkings_Previous As HiFiSimControls.HiFiButton
+    Friend WithEvents btn_rwymarkings_next As HiFiSimControls.HiFiButton
+    Friend WithEvents lbl_runwayMarks As System.Windows.Forms.Label
+    Friend WithEvents pic_rwymarks As System.Windows.Forms.PictureBox
+    Friend WithEvents btn_rwy11hw_Previous As HiFiSimControls.HiFiButton
+    Friend WithEvents btn_rwy11hw_next As HiFiSimControls.HiFiButton
+    Friend WithEvents lbl_runway11_hw As System.Windows.Forms.Label
+    Friend WithEvents pic_rwy11_hw As System.Windows.Forms.PictureBox
+    Friend WithEvents btn_twymarkings_Previous As HiFiSimControls.HiFiButton
+    Friend WithEvents btn_twymarkings_next As HiFiSimControls.HiFiButton
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+End Class

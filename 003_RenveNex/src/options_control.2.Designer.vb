@@ -1,0 +1,51 @@
+Partial Class options_control
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents pnl_optionsTab As System.Windows.Forms.Panel
+    Friend WithEvents gb_image_mode As System.Windows.Forms.GroupBox
+    Friend WithEvents option_dxt5 As System.Windows.Forms.RadioButton
+    Friend WithEvents option_32bit As System.Windows.Forms.RadioButton
+    Friend WithEvents gb_bitmap_size As System.Windows.Forms.GroupBox
+    Friend WithEvents option_128 As System.Windows.Forms.RadioButton
+    Friend WithEvents option_256 As System.Windows.Forms.RadioButton
+    Friend WithEvents option_512 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents btn_optionsTab As HiFiSimControls.HiFiButton
+    Friend WithEvents gb_slideShow As System.Windows.Forms.GroupBox
+    Friend WithEvents gb_general As System.Windows.Forms.GroupBox
+    Friend WithEvents lbl_interval As System.Windows.Forms.Label
+    Friend WithEvents lbl_transition As System.Windows.Forms.Label
+    Friend WithEvents cbo_transition As System.Windows.Forms.ComboBox
+    Friend WithEvents tkr_slideshow As HiFiSimControls.HiFiTrackBar
+    Friend WithEvents chk_ignoreSave As System.Windows.Forms.CheckBox
+    Friend WithEvents pnl_AdvancedSaveTab As System.Windows.Forms.Panel
+    Friend WithEvents gb_AdvancedSave As System.Windows.Forms.GroupBox
+    Friend WithEvents chk_Cirrus_Few As System.Windows.Forms.CheckBox
+    Friend WithEvents lbl_Clouds As System.Windows.Forms.Label
+    Friend WithEvents chk_Clouds3D As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Cirrus_Ovc As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Cirrus_Bkn As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Cirrus_Sct As System.Windows.Forms.CheckBox
+    Friend WithEvents btn_AdvancedSaveTab As HiFiSimControls.HiFiButton
+    Friend WithEvents chk_Sky_Night As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Sky_Dusk As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Sky_Day As System.Windows.Forms.CheckBox
+    Friend WithEvents lbl_Sky As System.Windows.Forms.Label
+    Friend WithEvents chk_Sky_Dawn As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Water_Reflection As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Water_Color_Inland_blue As System.Windows.Forms.CheckBox
+    Friend WithEvents lbl_Water As System.Windows.Forms.Label
+    Friend WithEvents chk_Water_Waves As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Moon As System.Windows.Forms.CheckBox
+    Friend WithEvents lbl_SunMoon As System.Windows.Forms.Label
+    Friend WithEvents chk_Sun As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Rwy_Markings As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Concrete_Rwy_HW As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Concrete_Rwy As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Asphalt_Rwy_HW As System.Windows.Forms.CheckBox
+    Friend WithEvents lbl_AirportTextures As System.Windows.Forms.Label
+    Friend WithEvents chk_Asphalt_Rwy As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Rwy_Bump As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Airport_Clutter As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Ground_Bumpmap As System.Windows.Forms.CheckBox
+End Class
