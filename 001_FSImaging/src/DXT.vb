@@ -686,4 +686,233 @@ Public Class DXT
         Return (v)
     End Function
 
+    ''' <summary>
+    ''' Encodes one square mip level as 4x4 blocks in raster order from the top row, no header.
+    ''' Alpha comes from the blue channel of AlphaImage (as Merge_Alpha takes it); with no alpha
+    ''' image every pixel is opaque.
+    ''' </summary>
+    Public Shared Function Convert_To_DXT_Stream(ByVal images As Manipulate.RGBAndAlpha, ByVal format As DXT_Format) As IO.MemoryStream
+        Dim w As Integer = images.RGBImage.Width
+        Dim pixels(w - 1, w - 1) As Integer
+        For y As Integer = 0 To w - 1
+            For x As Integer = 0 To w - 1
+                Dim c As Color = images.RGBImage.GetPixel(x, y)
+                Dim a As Integer = 255
+                If images.AlphaImage IsNot Nothing Then a = images.AlphaImage.GetPixel(x, y).B
+                pixels(x, y) = Color.FromArgb(a, c.R, c.G, c.B).ToArgb
+            Next
+        Next
+        Return Encode_Blocks(pixels, w, format)
+    End Function
+    ''' <summary>
+    ''' Same output as Convert_To_DXT_Stream, reading the pixels through LockBits.
+    ''' </summary>
+    Public Shared Function Convert_To_DXT_Stream_FAST(ByVal images As Manipulate.RGBAndAlpha, ByVal format As DXT_Format) As IO.MemoryStream
+        Dim w As Integer = images.RGBImage.Width
+        Dim rgb() As Integer = Locked_Pixels(images.RGBImage, w)
+        Dim alpha() As Integer = Nothing
+        If images.AlphaImage IsNot Nothing Then alpha = Locked_Pixels(images.AlphaImage, w)
+        Dim pixels(w - 1, w - 1) As Integer
+        For y As Integer = 0 To w - 1
+            For x As Integer = 0 To w - 1
+                Dim a As Integer = 255
+                If alpha IsNot Nothing Then a = alpha(y * w + x) And &HFF
+                pixels(x, y) = (rgb(y * w + x) And &HFFFFFF) Or (a << 24)
+            Next
+        Next
+        Return Encode_Blocks(pixels, w, format)
+    End Function
+    Private Shared Function Locked_Pixels(ByVal image As Bitmap, ByVal w As Integer) As Integer()
+        Dim data As Imaging.BitmapData = image.LockBits(New Rectangle(0, 0, w, w), Imaging.ImageLockMode.ReadOnly, Imaging.PixelFormat.Format32bppArgb)
+        Dim values(w * w - 1) As Integer
+        For y As Integer = 0 To w - 1
+            Runtime.InteropServices.Marshal.Copy(IntPtr.Add(data.Scan0, y * data.Stride), values, y * w, w)
+        Next
+        image.UnlockBits(data)
+        Return values
+    End Function
+    Private Shared Function Encode_Blocks(ByVal pixels(,) As Integer, ByVal w As Integer, ByVal format As DXT_Format) As IO.MemoryStream
+        Dim outStream As New IO.MemoryStream
+        Dim block(15) As Color
+        For by As Integer = 0 To w - 1 Step 4
+            For bx As Integer = 0 To w - 1 Step 4
+                For p As Integer = 0 To 15
+                    block(p) = Color.FromArgb(pixels(bx + (p Mod 4), by + (p \ 4)))
+                Next
+                If format = DXT_Format.DXT5 Then outStream.Write(Encode_Alpha_Block(block), 0, 8)
+                outStream.Write(Encode_Color_Block(block), 0, 8)
+            Next
+        Next
+        outStream.Position = 0
+        Return outStream
+    End Function
+    Private Shared Function Encode_Color_Block(ByVal block() As Color) As Byte()
+        ' The endpoints are the two pixels furthest apart; the larger 16-bit code goes first, which
+        ' selects the four-colour palette.
+        Dim first As Integer = 0, second As Integer = 0, best As Integer = -1
+        For i As Integer = 0 To 15
+            For j As Integer = i + 1 To 15
+                Dim d As Integer = Color_Distance(block(i), block(j))
+                If d > best Then best = d : first = i : second = j
+            Next
+        Next
+        Dim code0 As Integer = c_rgbto16(block(first).R, block(first).G, block(first).B)
+        Dim code1 As Integer = c_rgbto16(block(second).R, block(second).G, block(second).B)
+        If code0 < code1 Then
+            Dim t As Integer = code0 : code0 = code1 : code1 = t
+        End If
+        Dim palette() As Color = Color_Palette(code0, code1, DXT_Format.DXT5)
+        Dim indices As Long = 0
+        If code0 <> code1 Then
+            For p As Integer = 0 To 15
+                Dim nearest As Integer = 0
+                For k As Integer = 1 To 3
+                    If Color_Distance(block(p), palette(k)) < Color_Distance(block(p), palette(nearest)) Then nearest = k
+                Next
+                indices = indices Or (CLng(nearest) << (2 * p))
+            Next
+        End If
+        Dim texel As Texel_Color_Struct
+        texel.color_0 = integer_to_shortbytes(code0)
+        texel.color_1 = integer_to_shortbytes(code1)
+        texel.Bitmap_Word_0 = integer_to_shortbytes(CInt(indices And &HFFFFL))
+        texel.BitMap_Word_1 = integer_to_shortbytes(CInt((indices >> 16) And &HFFFFL))
+        Return New Byte() {texel.color_0.b0, texel.color_0.b1, texel.color_1.b0, texel.color_1.b1,
+                           texel.Bitmap_Word_0.b0, texel.Bitmap_Word_0.b1, texel.BitMap_Word_1.b0, texel.BitMap_Word_1.b1}
+    End Function
+    Private Shared Function Encode_Alpha_Block(ByVal block() As Color) As Byte()
+        ' alpha_0 > alpha_1 selects the eight-value palette; equal endpoints use index 0 only.
+        Dim texel As Texel_Alpha_DXT5_Struct
+        texel.alpha_0 = 0
+        texel.alpha_1 = 255
+        For p As Integer = 0 To 15
+            If block(p).A > texel.alpha_0 Then texel.alpha_0 = block(p).A
+            If block(p).A < texel.alpha_1 Then texel.alpha_1 = block(p).A
+        Next
+        Dim palette() As Integer = Alpha_Palette(texel.alpha_0, texel.alpha_1)
+        Dim indices As Long = 0
+        If texel.alpha_0 <> texel.alpha_1 Then
+            For p As Integer = 0 To 15
+                Dim nearest As Integer = 0
+                For k As Integer = 1 To 7
+                    If Math.Abs(block(p).A - palette(k)) < Math.Abs(block(p).A - palette(nearest)) Then nearest = k
+                Next
+                indices = indices Or (CLng(nearest) << (3 * p))
+            Next
+        End If
+        texel.alpha_byte_2 = CByte(indices And &HFF)
+        texel.alpha_byte_3 = CByte((indices >> 8) And &HFF)
+        texel.alpha_byte_4 = CByte((indices >> 16) And &HFF)
+        texel.alpha_byte_5 = CByte((indices >> 24) And &HFF)
+        texel.alpha_byte_6 = CByte((indices >> 32) And &HFF)
+        texel.alpha_byte_7 = CByte((indices >> 40) And &HFF)
+        Return New Byte() {texel.alpha_0, texel.alpha_1, texel.alpha_byte_2, texel.alpha_byte_3,
+                           texel.alpha_byte_4, texel.alpha_byte_5, texel.alpha_byte_6, texel.alpha_byte_7}
+    End Function
+    Private Shared Function Color_Distance(ByVal a As Color, ByVal b As Color) As Integer
+        Return (CInt(a.R) - b.R) ^ 2 + (CInt(a.G) - b.G) ^ 2 + (CInt(a.B) - b.B) ^ 2
+    End Function
+    Private Shared Function Color_Palette(ByVal code0 As Integer, ByVal code1 As Integer, ByVal format As DXT_Format) As Color()
+        Dim c0 As color24 = c_16torgb(code0)
+        Dim c1 As color24 = c_16torgb(code1)
+        Dim palette(3) As Color
+        palette(0) = Color.FromArgb(c0.Red, c0.Green, c0.Blue)
+        palette(1) = Color.FromArgb(c1.Red, c1.Green, c1.Blue)
+        If code0 > code1 Or format = DXT_Format.DXT5 Then
+            palette(2) = Color.FromArgb((2 * CInt(c0.Red) + c1.Red) \ 3, (2 * CInt(c0.Green) + c1.Green) \ 3, (2 * CInt(c0.Blue) + c1.Blue) \ 3)
+            palette(3) = Color.FromArgb((CInt(c0.Red) + 2 * c1.Red) \ 3, (CInt(c0.Green) + 2 * c1.Green) \ 3, (CInt(c0.Blue) + 2 * c1.Blue) \ 3)
+        Else
+            ' DXT1 with code0 <= code1: three colours and transparent black.
+            palette(2) = Color.FromArgb((CInt(c0.Red) + c1.Red) \ 2, (CInt(c0.Green) + c1.Green) \ 2, (CInt(c0.Blue) + c1.Blue) \ 2)
+            palette(3) = Color.FromArgb(0, 0, 0, 0)
+        End If
+        Return palette
+    End Function
+    Private Shared Function Alpha_Palette(ByVal a0 As Integer, ByVal a1 As Integer) As Integer()
+        Dim palette(7) As Integer
+        palette(0) = a0
+        palette(1) = a1
+        If a0 > a1 Then
+            For k As Integer = 2 To 7
+                palette(k) = ((8 - k) * a0 + (k - 1) * a1) \ 7
+            Next
+        Else
+            For k As Integer = 2 To 5
+                palette(k) = ((6 - k) * a0 + (k - 1) * a1) \ 5
+            Next
+            palette(7) = 255
+        End If
+        Return palette
+    End Function
+    ''' <summary>
+    ''' Decodes one square level written by Convert_To_DXT_Stream; its side follows from the
+    ''' stream length.
+    ''' </summary>
+    Public Shared Function Convert_From_DXT_Stream(ByVal data As IO.Stream, ByVal format As DXT_Format) As Bitmap
+        Dim w As Integer
+        Dim pixels(,) As Integer = Decode_Blocks(data, format, w)
+        Dim result As New Bitmap(w, w, Imaging.PixelFormat.Format32bppArgb)
+        For y As Integer = 0 To w - 1
+            For x As Integer = 0 To w - 1
+                result.SetPixel(x, y, Color.FromArgb(pixels(x, y)))
+            Next
+        Next
+        Return result
+    End Function
+    ''' <summary>
+    ''' As Convert_From_DXT_Stream, as ToArgb values with y = 0 the bottom row (as Image_To_Raw).
+    ''' </summary>
+    Public Shared Function Convert_From_DXT_Stream_To_Raw_Stream(ByVal data As IO.Stream, ByVal format As DXT_Format) As Output.RawBMPStreamStruct
+        Dim w As Integer
+        Dim pixels(,) As Integer = Decode_Blocks(data, format, w)
+        Dim result As New Output.RawBMPStreamStruct
+        result.SizeX = w
+        result.SizeY = w
+        ReDim result.PixelArray(w - 1, w - 1)
+        For y As Integer = 0 To w - 1
+            For x As Integer = 0 To w - 1
+                result.PixelArray(x, w - 1 - y) = pixels(x, y)
+            Next
+        Next
+        Return result
+    End Function
+    Private Shared Function Decode_Blocks(ByVal data As IO.Stream, ByVal format As DXT_Format, ByRef w As Integer) As Integer(,)
+        Dim blockSize As Integer = If(format = DXT_Format.DXT5, 16, 8)
+        Dim bytes(CInt(data.Length - data.Position) - 1) As Byte
+        data.Read(bytes, 0, bytes.Length)
+        w = CInt(Math.Sqrt(bytes.Length \ blockSize)) * 4
+        Dim pixels(w - 1, w - 1) As Integer
+        Dim offset As Integer = 0
+        For by As Integer = 0 To w - 1 Step 4
+            For bx As Integer = 0 To w - 1 Step 4
+                Dim alphas(15) As Integer
+                If format = DXT_Format.DXT5 Then
+                    Dim palette() As Integer = Alpha_Palette(bytes(offset), bytes(offset + 1))
+                    Dim alphaBits As Long = 0
+                    For k As Integer = 0 To 5
+                        alphaBits = alphaBits Or (CLng(bytes(offset + 2 + k)) << (8 * k))
+                    Next
+                    For p As Integer = 0 To 15
+                        alphas(p) = palette(CInt((alphaBits >> (3 * p)) And 7))
+                    Next
+                    offset += 8
+                End If
+                Dim code0 As Sbytes, code1 As Sbytes, word0 As Sbytes, word1 As Sbytes
+                code0.b0 = bytes(offset) : code0.b1 = bytes(offset + 1)
+                code1.b0 = bytes(offset + 2) : code1.b1 = bytes(offset + 3)
+                word0.b0 = bytes(offset + 4) : word0.b1 = bytes(offset + 5)
+                word1.b0 = bytes(offset + 6) : word1.b1 = bytes(offset + 7)
+                offset += 8
+                Dim colors() As Color = Color_Palette(shortbytes_to_integer(code0), shortbytes_to_integer(code1), format)
+                Dim indices As Long = shortbytes_to_integer(word0) Or (CLng(shortbytes_to_integer(word1)) << 16)
+                For p As Integer = 0 To 15
+                    Dim c As Color = colors(CInt((indices >> (2 * p)) And 3))
+                    Dim a As Integer = If(format = DXT_Format.DXT5, alphas(p), c.A)
+                    pixels(bx + (p Mod 4), by + (p \ 4)) = Color.FromArgb(a, c.R, c.G, c.B).ToArgb
+                Next
+            Next
+        Next
+        Return pixels
+    End Function
+
 End Class

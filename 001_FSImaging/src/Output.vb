@@ -166,7 +166,7 @@ Public Class Output
                 ' Bitmap.Save output begins with its own headers. Skipping 54 bytes copies only
                 ' pixel data, provided those headers are 54 bytes long.
                 AlphaStream(i).Position = 54 'This is some strange idea... but der Texview-tool suggests mitmap offset should start at 54.. and not at 74, what I think would be more "correct". I have to see what that causes when I use it for a more smooth FS9-version;) Mipcount = 10 => count from 0 = 11
-                ReDim ArrayPass(AlphaStream(i).Length - 54)
+                ReDim ArrayPass(AlphaStream(i).Length - 55)
                 AlphaStream(i).Read(ArrayPass, 0, AlphaStream(i).Length - 54)
                 FilePut(myFile, ArrayPass, Seek)
                 ' Seek advances by exactly the bytes written, so the next level follows with no
@@ -285,7 +285,7 @@ Public Class Output
                 ' Rewinding to 0 makes the read start at the first byte, whatever position the
                 ' converter left the stream at.
                 AlphaStream(i).Position = 0
-                ReDim ArrayPass(AlphaStream(i).Length)
+                ReDim ArrayPass(AlphaStream(i).Length - 1)
                 AlphaStream(i).Read(ArrayPass, 0, AlphaStream(i).Length)
                 FilePut(myFile, ArrayPass, Seek)
                 Seek += AlphaStream(i).Length
@@ -395,7 +395,7 @@ Public Class Output
             Dim ArrayPass() As Byte
             For i As Integer = 0 To Mipcount - 1
                 MemStream(i).Position = 0
-                ReDim ArrayPass(MemStream(i).Length)
+                ReDim ArrayPass(MemStream(i).Length - 1)
                 MemStream(i).Read(ArrayPass, 0, MemStream(i).Length)
                 FilePut(myFile, ArrayPass, Seek)
                 Seek += MemStream(i).Length

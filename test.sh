@@ -1,0 +1,16 @@
+#!/usr/bin/env bash
+# Builds every part and runs all tests under Mono (see README.md).
+set -e
+cd "$(dirname "$0")"
+export MONO_IOMAP=all
+for proj in 001_FSImaging/src/FSImaging.vbproj tests/*/*.vbproj; do
+  [ -f "$proj" ] || continue
+  dotnet build "$proj" -nologo -v q -clp:ErrorsOnly >/dev/null || { dotnet build "$proj" -nologo -v q -clp:ErrorsOnly; exit 1; }
+done
+runner=~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
+status=0
+for dll in tests/*/bin/Debug/net48/*.Tests.dll; do
+  if [ -n "$DISPLAY" ]; then mono "$runner" "$dll" || status=1
+  else xvfb-run -a mono "$runner" "$dll" || status=1; fi
+done
+exit $status
