@@ -3,7 +3,7 @@
 set -e
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
-for proj in 001_FSImaging/src/FSImaging.vbproj tests/*/*.vbproj; do
+for proj in 001_FSImaging/src/FSImaging.vbproj stubs/*/*.vbproj 003_RenveNex/src/RenveNex.vbproj 002_RenveNexEngine/src/RenveNexEngine.vbproj tests/*/*.vbproj; do
   [ -f "$proj" ] || continue
   dotnet build "$proj" -nologo -v q -clp:ErrorsOnly >/dev/null || { dotnet build "$proj" -nologo -v q -clp:ErrorsOnly; exit 1; }
 done

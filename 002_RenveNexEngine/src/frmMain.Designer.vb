@@ -42,6 +42,7 @@ Partial Class frmMain
         Me.ClientSize = New System.Drawing.Size(607, 289)
         Me.Controls.Add(Me.lblHello)
         Me.Name = "frmMain"
+        Me.ShowInTaskbar = False
         Me.Text = "FSXEnv Main UI"
         Me.ResumeLayout(False)
         Me.PerformLayout()

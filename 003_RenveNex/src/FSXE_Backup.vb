@@ -60,7 +60,7 @@ Public Class FSXE_Backup
                 ' The folder name uses the day, month and year without padding, so day 5 of month
                 ' 3 gives "backup-5-3-" followed by the year. There is one folder per calendar
                 ' day, and restoreBackup takes this folder name as backupName.
-                strDirectory = FSXE_Data_Class.FSXEBackupAppData & "\backups" & "\backup-" & Day(Now()) & "-" & Month(Now()) & "-" & Year(Now())
+                strDirectory = FSXE_Data_Class.FSXEBackupAppData & "\backups" & "\backup-" & DateAndTime.Day(Now()) & "-" & Month(Now()) & "-" & Year(Now())
             End If
 
             ' The six subfolders are only created together with a new backup folder. A folder that

@@ -1,6 +1,6 @@
 #Region "Imports"
 
-Imports FSXCore.FSXE_Msg
+Imports RenveNex.FSXE_Msg
 
 #End Region
 

@@ -1,4 +1,4 @@
-Imports FSXCore
+Imports RenveNex
 
 Public Class FSXE_File_Variations_Check
     Private Shared missingCount As Integer

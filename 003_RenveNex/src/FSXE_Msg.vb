@@ -221,18 +221,18 @@ Public Class FSXE_Msg
             Case eMessageIcon.msgInformation
                 ' Icons are read from the Media folder beside the executable; a missing file makes
                 ' the Bitmap constructor throw and Load fails.
-                pic_Icon.Image = New Bitmap(appPath & "\Media\Information.gif")
+                pic_Icon.Image = New Bitmap((appPath & "\Media\Information.gif").Replace("\"c, IO.Path.DirectorySeparatorChar))
             Case eMessageIcon.msgExclamation
-                pic_Icon.Image = New Bitmap(appPath & "\Media\Exclamation.gif")
+                pic_Icon.Image = New Bitmap((appPath & "\Media\Exclamation.gif").Replace("\"c, IO.Path.DirectorySeparatorChar))
             Case eMessageIcon.msgError
-                pic_Icon.Image = New Bitmap(appPath & "\Media\Error.gif")
+                pic_Icon.Image = New Bitmap((appPath & "\Media\Error.gif").Replace("\"c, IO.Path.DirectorySeparatorChar))
             Case eMessageIcon.msgProgress
-                pic_Icon.Image = New Bitmap(appPath & "\Media\Progress.gif")
+                pic_Icon.Image = New Bitmap((appPath & "\Media\Progress.gif").Replace("\"c, IO.Path.DirectorySeparatorChar))
             Case eMessageIcon.msgQuestion
-                pic_Icon.Image = New Bitmap(appPath & "\Media\Question.gif")
+                pic_Icon.Image = New Bitmap((appPath & "\Media\Question.gif").Replace("\"c, IO.Path.DirectorySeparatorChar))
             ' Any value outside the enumeration falls back to the information icon.
             Case Else
-                pic_Icon.Image = New Bitmap(appPath & "\Media\Information.gif")
+                pic_Icon.Image = New Bitmap((appPath & "\Media\Information.gif").Replace("\"c, IO.Path.DirectorySeparatorChar))
         End Select
 
         ' This must run before setUpButtons, which multiplies positions by this factor; zero would

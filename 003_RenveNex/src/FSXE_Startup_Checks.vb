@@ -1,5 +1,5 @@
 Imports System.Xml
-Imports RenveNex.Zalnenor.ImageTransitionControl
+Imports RenveNex.Hifisim.ImageTransitionControl
 Imports Microsoft.Win32
 
 Public Class FSXE_Startup_Checks

@@ -612,14 +612,14 @@ Public Class FSXE_Texture_Set_Functions
 
             ' The path props end with a backslash from getProps, so the variant folder name is
             ' appended directly. For example: AppPath\Data\Clouds\cumulus\variant\texture.bmp.
-            Dim cumulusRGB As Bitmap = CType(System.Drawing.Image.FromFile(FSXE_Texture_Set_Props.mCumulusPath & FSXE_Texture_Set_Props.mCumulus & "\texture.bmp"), Bitmap)
-            Dim cumulusAlpha As Bitmap = CType(System.Drawing.Image.FromFile(FSXE_Texture_Set_Props.mCumulusPath & FSXE_Texture_Set_Props.mCumulus & "\texture_alpha.bmp"), Bitmap)
+            Dim cumulusRGB As Bitmap = CType(System.Drawing.Image.FromFile((FSXE_Texture_Set_Props.mCumulusPath & FSXE_Texture_Set_Props.mCumulus & "\texture.bmp").Replace("\"c, IO.Path.DirectorySeparatorChar)), Bitmap)
+            Dim cumulusAlpha As Bitmap = CType(System.Drawing.Image.FromFile((FSXE_Texture_Set_Props.mCumulusPath & FSXE_Texture_Set_Props.mCumulus & "\texture_alpha.bmp").Replace("\"c, IO.Path.DirectorySeparatorChar)), Bitmap)
 
-            Dim stratusRGB As Bitmap = CType(System.Drawing.Image.FromFile(FSXE_Texture_Set_Props.mStratusPath & FSXE_Texture_Set_Props.mStratus & "\texture.bmp"), Bitmap)
-            Dim stratusAlpha As Bitmap = CType(System.Drawing.Image.FromFile(FSXE_Texture_Set_Props.mStratusPath & FSXE_Texture_Set_Props.mStratus & "\texture_alpha.bmp"), Bitmap)
+            Dim stratusRGB As Bitmap = CType(System.Drawing.Image.FromFile((FSXE_Texture_Set_Props.mStratusPath & FSXE_Texture_Set_Props.mStratus & "\texture.bmp").Replace("\"c, IO.Path.DirectorySeparatorChar)), Bitmap)
+            Dim stratusAlpha As Bitmap = CType(System.Drawing.Image.FromFile((FSXE_Texture_Set_Props.mStratusPath & FSXE_Texture_Set_Props.mStratus & "\texture_alpha.bmp").Replace("\"c, IO.Path.DirectorySeparatorChar)), Bitmap)
 
-            Dim wispyRGB As Bitmap = CType(System.Drawing.Image.FromFile(FSXE_Texture_Set_Props.mWispyPath & FSXE_Texture_Set_Props.mWispy & "\texture.bmp"), Bitmap)
-            Dim wispyAlpha As Bitmap = CType(System.Drawing.Image.FromFile(FSXE_Texture_Set_Props.mWispyPath & FSXE_Texture_Set_Props.mWispy & "\texture_alpha.bmp"), Bitmap)
+            Dim wispyRGB As Bitmap = CType(System.Drawing.Image.FromFile((FSXE_Texture_Set_Props.mWispyPath & FSXE_Texture_Set_Props.mWispy & "\texture.bmp").Replace("\"c, IO.Path.DirectorySeparatorChar)), Bitmap)
+            Dim wispyAlpha As Bitmap = CType(System.Drawing.Image.FromFile((FSXE_Texture_Set_Props.mWispyPath & FSXE_Texture_Set_Props.mWispy & "\texture_alpha.bmp").Replace("\"c, IO.Path.DirectorySeparatorChar)), Bitmap)
 
             FSXE_Logging.LogMessage("Building Cumulus01.bmp", "InstallThemeLog.txt")
 
@@ -705,11 +705,11 @@ Public Class FSXE_Texture_Set_Functions
                 ' images.
                 If Not Microsoft.VisualBasic.Right(foundFile, 3) = ".db" Then
 
-                    Dim tBitMap As System.Drawing.Bitmap = CType(System.Drawing.Image.FromFile(foundFile), System.Drawing.Bitmap)
+                    Dim tBitMap As System.Drawing.Bitmap = CType(System.Drawing.Image.FromFile(foundFile.Replace("\"c, IO.Path.DirectorySeparatorChar)), System.Drawing.Bitmap)
 
                     Dim tSkyBitMap As System.Drawing.Bitmap = sky_Colorize.processSkyTexture(tBitMap)
 
-                    fileArray = foundFile.Split("\"c)
+                    fileArray = foundFile.Split("\"c, "/"c)
 
                     Dim fileName As String
 
@@ -723,7 +723,7 @@ Public Class FSXE_Texture_Set_Functions
 
                         End If
 
-                        tSkyBitMap.Save(FSXE_Data_Class.FSXEAppData & "\Temp\" & fileName, System.Drawing.Imaging.ImageFormat.Bmp)
+                        tSkyBitMap.Save((FSXE_Data_Class.FSXEAppData & "\Temp\" & fileName).Replace("\"c, IO.Path.DirectorySeparatorChar), System.Drawing.Imaging.ImageFormat.Bmp)
 
                     End If
 
@@ -816,7 +816,7 @@ Public Class FSXE_Texture_Set_Functions
 
                 If Microsoft.VisualBasic.Right(foundFile, 3) = "jpg" Then
 
-                    tImage = System.Drawing.Image.FromFile(foundFile)
+                    tImage = System.Drawing.Image.FromFile(foundFile.Replace("\"c, IO.Path.DirectorySeparatorChar))
                     Exit For
 
                 End If
@@ -831,7 +831,7 @@ Public Class FSXE_Texture_Set_Functions
 
         If tImage Is Nothing Then
 
-            tImage = Image.FromFile(FSXE_Data_Class.AppPath & "\Data\NoScreenSmall.jpg")
+            tImage = Image.FromFile((FSXE_Data_Class.AppPath & "\Data\NoScreenSmall.jpg").Replace("\"c, IO.Path.DirectorySeparatorChar))
 
         End If
 
@@ -857,7 +857,7 @@ Public Class FSXE_Texture_Set_Functions
                 If Not Microsoft.VisualBasic.Right(foundFile, 3) = ".db" Then
 
                     ReDim Preserve returnImage(currCount)
-                    returnImage(currCount) = System.Drawing.Image.FromFile(foundFile)
+                    returnImage(currCount) = System.Drawing.Image.FromFile(foundFile.Replace("\"c, IO.Path.DirectorySeparatorChar))
                     currCount += 1
 
                 End If
@@ -873,7 +873,7 @@ Public Class FSXE_Texture_Set_Functions
         If returnImage Is Nothing Then
 
             ReDim returnImage(0)
-            returnImage(0) = Image.FromFile(FSXE_Data_Class.AppPath & "\Data\NoScreenLarge.jpg")
+            returnImage(0) = Image.FromFile((FSXE_Data_Class.AppPath & "\Data\NoScreenLarge.jpg").Replace("\"c, IO.Path.DirectorySeparatorChar))
 
         End If
 

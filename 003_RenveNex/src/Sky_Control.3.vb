@@ -326,7 +326,7 @@ Partial Public Class sky_control
         'show the textures in the pic box via the transition class
         FSXE_Engine.mainForm.pic_large.ImageA = FSXE_Data_Class.mImageArray(0)
         ' Switching textures replaces the large picture with no transition effect.
-        FSXE_Engine.mainForm.pic_large.TransitionType = RenveNex.Zalnenor.ImageTransitionControl.TransitionTypes.None
+        FSXE_Engine.mainForm.pic_large.TransitionType = RenveNex.Hifisim.ImageTransitionControl.TransitionTypes.None
         FSXE_Engine.mainForm.pic_large.Go()
         ' Reset to 0 because ImageA was just set from element 0; the slideshow position and the
         ' shown image must agree.

@@ -1,4 +1,4 @@
-Imports RenveNex.Zalnenor
+Imports RenveNex.Hifisim
 
 Partial Public Class airports_control
     Inherits System.Windows.Forms.UserControl

@@ -325,7 +325,7 @@ Partial Public Class clouds_control
         FSXE_Data_Class.mImageArray = FSXE_Texture_Set_Functions.GetTextureScreenShots(value, path)
 
         FSXE_Engine.mainForm.pic_large.ImageA = FSXE_Data_Class.mImageArray(0)
-        FSXE_Engine.mainForm.pic_large.TransitionType = Zalnenor.ImageTransitionControl.TransitionTypes.None
+        FSXE_Engine.mainForm.pic_large.TransitionType = Hifisim.ImageTransitionControl.TransitionTypes.None
         FSXE_Engine.mainForm.pic_large.Go()
 
         ' Preview navigation restarts at the first screenshot of the newly loaded set.

@@ -1,4 +1,4 @@
-Imports DraroFenSimControls.DraroFenButton
+Imports HiFiSimControls.HiFiButton
 Imports System
 Imports System.Windows.forms
 
@@ -31,45 +31,45 @@ Partial Public Class clouds_control
     ''' WithEvents means assigning a new instance to any of these fields detaches Handles-clause
     ''' handlers from the old object and attaches them to the new one.
     ''' </summary>
-    Friend WithEvents btn_StratusTab As DraroFenSimControls.DraroFenButton
-    Friend WithEvents btn_CirrusTab As DraroFenSimControls.DraroFenButton
+    Friend WithEvents btn_StratusTab As HiFiSimControls.HiFiButton
+    Friend WithEvents btn_CirrusTab As HiFiSimControls.HiFiButton
     Friend WithEvents pnl_Cirrus As System.Windows.Forms.Panel
-    Friend WithEvents btn_CirrusBkn_previous As DraroFenSimControls.DraroFenButton
+    Friend WithEvents btn_CirrusBkn_previous As HiFiSimControls.HiFiButton
     Friend WithEvents lbl_CirrusFew As System.Windows.Forms.Label
-    Friend WithEvents btn_CirrusBkn_next As DraroFenSimControls.DraroFenButton
+    Friend WithEvents btn_CirrusBkn_next As HiFiSimControls.HiFiButton
     Friend WithEvents pic_CirrusBkn As System.Windows.Forms.PictureBox
-    Friend WithEvents btn_CirrusSct_Previous As DraroFenSimControls.DraroFenButton
-    Friend WithEvents btn_CirrusSct_next As DraroFenSimControls.DraroFenButton
+    Friend WithEvents btn_CirrusSct_Previous As HiFiSimControls.HiFiButton
+    Friend WithEvents btn_CirrusSct_next As HiFiSimControls.HiFiButton
     Friend WithEvents lbl_CirrusOvc As System.Windows.Forms.Label
     Friend WithEvents pic_CirrusSct As System.Windows.Forms.PictureBox
-    Friend WithEvents btn_CirrusFew_Previous As DraroFenSimControls.DraroFenButton
-    Friend WithEvents btn_CirrusFew_next As DraroFenSimControls.DraroFenButton
+    Friend WithEvents btn_CirrusFew_Previous As HiFiSimControls.HiFiButton
+    Friend WithEvents btn_CirrusFew_next As HiFiSimControls.HiFiButton
     Friend WithEvents lbl_CirrusBkn As System.Windows.Forms.Label
     Friend WithEvents pic_CirrusFew As System.Windows.Forms.PictureBox
     Friend WithEvents pic_CirrusOvc As System.Windows.Forms.PictureBox
-    Friend WithEvents btn_CirrusOvc_next As DraroFenSimControls.DraroFenButton
+    Friend WithEvents btn_CirrusOvc_next As HiFiSimControls.HiFiButton
     Friend WithEvents lbl_CirrusSct As System.Windows.Forms.Label
-    Friend WithEvents btn_CirrusOvc_Previous As DraroFenSimControls.DraroFenButton
+    Friend WithEvents btn_CirrusOvc_Previous As HiFiSimControls.HiFiButton
     Friend WithEvents pnl_Stratus As System.Windows.Forms.Panel
     Friend WithEvents lbl_Stratus As System.Windows.Forms.Label
-    Friend WithEvents btn_Wispy_Previous As DraroFenSimControls.DraroFenButton
-    Friend WithEvents btn_Wispy_Next As DraroFenSimControls.DraroFenButton
+    Friend WithEvents btn_Wispy_Previous As HiFiSimControls.HiFiButton
+    Friend WithEvents btn_Wispy_Next As HiFiSimControls.HiFiButton
     Friend WithEvents lbl_Cumulus As System.Windows.Forms.Label
     Friend WithEvents pic_Wispy As System.Windows.Forms.PictureBox
-    Friend WithEvents btn_Stratus_Previous As DraroFenSimControls.DraroFenButton
-    Friend WithEvents btn_Stratus_Next As DraroFenSimControls.DraroFenButton
+    Friend WithEvents btn_Stratus_Previous As HiFiSimControls.HiFiButton
+    Friend WithEvents btn_Stratus_Next As HiFiSimControls.HiFiButton
     Friend WithEvents pic_Stratus As System.Windows.Forms.PictureBox
     Friend WithEvents pic_Cumulus As System.Windows.Forms.PictureBox
-    Friend WithEvents btn_Cumulus_Next As DraroFenSimControls.DraroFenButton
+    Friend WithEvents btn_Cumulus_Next As HiFiSimControls.HiFiButton
     Friend WithEvents lbl_Wispy As System.Windows.Forms.Label
-    Friend WithEvents btn_Cumulus_Previous As DraroFenSimControls.DraroFenButton
-    Friend WithEvents btn_CirrusFew_menu As DraroFenSimControls.DraroFenButton
-    Friend WithEvents btn_CirrusOvc_menu As DraroFenSimControls.DraroFenButton
-    Friend WithEvents btn_CirrusBkn_menu As DraroFenSimControls.DraroFenButton
-    Friend WithEvents btn_CirrusSct_menu As DraroFenSimControls.DraroFenButton
-    Friend WithEvents btn_Stratus_Menu As DraroFenSimControls.DraroFenButton
-    Friend WithEvents btn_Wispy_Menu As DraroFenSimControls.DraroFenButton
-    Friend WithEvents btn_Cumulus_Menu As DraroFenSimControls.DraroFenButton
+    Friend WithEvents btn_Cumulus_Previous As HiFiSimControls.HiFiButton
+    Friend WithEvents btn_CirrusFew_menu As HiFiSimControls.HiFiButton
+    Friend WithEvents btn_CirrusOvc_menu As HiFiSimControls.HiFiButton
+    Friend WithEvents btn_CirrusBkn_menu As HiFiSimControls.HiFiButton
+    Friend WithEvents btn_CirrusSct_menu As HiFiSimControls.HiFiButton
+    Friend WithEvents btn_Stratus_Menu As HiFiSimControls.HiFiButton
+    Friend WithEvents btn_Wispy_Menu As HiFiSimControls.HiFiButton
+    Friend WithEvents btn_Cumulus_Menu As HiFiSimControls.HiFiButton
 
     ' Dir files
     Dim mCirrusFewDirs As String()

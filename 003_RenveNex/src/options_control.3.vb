@@ -1,4 +1,4 @@
-Imports RenveNex.Zalnenor.ImageTransitionControl
+Imports RenveNex.Hifisim.ImageTransitionControl
 Imports System.IO
 Imports System.Xml.XPath
 Imports System.Xml

@@ -39,7 +39,7 @@ Public Class sky_edit
 
         ' Image.FromFile throws if the bitmap is missing, and keeps the file open for as long as
         ' the image lives.
-        sourceImage = Image.FromFile(FSXE_Texture_Set_Props.mSkyDayPath & FSXE_Texture_Set_Props.mSkyDay & "\sky_noon_0.bmp")
+        sourceImage = Image.FromFile((FSXE_Texture_Set_Props.mSkyDayPath & FSXE_Texture_Set_Props.mSkyDay & "\sky_noon_0.bmp").Replace("\"c, IO.Path.DirectorySeparatorChar))
         resizedImage = FSImaging.Manipulate.Resize_Sky(sourceImage)
         pic_source.Image = resizedImage
         ' Both boxes show the same resized bitmap until the first slider change replaces the

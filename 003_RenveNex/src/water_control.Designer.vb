@@ -8,50 +8,50 @@ Partial Class water_control
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(water_control))
         Me.Label4 = New System.Windows.Forms.Label
-        Me.btn_reflection_Previous = New ZalneNorControls.HiFiButton
-        Me.btn_Water1Tab = New ZalneNorControls.HiFiButton
-        Me.btn_reflection_next = New ZalneNorControls.HiFiButton
+        Me.btn_reflection_Previous = New HiFiSimControls.HiFiButton
+        Me.btn_Water1Tab = New HiFiSimControls.HiFiButton
+        Me.btn_reflection_next = New HiFiSimControls.HiFiButton
         Me.pic_reflection = New System.Windows.Forms.PictureBox
         Me.Label3 = New System.Windows.Forms.Label
-        Me.btn_inlandBlue_Previous = New ZalneNorControls.HiFiButton
-        Me.btn_inlandBlue_Next = New ZalneNorControls.HiFiButton
+        Me.btn_inlandBlue_Previous = New HiFiSimControls.HiFiButton
+        Me.btn_inlandBlue_Next = New HiFiSimControls.HiFiButton
         Me.pic_inlandBlue = New System.Windows.Forms.PictureBox
-        Me.btn_waves_Previous = New ZalneNorControls.HiFiButton
-        Me.btn_waves_next = New ZalneNorControls.HiFiButton
+        Me.btn_waves_Previous = New HiFiSimControls.HiFiButton
+        Me.btn_waves_next = New HiFiSimControls.HiFiButton
         Me.pnl_water = New System.Windows.Forms.Panel
-        Me.btn_inlandBrown_Menu = New ZalneNorControls.HiFiButton
-        Me.btn_inlandBlue_Menu = New ZalneNorControls.HiFiButton
-        Me.btn_reflection_menu = New ZalneNorControls.HiFiButton
-        Me.btn_waves_menu = New ZalneNorControls.HiFiButton
+        Me.btn_inlandBrown_Menu = New HiFiSimControls.HiFiButton
+        Me.btn_inlandBlue_Menu = New HiFiSimControls.HiFiButton
+        Me.btn_reflection_menu = New HiFiSimControls.HiFiButton
+        Me.btn_waves_menu = New HiFiSimControls.HiFiButton
         Me.Label1 = New System.Windows.Forms.Label
-        Me.btn_inlandBrown_Previous = New ZalneNorControls.HiFiButton
-        Me.btn_inlandBrown_Next = New ZalneNorControls.HiFiButton
+        Me.btn_inlandBrown_Previous = New HiFiSimControls.HiFiButton
+        Me.btn_inlandBrown_Next = New HiFiSimControls.HiFiButton
         Me.pic_inlandBrown = New System.Windows.Forms.PictureBox
         Me.lbl_waves = New System.Windows.Forms.Label
         Me.pic_waves = New System.Windows.Forms.PictureBox
         Me.pnl_waterColor = New System.Windows.Forms.Panel
-        Me.btn_TropicalOceanHigh_Menu = New ZalneNorControls.HiFiButton
-        Me.btn_TropicalOceanMed_Menu = New ZalneNorControls.HiFiButton
-        Me.btn_TropicalOceanLow_Menu = New ZalneNorControls.HiFiButton
-        Me.btn_oceanHigh_Menu = New ZalneNorControls.HiFiButton
-        Me.btn_oceanMed_Menu = New ZalneNorControls.HiFiButton
-        Me.btn_oceanLow_Menu = New ZalneNorControls.HiFiButton
-        Me.btn_oceanHigh_Previous = New ZalneNorControls.HiFiButton
-        Me.btn_oceanHigh_Next = New ZalneNorControls.HiFiButton
+        Me.btn_TropicalOceanHigh_Menu = New HiFiSimControls.HiFiButton
+        Me.btn_TropicalOceanMed_Menu = New HiFiSimControls.HiFiButton
+        Me.btn_TropicalOceanLow_Menu = New HiFiSimControls.HiFiButton
+        Me.btn_oceanHigh_Menu = New HiFiSimControls.HiFiButton
+        Me.btn_oceanMed_Menu = New HiFiSimControls.HiFiButton
+        Me.btn_oceanLow_Menu = New HiFiSimControls.HiFiButton
+        Me.btn_oceanHigh_Previous = New HiFiSimControls.HiFiButton
+        Me.btn_oceanHigh_Next = New HiFiSimControls.HiFiButton
         Me.Label11 = New System.Windows.Forms.Label
         Me.pic_oceanHigh = New System.Windows.Forms.PictureBox
-        Me.btn_oceanMed_Previous = New ZalneNorControls.HiFiButton
-        Me.btn_oceanMed_Next = New ZalneNorControls.HiFiButton
+        Me.btn_oceanMed_Previous = New HiFiSimControls.HiFiButton
+        Me.btn_oceanMed_Next = New HiFiSimControls.HiFiButton
         Me.Label10 = New System.Windows.Forms.Label
         Me.pic_oceanMed = New System.Windows.Forms.PictureBox
-        Me.btn_oceanLow_Previous = New ZalneNorControls.HiFiButton
-        Me.btn_oceanLow_Next = New ZalneNorControls.HiFiButton
-        Me.btn_TropicalOceanMed_Previous = New ZalneNorControls.HiFiButton
-        Me.btn_TropicalOceanMed_Next = New ZalneNorControls.HiFiButton
-        Me.btn_TropicalOceanLow_Previous = New ZalneNorControls.HiFiButton
-        Me.btn_TropicalOceanLow_Next = New ZalneNorControls.HiFiButton
-        Me.btn_TropicalOceanHigh_Previous = New ZalneNorControls.HiFiButton
-        Me.btn_TropicalOceanHigh_Next = New ZalneNorControls.HiFiButton
+        Me.btn_oceanLow_Previous = New HiFiSimControls.HiFiButton
+        Me.btn_oceanLow_Next = New HiFiSimControls.HiFiButton
+        Me.btn_TropicalOceanMed_Previous = New HiFiSimControls.HiFiButton
+        Me.btn_TropicalOceanMed_Next = New HiFiSimControls.HiFiButton
+        Me.btn_TropicalOceanLow_Previous = New HiFiSimControls.HiFiButton
+        Me.btn_TropicalOceanLow_Next = New HiFiSimControls.HiFiButton
+        Me.btn_TropicalOceanHigh_Previous = New HiFiSimControls.HiFiButton
+        Me.btn_TropicalOceanHigh_Next = New HiFiSimControls.HiFiButton
         Me.Label9 = New System.Windows.Forms.Label
         Me.lbl_detail1 = New System.Windows.Forms.Label
         Me.lbl_aptsign = New System.Windows.Forms.Label
@@ -60,7 +60,7 @@ Partial Class water_control
         Me.pic_tropicalOceanMed = New System.Windows.Forms.PictureBox
         Me.pic_tropicalOceanLow = New System.Windows.Forms.PictureBox
         Me.pic_tropicalOceanHigh = New System.Windows.Forms.PictureBox
-        Me.btn_Water2Tab = New ZalneNorControls.HiFiButton
+        Me.btn_Water2Tab = New HiFiSimControls.HiFiButton
         CType(Me.pic_reflection, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.pic_inlandBlue, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.pnl_water.SuspendLayout()
@@ -93,7 +93,7 @@ Partial Class water_control
         Me.btn_reflection_Previous.ButtonColorDisabled = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(130, Byte), Integer), CType(CType(132, Byte), Integer))
         Me.btn_reflection_Previous.ButtonColorHover = System.Drawing.Color.FromArgb(CType(CType(59, Byte), Integer), CType(CType(122, Byte), Integer), CType(CType(87, Byte), Integer))
         Me.btn_reflection_Previous.ButtonColorNormal = System.Drawing.Color.FromArgb(CType(CType(90, Byte), Integer), CType(CType(162, Byte), Integer), CType(CType(214, Byte), Integer))
-        Me.btn_reflection_Previous.ButtonDefaultImage = CType(0, ZalneNorControls.HiFiButton.EmbeddedStruct)
+        Me.btn_reflection_Previous.ButtonDefaultImage = CType(0, HiFiSimControls.HiFiButton.EmbeddedStruct)
         Me.btn_reflection_Previous.ButtonImageDisabled = CType(resources.GetObject("btn_reflection_Previous.ButtonImageDisabled"), System.Drawing.Bitmap)
         Me.btn_reflection_Previous.ButtonImageDown = CType(resources.GetObject("btn_reflection_Previous.ButtonImageDown"), System.Drawing.Bitmap)
         Me.btn_reflection_Previous.ButtonImageNormal = CType(resources.GetObject("btn_reflection_Previous.ButtonImageNormal"), System.Drawing.Bitmap)
@@ -105,7 +105,7 @@ Partial Class water_control
         Me.btn_reflection_Previous.IconImage = Nothing
         Me.btn_reflection_Previous.IconPaddingX = 0
         Me.btn_reflection_Previous.IconPaddingY = 0
-        Me.btn_reflection_Previous.IconSize = CType(3, ZalneNorControls.HiFiButton.IconSizes)
+        Me.btn_reflection_Previous.IconSize = CType(3, HiFiSimControls.HiFiButton.IconSizes)
         Me.btn_reflection_Previous.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btn_reflection_Previous.ImagePaddingX = 0
         Me.btn_reflection_Previous.ImagePaddingY = 0
@@ -130,7 +130,7 @@ Partial Class water_control
         Me.btn_Water1Tab.ButtonColorDisabled = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(130, Byte), Integer), CType(CType(132, Byte), Integer))
         Me.btn_Water1Tab.ButtonColorHover = System.Drawing.Color.FromArgb(CType(CType(59, Byte), Integer), CType(CType(122, Byte), Integer), CType(CType(87, Byte), Integer))
         Me.btn_Water1Tab.ButtonColorNormal = System.Drawing.Color.FromArgb(CType(CType(90, Byte), Integer), CType(CType(162, Byte), Integer), CType(CType(214, Byte), Integer))
-        Me.btn_Water1Tab.ButtonDefaultImage = CType(0, ZalneNorControls.HiFiButton.EmbeddedStruct)
+        Me.btn_Water1Tab.ButtonDefaultImage = CType(0, HiFiSimControls.HiFiButton.EmbeddedStruct)
         Me.btn_Water1Tab.ButtonImageDisabled = CType(resources.GetObject("btn_Water1Tab.ButtonImageDisabled"), System.Drawing.Bitmap)
         Me.btn_Water1Tab.ButtonImageDown = CType(resources.GetObject("btn_Water1Tab.ButtonImageDown"), System.Drawing.Bitmap)
         Me.btn_Water1Tab.ButtonImageNormal = CType(resources.GetObject("btn_Water1Tab.ButtonImageNormal"), System.Drawing.Bitmap)
@@ -142,7 +142,7 @@ Partial Class water_control
         Me.btn_Water1Tab.IconImage = Nothing
         Me.btn_Water1Tab.IconPaddingX = 0
         Me.btn_Water1Tab.IconPaddingY = 0
-        Me.btn_Water1Tab.IconSize = CType(3, ZalneNorControls.HiFiButton.IconSizes)
+        Me.btn_Water1Tab.IconSize = CType(3, HiFiSimControls.HiFiButton.IconSizes)
         Me.btn_Water1Tab.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btn_Water1Tab.ImagePaddingX = 0
         Me.btn_Water1Tab.ImagePaddingY = 0
@@ -168,7 +168,7 @@ Partial Class water_control
         Me.btn_reflection_next.ButtonColorDisabled = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(130, Byte), Integer), CType(CType(132, Byte), Integer))
         Me.btn_reflection_next.ButtonColorHover = System.Drawing.Color.FromArgb(CType(CType(59, Byte), Integer), CType(CType(122, Byte), Integer), CType(CType(87, Byte), Integer))
         Me.btn_reflection_next.ButtonColorNormal = System.Drawing.Color.FromArgb(CType(CType(90, Byte), Integer), CType(CType(162, Byte), Integer), CType(CType(214, Byte), Integer))
-        Me.btn_reflection_next.ButtonDefaultImage = CType(0, ZalneNorControls.HiFiButton.EmbeddedStruct)
+        Me.btn_reflection_next.ButtonDefaultImage = CType(0, HiFiSimControls.HiFiButton.EmbeddedStruct)
         Me.btn_reflection_next.ButtonImageDisabled = CType(resources.GetObject("btn_reflection_next.ButtonImageDisabled"), System.Drawing.Bitmap)
         Me.btn_reflection_next.ButtonImageDown = CType(resources.GetObject("btn_reflection_next.ButtonImageDown"), System.Drawing.Bitmap)
         Me.btn_reflection_next.ButtonImageNormal = CType(resources.GetObject("btn_reflection_next.ButtonImageNormal"), System.Drawing.Bitmap)
@@ -180,7 +180,7 @@ Partial Class water_control
         Me.btn_reflection_next.IconImage = Nothing
         Me.btn_reflection_next.IconPaddingX = 0
         Me.btn_reflection_next.IconPaddingY = 0
-        Me.btn_reflection_next.IconSize = CType(3, ZalneNorControls.HiFiButton.IconSizes)
+        Me.btn_reflection_next.IconSize = CType(3, HiFiSimControls.HiFiButton.IconSizes)
         Me.btn_reflection_next.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btn_reflection_next.ImagePaddingX = 0
         Me.btn_reflection_next.ImagePaddingY = 0
@@ -228,7 +228,7 @@ Partial Class water_control
         Me.btn_inlandBlue_Previous.ButtonColorDisabled = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(130, Byte), Integer), CType(CType(132, Byte), Integer))
         Me.btn_inlandBlue_Previous.ButtonColorHover = System.Drawing.Color.FromArgb(CType(CType(59, Byte), Integer), CType(CType(122, Byte), Integer), CType(CType(87, Byte), Integer))
         Me.btn_inlandBlue_Previous.ButtonColorNormal = System.Drawing.Color.FromArgb(CType(CType(90, Byte), Integer), CType(CType(162, Byte), Integer), CType(CType(214, Byte), Integer))
-        Me.btn_inlandBlue_Previous.ButtonDefaultImage = CType(0, ZalneNorControls.HiFiButton.EmbeddedStruct)
+        Me.btn_inlandBlue_Previous.ButtonDefaultImage = CType(0, HiFiSimControls.HiFiButton.EmbeddedStruct)
         Me.btn_inlandBlue_Previous.ButtonImageDisabled = CType(resources.GetObject("btn_inlandBlue_Previous.ButtonImageDisabled"), System.Drawing.Bitmap)
         Me.btn_inlandBlue_Previous.ButtonImageDown = CType(resources.GetObject("btn_inlandBlue_Previous.ButtonImageDown"), System.Drawing.Bitmap)
         Me.btn_inlandBlue_Previous.ButtonImageNormal = CType(resources.GetObject("btn_inlandBlue_Previous.ButtonImageNormal"), System.Drawing.Bitmap)
@@ -240,7 +240,7 @@ Partial Class water_control
         Me.btn_inlandBlue_Previous.IconImage = Nothing
         Me.btn_inlandBlue_Previous.IconPaddingX = 0
         Me.btn_inlandBlue_Previous.IconPaddingY = 0
-        Me.btn_inlandBlue_Previous.IconSize = CType(3, ZalneNorControls.HiFiButton.IconSizes)
+        Me.btn_inlandBlue_Previous.IconSize = CType(3, HiFiSimControls.HiFiButton.IconSizes)
         Me.btn_inlandBlue_Previous.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btn_inlandBlue_Previous.ImagePaddingX = 0
         Me.btn_inlandBlue_Previous.ImagePaddingY = 0
@@ -265,7 +265,7 @@ Partial Class water_control
         Me.btn_inlandBlue_Next.ButtonColorDisabled = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(130, Byte), Integer), CType(CType(132, Byte), Integer))
         Me.btn_inlandBlue_Next.ButtonColorHover = System.Drawing.Color.FromArgb(CType(CType(59, Byte), Integer), CType(CType(122, Byte), Integer), CType(CType(87, Byte), Integer))
         Me.btn_inlandBlue_Next.ButtonColorNormal = System.Drawing.Color.FromArgb(CType(CType(90, Byte), Integer), CType(CType(162, Byte), Integer), CType(CType(214, Byte), Integer))
-        Me.btn_inlandBlue_Next.ButtonDefaultImage = CType(0, ZalneNorControls.HiFiButton.EmbeddedStruct)
+        Me.btn_inlandBlue_Next.ButtonDefaultImage = CType(0, HiFiSimControls.HiFiButton.EmbeddedStruct)
         Me.btn_inlandBlue_Next.ButtonImageDisabled = CType(resources.GetObject("btn_inlandBlue_Next.ButtonImageDisabled"), System.Drawing.Bitmap)
         Me.btn_inlandBlue_Next.ButtonImageDown = CType(resources.GetObject("btn_inlandBlue_Next.ButtonImageDown"), System.Drawing.Bitmap)
         Me.btn_inlandBlue_Next.ButtonImageNormal = CType(resources.GetObject("btn_inlandBlue_Next.ButtonImageNormal"), System.Drawing.Bitmap)
@@ -277,7 +277,7 @@ Partial Class water_control
         Me.btn_inlandBlue_Next.IconImage = Nothing
         Me.btn_inlandBlue_Next.IconPaddingX = 0
         Me.btn_inlandBlue_Next.IconPaddingY = 0
-        Me.btn_inlandBlue_Next.IconSize = CType(3, ZalneNorControls.HiFiButton.IconSizes)
+        Me.btn_inlandBlue_Next.IconSize = CType(3, HiFiSimControls.HiFiButton.IconSizes)
         Me.btn_inlandBlue_Next.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btn_inlandBlue_Next.ImagePaddingX = 0
         Me.btn_inlandBlue_Next.ImagePaddingY = 0
@@ -314,7 +314,7 @@ Partial Class water_control
         Me.btn_waves_Previous.ButtonColorDisabled = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(130, Byte), Integer), CType(CType(132, Byte), Integer))
         Me.btn_waves_Previous.ButtonColorHover = System.Drawing.Color.FromArgb(CType(CType(59, Byte), Integer), CType(CType(122, Byte), Integer), CType(CType(87, Byte), Integer))
         Me.btn_waves_Previous.ButtonColorNormal = System.Drawing.Color.FromArgb(CType(CType(90, Byte), Integer), CType(CType(162, Byte), Integer), CType(CType(214, Byte), Integer))
-        Me.btn_waves_Previous.ButtonDefaultImage = CType(0, ZalneNorControls.HiFiButton.EmbeddedStruct)
+        Me.btn_waves_Previous.ButtonDefaultImage = CType(0, HiFiSimControls.HiFiButton.EmbeddedStruct)
         Me.btn_waves_Previous.ButtonImageDisabled = CType(resources.GetObject("btn_waves_Previous.ButtonImageDisabled"), System.Drawing.Bitmap)
         Me.btn_waves_Previous.ButtonImageDown = CType(resources.GetObject("btn_waves_Previous.ButtonImageDown"), System.Drawing.Bitmap)
         Me.btn_waves_Previous.ButtonImageNormal = CType(resources.GetObject("btn_waves_Previous.ButtonImageNormal"), System.Drawing.Bitmap)
@@ -326,7 +326,7 @@ Partial Class water_control
         Me.btn_waves_Previous.IconImage = Nothing
         Me.btn_waves_Previous.IconPaddingX = 0
         Me.btn_waves_Previous.IconPaddingY = 0
-        Me.btn_waves_Previous.IconSize = CType(3, ZalneNorControls.HiFiButton.IconSizes)
+        Me.btn_waves_Previous.IconSize = CType(3, HiFiSimControls.HiFiButton.IconSizes)
         Me.btn_waves_Previous.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btn_waves_Previous.ImagePaddingX = 0
         Me.btn_waves_Previous.ImagePaddingY = 0
@@ -351,7 +351,7 @@ Partial Class water_control
         Me.btn_waves_next.ButtonColorDisabled = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(130, Byte), Integer), CType(CType(132, Byte), Integer))
         Me.btn_waves_next.ButtonColorHover = System.Drawing.Color.FromArgb(CType(CType(59, Byte), Integer), CType(CType(122, Byte), Integer), CType(CType(87, Byte), Integer))
         Me.btn_waves_next.ButtonColorNormal = System.Drawing.Color.FromArgb(CType(CType(90, Byte), Integer), CType(CType(162, Byte), Integer), CType(CType(214, Byte), Integer))
-        Me.btn_waves_next.ButtonDefaultImage = CType(0, ZalneNorControls.HiFiButton.EmbeddedStruct)
+        Me.btn_waves_next.ButtonDefaultImage = CType(0, HiFiSimControls.HiFiButton.EmbeddedStruct)
         Me.btn_waves_next.ButtonImageDisabled = CType(resources.GetObject("btn_waves_next.ButtonImageDisabled"), System.Drawing.Bitmap)
         Me.btn_waves_next.ButtonImageDown = CType(resources.GetObject("btn_waves_next.ButtonImageDown"), System.Drawing.Bitmap)
         Me.btn_waves_next.ButtonImageNormal = CType(resources.GetObject("btn_waves_next.ButtonImageNormal"), System.Drawing.Bitmap)
@@ -363,7 +363,7 @@ Partial Class water_control
         Me.btn_waves_next.IconImage = Nothing
         Me.btn_waves_next.IconPaddingX = 0
         Me.btn_waves_next.IconPaddingY = 0
-        Me.btn_waves_next.IconSize = CType(3, ZalneNorControls.HiFiButton.IconSizes)
+        Me.btn_waves_next.IconSize = CType(3, HiFiSimControls.HiFiButton.IconSizes)
         Me.btn_waves_next.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btn_waves_next.ImagePaddingX = 0
         Me.btn_waves_next.ImagePaddingY = 0
@@ -418,7 +418,7 @@ Partial Class water_control
         Me.btn_inlandBrown_Menu.ButtonColorDisabled = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(130, Byte), Integer), CType(CType(132, Byte), Integer))
         Me.btn_inlandBrown_Menu.ButtonColorHover = System.Drawing.Color.FromArgb(CType(CType(59, Byte), Integer), CType(CType(122, Byte), Integer), CType(CType(87, Byte), Integer))
         Me.btn_inlandBrown_Menu.ButtonColorNormal = System.Drawing.Color.FromArgb(CType(CType(90, Byte), Integer), CType(CType(162, Byte), Integer), CType(CType(214, Byte), Integer))
-        Me.btn_inlandBrown_Menu.ButtonDefaultImage = CType(0, ZalneNorControls.HiFiButton.EmbeddedStruct)
+        Me.btn_inlandBrown_Menu.ButtonDefaultImage = CType(0, HiFiSimControls.HiFiButton.EmbeddedStruct)
         Me.btn_inlandBrown_Menu.ButtonImageDisabled = CType(resources.GetObject("btn_inlandBrown_Menu.ButtonImageDisabled"), System.Drawing.Bitmap)
         Me.btn_inlandBrown_Menu.ButtonImageDown = CType(resources.GetObject("btn_inlandBrown_Menu.ButtonImageDown"), System.Drawing.Bitmap)
         Me.btn_inlandBrown_Menu.ButtonImageNormal = CType(resources.GetObject("btn_inlandBrown_Menu.ButtonImageNormal"), System.Drawing.Bitmap)
@@ -430,7 +430,7 @@ Partial Class water_control
         Me.btn_inlandBrown_Menu.IconImage = Nothing
         Me.btn_inlandBrown_Menu.IconPaddingX = 0
         Me.btn_inlandBrown_Menu.IconPaddingY = 0
-        Me.btn_inlandBrown_Menu.IconSize = CType(3, ZalneNorControls.HiFiButton.IconSizes)
+        Me.btn_inlandBrown_Menu.IconSize = CType(3, HiFiSimControls.HiFiButton.IconSizes)
         Me.btn_inlandBrown_Menu.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btn_inlandBrown_Menu.ImagePaddingX = 0
         Me.btn_inlandBrown_Menu.ImagePaddingY = 0
@@ -455,7 +455,7 @@ Partial Class water_control
         Me.btn_inlandBlue_Menu.ButtonColorDisabled = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(130, Byte), Integer), CType(CType(132, Byte), Integer))
         Me.btn_inlandBlue_Menu.ButtonColorHover = System.Drawing.Color.FromArgb(CType(CType(59, Byte), Integer), CType(CType(122, Byte), Integer), CType(CType(87, Byte), Integer))
         Me.btn_inlandBlue_Menu.ButtonColorNormal = System.Drawing.Color.FromArgb(CType(CType(90, Byte), Integer), CType(CType(162, Byte), Integer), CType(CType(214, Byte), Integer))
-        Me.btn_inlandBlue_Menu.ButtonDefaultImage = CType(0, ZalneNorControls.HiFiButton.EmbeddedStruct)
+        Me.btn_inlandBlue_Menu.ButtonDefaultImage = CType(0, HiFiSimControls.HiFiButton.EmbeddedStruct)
         Me.btn_inlandBlue_Menu.ButtonImageDisabled = CType(resources.GetObject("btn_inlandBlue_Menu.ButtonImageDisabled"), System.Drawing.Bitmap)
         Me.btn_inlandBlue_Menu.ButtonImageDown = CType(resources.GetObject("btn_inlandBlue_Menu.ButtonImageDown"), System.Drawing.Bitmap)
         Me.btn_inlandBlue_Menu.ButtonImageNormal = CType(resources.GetObject("btn_inlandBlue_Menu.ButtonImageNormal"), System.Drawing.Bitmap)
@@ -467,7 +467,7 @@ Partial Class water_control
         Me.btn_inlandBlue_Menu.IconImage = Nothing
         Me.btn_inlandBlue_Menu.IconPaddingX = 0
         Me.btn_inlandBlue_Menu.IconPaddingY = 0
-        Me.btn_inlandBlue_Menu.IconSize = CType(3, ZalneNorControls.HiFiButton.IconSizes)
+        Me.btn_inlandBlue_Menu.IconSize = CType(3, HiFiSimControls.HiFiButton.IconSizes)
         Me.btn_inlandBlue_Menu.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btn_inlandBlue_Menu.ImagePaddingX = 0
         Me.btn_inlandBlue_Menu.ImagePaddingY = 0
@@ -492,7 +492,7 @@ Partial Class water_control
         Me.btn_reflection_menu.ButtonColorDisabled = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(130, Byte), Integer), CType(CType(132, Byte), Integer))
         Me.btn_reflection_menu.ButtonColorHover = System.Drawing.Color.FromArgb(CType(CType(59, Byte), Integer), CType(CType(122, Byte), Integer), CType(CType(87, Byte), Integer))
         Me.btn_reflection_menu.ButtonColorNormal = System.Drawing.Color.FromArgb(CType(CType(90, Byte), Integer), CType(CType(162, Byte), Integer), CType(CType(214, Byte), Integer))
-        Me.btn_reflection_menu.ButtonDefaultImage = CType(0, ZalneNorControls.HiFiButton.EmbeddedStruct)
+        Me.btn_reflection_menu.ButtonDefaultImage = CType(0, HiFiSimControls.HiFiButton.EmbeddedStruct)
         Me.btn_reflection_menu.ButtonImageDisabled = CType(resources.GetObject("btn_reflection_menu.ButtonImageDisabled"), System.Drawing.Bitmap)
         Me.btn_reflection_menu.ButtonImageDown = CType(resources.GetObject("btn_reflection_menu.ButtonImageDown"), System.Drawing.Bitmap)
         Me.btn_reflection_menu.ButtonImageNormal = CType(resources.GetObject("btn_reflection_menu.ButtonImageNormal"), System.Drawing.Bitmap)
@@ -504,7 +504,7 @@ Partial Class water_control
         Me.btn_reflection_menu.IconImage = Nothing
         Me.btn_reflection_menu.IconPaddingX = 0
         Me.btn_reflection_menu.IconPaddingY = 0
-        Me.btn_reflection_menu.IconSize = CType(3, ZalneNorControls.HiFiButton.IconSizes)
+        Me.btn_reflection_menu.IconSize = CType(3, HiFiSimControls.HiFiButton.IconSizes)
         Me.btn_reflection_menu.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btn_reflection_menu.ImagePaddingX = 0
         Me.btn_reflection_menu.ImagePaddingY = 0
@@ -529,7 +529,7 @@ Partial Class water_control
         Me.btn_waves_menu.ButtonColorDisabled = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(130, Byte), Integer), CType(CType(132, Byte), Integer))
         Me.btn_waves_menu.ButtonColorHover = System.Drawing.Color.FromArgb(CType(CType(59, Byte), Integer), CType(CType(122, Byte), Integer), CType(CType(87, Byte), Integer))
         Me.btn_waves_menu.ButtonColorNormal = System.Drawing.Color.FromArgb(CType(CType(90, Byte), Integer), CType(CType(162, Byte), Integer), CType(CType(214, Byte), Integer))
-        Me.btn_waves_menu.ButtonDefaultImage = CType(0, ZalneNorControls.HiFiButton.EmbeddedStruct)
+        Me.btn_waves_menu.ButtonDefaultImage = CType(0, HiFiSimControls.HiFiButton.EmbeddedStruct)
         Me.btn_waves_menu.ButtonImageDisabled = CType(resources.GetObject("btn_waves_menu.ButtonImageDisabled"), System.Drawing.Bitmap)
         Me.btn_waves_menu.ButtonImageDown = CType(resources.GetObject("btn_waves_menu.ButtonImageDown"), System.Drawing.Bitmap)
         Me.btn_waves_menu.ButtonImageNormal = CType(resources.GetObject("btn_waves_menu.ButtonImageNormal"), System.Drawing.Bitmap)
@@ -541,7 +541,7 @@ Partial Class water_control
         Me.btn_waves_menu.IconImage = Nothing
         Me.btn_waves_menu.IconPaddingX = 0
         Me.btn_waves_menu.IconPaddingY = 0
-        Me.btn_waves_menu.IconSize = CType(3, ZalneNorControls.HiFiButton.IconSizes)
+        Me.btn_waves_menu.IconSize = CType(3, HiFiSimControls.HiFiButton.IconSizes)
         Me.btn_waves_menu.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btn_waves_menu.ImagePaddingX = 0
         Me.btn_waves_menu.ImagePaddingY = 0
@@ -577,7 +577,7 @@ Partial Class water_control
         Me.btn_inlandBrown_Previous.ButtonColorDisabled = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(130, Byte), Integer), CType(CType(132, Byte), Integer))
         Me.btn_inlandBrown_Previous.ButtonColorHover = System.Drawing.Color.FromArgb(CType(CType(59, Byte), Integer), CType(CType(122, Byte), Integer), CType(CType(87, Byte), Integer))
         Me.btn_inlandBrown_Previous.ButtonColorNormal = System.Drawing.Color.FromArgb(CType(CType(90, Byte), Integer), CType(CType(162, Byte), Integer), CType(CType(214, Byte), Integer))
-        Me.btn_inlandBrown_Previous.ButtonDefaultImage = CType(0, ZalneNorControls.HiFiButton.EmbeddedStruct)
+        Me.btn_inlandBrown_Previous.ButtonDefaultImage = CType(0, HiFiSimControls.HiFiButton.EmbeddedStruct)
         Me.btn_inlandBrown_Previous.ButtonImageDisabled = CType(resources.GetObject("btn_inlandBrown_Previous.ButtonImageDisabled"), System.Drawing.Bitmap)
         Me.btn_inlandBrown_Previous.ButtonImageDown = CType(resources.GetObject("btn_inlandBrown_Previous.ButtonImageDown"), System.Drawing.Bitmap)
         Me.btn_inlandBrown_Previous.ButtonImageNormal = CType(resources.GetObject("btn_inlandBrown_Previous.ButtonImageNormal"), System.Drawing.Bitmap)
@@ -589,7 +589,7 @@ Partial Class water_control
         Me.btn_inlandBrown_Previous.IconImage = Nothing
         Me.btn_inlandBrown_Previous.IconPaddingX = 0
         Me.btn_inlandBrown_Previous.IconPaddingY = 0
-        Me.btn_inlandBrown_Previous.IconSize = CType(3, ZalneNorControls.HiFiButton.IconSizes)
+        Me.btn_inlandBrown_Previous.IconSize = CType(3, HiFiSimControls.HiFiButton.IconSizes)
         Me.btn_inlandBrown_Previous.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btn_inlandBrown_Previous.ImagePaddingX = 0
         Me.btn_inlandBrown_Previous.ImagePaddingY = 0
@@ -614,7 +614,7 @@ Partial Class water_control
         Me.btn_inlandBrown_Next.ButtonColorDisabled = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(130, Byte), Integer), CType(CType(132, Byte), Integer))
         Me.btn_inlandBrown_Next.ButtonColorHover = System.Drawing.Color.FromArgb(CType(CType(59, Byte), Integer), CType(CType(122, Byte), Integer), CType(CType(87, Byte), Integer))
         Me.btn_inlandBrown_Next.ButtonColorNormal = System.Drawing.Color.FromArgb(CType(CType(90, Byte), Integer), CType(CType(162, Byte), Integer), CType(CType(214, Byte), Integer))
-        Me.btn_inlandBrown_Next.ButtonDefaultImage = CType(0, ZalneNorControls.HiFiButton.EmbeddedStruct)
+        Me.btn_inlandBrown_Next.ButtonDefaultImage = CType(0, HiFiSimControls.HiFiButton.EmbeddedStruct)
         Me.btn_inlandBrown_Next.ButtonImageDisabled = CType(resources.GetObject("btn_inlandBrown_Next.ButtonImageDisabled"), System.Drawing.Bitmap)
         Me.btn_inlandBrown_Next.ButtonImageDown = CType(resources.GetObject("btn_inlandBrown_Next.ButtonImageDown"), System.Drawing.Bitmap)
         Me.btn_inlandBrown_Next.ButtonImageNormal = CType(resources.GetObject("btn_inlandBrown_Next.ButtonImageNormal"), System.Drawing.Bitmap)
@@ -626,7 +626,7 @@ Partial Class water_control
         Me.btn_inlandBrown_Next.IconImage = Nothing
         Me.btn_inlandBrown_Next.IconPaddingX = 0
         Me.btn_inlandBrown_Next.IconPaddingY = 0
-        Me.btn_inlandBrown_Next.IconSize = CType(3, ZalneNorControls.HiFiButton.IconSizes)
+        Me.btn_inlandBrown_Next.IconSize = CType(3, HiFiSimControls.HiFiButton.IconSizes)
         Me.btn_inlandBrown_Next.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btn_inlandBrown_Next.ImagePaddingX = 0
         Me.btn_inlandBrown_Next.ImagePaddingY = 0
@@ -726,7 +726,7 @@ Partial Class water_control
         Me.btn_TropicalOceanHigh_Menu.ButtonColorDisabled = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(130, Byte), Integer), CType(CType(132, Byte), Integer))
         Me.btn_TropicalOceanHigh_Menu.ButtonColorHover = System.Drawing.Color.FromArgb(CType(CType(59, Byte), Integer), CType(CType(122, Byte), Integer), CType(CType(87, Byte), Integer))
         Me.btn_TropicalOceanHigh_Menu.ButtonColorNormal = System.Drawing.Color.FromArgb(CType(CType(90, Byte), Integer), CType(CType(162, Byte), Integer), CType(CType(214, Byte), Integer))
-        Me.btn_TropicalOceanHigh_Menu.ButtonDefaultImage = CType(0, ZalneNorControls.HiFiButton.EmbeddedStruct)
+        Me.btn_TropicalOceanHigh_Menu.ButtonDefaultImage = CType(0, HiFiSimControls.HiFiButton.EmbeddedStruct)
         Me.btn_TropicalOceanHigh_Menu.ButtonImageDisabled = CType(resources.GetObject("btn_TropicalOceanHigh_Menu.ButtonImageDisabled"), System.Drawing.Bitmap)
         Me.btn_TropicalOceanHigh_Menu.ButtonImageDown = CType(resources.GetObject("btn_TropicalOceanHigh_Menu.ButtonImageDown"), System.Drawing.Bitmap)
         Me.btn_TropicalOceanHigh_Menu.ButtonImageNormal = CType(resources.GetObject("btn_TropicalOceanHigh_Menu.ButtonImageNormal"), System.Drawing.Bitmap)
@@ -738,7 +738,7 @@ Partial Class water_control
         Me.btn_TropicalOceanHigh_Menu.IconImage = Nothing
         Me.btn_TropicalOceanHigh_Menu.IconPaddingX = 0
         Me.btn_TropicalOceanHigh_Menu.IconPaddingY = 0
-        Me.btn_TropicalOceanHigh_Menu.IconSize = CType(3, ZalneNorControls.HiFiButton.IconSizes)
+        Me.btn_TropicalOceanHigh_Menu.IconSize = CType(3, HiFiSimControls.HiFiButton.IconSizes)
         Me.btn_TropicalOceanHigh_Menu.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btn_TropicalOceanHigh_Menu.ImagePaddingX = 0
         Me.btn_TropicalOceanHigh_Menu.ImagePaddingY = 0
@@ -763,7 +763,7 @@ Partial Class water_control
         Me.btn_TropicalOceanMed_Menu.ButtonColorDisabled = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(130, Byte), Integer), CType(CType(132, Byte), Integer))
         Me.btn_TropicalOceanMed_Menu.ButtonColorHover = System.Drawing.Color.FromArgb(CType(CType(59, Byte), Integer), CType(CType(122, Byte), Integer), CType(CType(87, Byte), Integer))
         Me.btn_TropicalOceanMed_Menu.ButtonColorNormal = System.Drawing.Color.FromArgb(CType(CType(90, Byte), Integer), CType(CType(162, Byte), Integer), CType(CType(214, Byte), Integer))
-        Me.btn_TropicalOceanMed_Menu.ButtonDefaultImage = CType(0, ZalneNorControls.HiFiButton.EmbeddedStruct)
+        Me.btn_TropicalOceanMed_Menu.ButtonDefaultImage = CType(0, HiFiSimControls.HiFiButton.EmbeddedStruct)
         Me.btn_TropicalOceanMed_Menu.ButtonImageDisabled = CType(resources.GetObject("btn_TropicalOceanMed_Menu.ButtonImageDisabled"), System.Drawing.Bitmap)
         Me.btn_TropicalOceanMed_Menu.ButtonImageDown = CType(resources.GetObject("btn_TropicalOceanMed_Menu.ButtonImageDown"), System.Drawing.Bitmap)
         Me.btn_TropicalOceanMed_Menu.ButtonImageNormal = CType(resources.GetObject("btn_TropicalOceanMed_Menu.ButtonImageNormal"), System.Drawing.Bitmap)
@@ -775,7 +775,7 @@ Partial Class water_control
         Me.btn_TropicalOceanMed_Menu.IconImage = Nothing
         Me.btn_TropicalOceanMed_Menu.IconPaddingX = 0
         Me.btn_TropicalOceanMed_Menu.IconPaddingY = 0
-        Me.btn_TropicalOceanMed_Menu.IconSize = CType(3, ZalneNorControls.HiFiButton.IconSizes)
+        Me.btn_TropicalOceanMed_Menu.IconSize = CType(3, HiFiSimControls.HiFiButton.IconSizes)
         Me.btn_TropicalOceanMed_Menu.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btn_TropicalOceanMed_Menu.ImagePaddingX = 0
         Me.btn_TropicalOceanMed_Menu.ImagePaddingY = 0
@@ -800,7 +800,7 @@ Partial Class water_control
         Me.btn_TropicalOceanLow_Menu.ButtonColorDisabled = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(130, Byte), Integer), CType(CType(132, Byte), Integer))
         Me.btn_TropicalOceanLow_Menu.ButtonColorHover = System.Drawing.Color.FromArgb(CType(CType(59, Byte), Integer), CType(CType(122, Byte), Integer), CType(CType(87, Byte), Integer))
         Me.btn_TropicalOceanLow_Menu.ButtonColorNormal = System.Drawing.Color.FromArgb(CType(CType(90, Byte), Integer), CType(CType(162, Byte), Integer), CType(CType(214, Byte), Integer))
-        Me.btn_TropicalOceanLow_Menu.ButtonDefaultImage = CType(0, ZalneNorControls.HiFiButton.EmbeddedStruct)
+        Me.btn_TropicalOceanLow_Menu.ButtonDefaultImage = CType(0, HiFiSimControls.HiFiButton.EmbeddedStruct)
         Me.btn_TropicalOceanLow_Menu.ButtonImageDisabled = CType(resources.GetObject("btn_TropicalOceanLow_Menu.ButtonImageDisabled"), System.Drawing.Bitmap)
         Me.btn_TropicalOceanLow_Menu.ButtonImageDown = CType(resources.GetObject("btn_TropicalOceanLow_Menu.ButtonImageDown"), System.Drawing.Bitmap)
         Me.btn_TropicalOceanLow_Menu.ButtonImageNormal = CType(resources.GetObject("btn_TropicalOceanLow_Menu.ButtonImageNormal"), System.Drawing.Bitmap)
@@ -812,7 +812,7 @@ Partial Class water_control
         Me.btn_TropicalOceanLow_Menu.IconImage = Nothing
         Me.btn_TropicalOceanLow_Menu.IconPaddingX = 0
         Me.btn_TropicalOceanLow_Menu.IconPaddingY = 0
-        Me.btn_TropicalOceanLow_Menu.IconSize = CType(3, ZalneNorControls.HiFiButton.IconSizes)
+        Me.btn_TropicalOceanLow_Menu.IconSize = CType(3, HiFiSimControls.HiFiButton.IconSizes)
         Me.btn_TropicalOceanLow_Menu.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btn_TropicalOceanLow_Menu.ImagePaddingX = 0
         Me.btn_TropicalOceanLow_Menu.ImagePaddingY = 0
@@ -837,7 +837,7 @@ Partial Class water_control
         Me.btn_oceanHigh_Menu.ButtonColorDisabled = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(130, Byte), Integer), CType(CType(132, Byte), Integer))
         Me.btn_oceanHigh_Menu.ButtonColorHover = System.Drawing.Color.FromArgb(CType(CType(59, Byte), Integer), CType(CType(122, Byte), Integer), CType(CType(87, Byte), Integer))
         Me.btn_oceanHigh_Menu.ButtonColorNormal = System.Drawing.Color.FromArgb(CType(CType(90, Byte), Integer), CType(CType(162, Byte), Integer), CType(CType(214, Byte), Integer))
-        Me.btn_oceanHigh_Menu.ButtonDefaultImage = CType(0, ZalneNorControls.HiFiButton.EmbeddedStruct)
+        Me.btn_oceanHigh_Menu.ButtonDefaultImage = CType(0, HiFiSimControls.HiFiButton.EmbeddedStruct)
         Me.btn_oceanHigh_Menu.ButtonImageDisabled = CType(resources.GetObject("btn_oceanHigh_Menu.ButtonImageDisabled"), System.Drawing.Bitmap)
         Me.btn_oceanHigh_Menu.ButtonImageDown = CType(resources.GetObject("btn_oceanHigh_Menu.ButtonImageDown"), System.Drawing.Bitmap)
         Me.btn_oceanHigh_Menu.ButtonImageNormal = CType(resources.GetObject("btn_oceanHigh_Menu.ButtonImageNormal"), System.Drawing.Bitmap)
@@ -849,7 +849,7 @@ Partial Class water_control
         Me.btn_oceanHigh_Menu.IconImage = Nothing
         Me.btn_oceanHigh_Menu.IconPaddingX = 0
         Me.btn_oceanHigh_Menu.IconPaddingY = 0
-        Me.btn_oceanHigh_Menu.IconSize = CType(3, ZalneNorControls.HiFiButton.IconSizes)
+        Me.btn_oceanHigh_Menu.IconSize = CType(3, HiFiSimControls.HiFiButton.IconSizes)
         Me.btn_oceanHigh_Menu.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btn_oceanHigh_Menu.ImagePaddingX = 0
         Me.btn_oceanHigh_Menu.ImagePaddingY = 0
@@ -874,7 +874,7 @@ Partial Class water_control
         Me.btn_oceanMed_Menu.ButtonColorDisabled = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(130, Byte), Integer), CType(CType(132, Byte), Integer))
         Me.btn_oceanMed_Menu.ButtonColorHover = System.Drawing.Color.FromArgb(CType(CType(59, Byte), Integer), CType(CType(122, Byte), Integer), CType(CType(87, Byte), Integer))
         Me.btn_oceanMed_Menu.ButtonColorNormal = System.Drawing.Color.FromArgb(CType(CType(90, Byte), Integer), CType(CType(162, Byte), Integer), CType(CType(214, Byte), Integer))
-        Me.btn_oceanMed_Menu.ButtonDefaultImage = CType(0, ZalneNorControls.HiFiButton.EmbeddedStruct)
+        Me.btn_oceanMed_Menu.ButtonDefaultImage = CType(0, HiFiSimControls.HiFiButton.EmbeddedStruct)
         Me.btn_oceanMed_Menu.ButtonImageDisabled = CType(resources.GetObject("btn_oceanMed_Menu.ButtonImageDisabled"), System.Drawing.Bitmap)
         Me.btn_oceanMed_Menu.ButtonImageDown = CType(resources.GetObject("btn_oceanMed_Menu.ButtonImageDown"), System.Drawing.Bitmap)
         Me.btn_oceanMed_Menu.ButtonImageNormal = CType(resources.GetObject("btn_oceanMed_Menu.ButtonImageNormal"), System.Drawing.Bitmap)
@@ -886,7 +886,7 @@ Partial Class water_control
         Me.btn_oceanMed_Menu.IconImage = Nothing
         Me.btn_oceanMed_Menu.IconPaddingX = 0
         Me.btn_oceanMed_Menu.IconPaddingY = 0
-        Me.btn_oceanMed_Menu.IconSize = CType(3, ZalneNorControls.HiFiButton.IconSizes)
+        Me.btn_oceanMed_Menu.IconSize = CType(3, HiFiSimControls.HiFiButton.IconSizes)
         Me.btn_oceanMed_Menu.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btn_oceanMed_Menu.ImagePaddingX = 0
         Me.btn_oceanMed_Menu.ImagePaddingY = 0
@@ -911,7 +911,7 @@ Partial Class water_control
         Me.btn_oceanLow_Menu.ButtonColorDisabled = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(130, Byte), Integer), CType(CType(132, Byte), Integer))
         Me.btn_oceanLow_Menu.ButtonColorHover = System.Drawing.Color.FromArgb(CType(CType(59, Byte), Integer), CType(CType(122, Byte), Integer), CType(CType(87, Byte), Integer))
         Me.btn_oceanLow_Menu.ButtonColorNormal = System.Drawing.Color.FromArgb(CType(CType(90, Byte), Integer), CType(CType(162, Byte), Integer), CType(CType(214, Byte), Integer))
-        Me.btn_oceanLow_Menu.ButtonDefaultImage = CType(0, ZalneNorControls.HiFiButton.EmbeddedStruct)
+        Me.btn_oceanLow_Menu.ButtonDefaultImage = CType(0, HiFiSimControls.HiFiButton.EmbeddedStruct)
         Me.btn_oceanLow_Menu.ButtonImageDisabled = CType(resources.GetObject("btn_oceanLow_Menu.ButtonImageDisabled"), System.Drawing.Bitmap)
         Me.btn_oceanLow_Menu.ButtonImageDown = CType(resources.GetObject("btn_oceanLow_Menu.ButtonImageDown"), System.Drawing.Bitmap)
         Me.btn_oceanLow_Menu.ButtonImageNormal = CType(resources.GetObject("btn_oceanLow_Menu.ButtonImageNormal"), System.Drawing.Bitmap)
@@ -923,7 +923,7 @@ Partial Class water_control
         Me.btn_oceanLow_Menu.IconImage = Nothing
         Me.btn_oceanLow_Menu.IconPaddingX = 0
         Me.btn_oceanLow_Menu.IconPaddingY = 0
-        Me.btn_oceanLow_Menu.IconSize = CType(3, ZalneNorControls.HiFiButton.IconSizes)
+        Me.btn_oceanLow_Menu.IconSize = CType(3, HiFiSimControls.HiFiButton.IconSizes)
         Me.btn_oceanLow_Menu.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btn_oceanLow_Menu.ImagePaddingX = 0
         Me.btn_oceanLow_Menu.ImagePaddingY = 0
@@ -948,7 +948,7 @@ Partial Class water_control
         Me.btn_oceanHigh_Previous.ButtonColorDisabled = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(130, Byte), Integer), CType(CType(132, Byte), Integer))
         Me.btn_oceanHigh_Previous.ButtonColorHover = System.Drawing.Color.FromArgb(CType(CType(59, Byte), Integer), CType(CType(122, Byte), Integer), CType(CType(87, Byte), Integer))
         Me.btn_oceanHigh_Previous.ButtonColorNormal = System.Drawing.Color.FromArgb(CType(CType(90, Byte), Integer), CType(CType(162, Byte), Integer), CType(CType(214, Byte), Integer))
-        Me.btn_oceanHigh_Previous.ButtonDefaultImage = CType(0, ZalneNorControls.HiFiButton.EmbeddedStruct)
+        Me.btn_oceanHigh_Previous.ButtonDefaultImage = CType(0, HiFiSimControls.HiFiButton.EmbeddedStruct)
         Me.btn_oceanHigh_Previous.ButtonImageDisabled = CType(resources.GetObject("btn_oceanHigh_Previous.ButtonImageDisabled"), System.Drawing.Bitmap)
         Me.btn_oceanHigh_Previous.ButtonImageDown = CType(resources.GetObject("btn_oceanHigh_Previous.ButtonImageDown"), System.Drawing.Bitmap)
         Me.btn_oceanHigh_Previous.ButtonImageNormal = CType(resources.GetObject("btn_oceanHigh_Previous.ButtonImageNormal"), System.Drawing.Bitmap)
@@ -960,7 +960,7 @@ Partial Class water_control
         Me.btn_oceanHigh_Previous.IconImage = Nothing
         Me.btn_oceanHigh_Previous.IconPaddingX = 0
         Me.btn_oceanHigh_Previous.IconPaddingY = 0
-        Me.btn_oceanHigh_Previous.IconSize = CType(3, ZalneNorControls.HiFiButton.IconSizes)
+        Me.btn_oceanHigh_Previous.IconSize = CType(3, HiFiSimControls.HiFiButton.IconSizes)
         Me.btn_oceanHigh_Previous.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btn_oceanHigh_Previous.ImagePaddingX = 0
         Me.btn_oceanHigh_Previous.ImagePaddingY = 0
@@ -985,7 +985,7 @@ Partial Class water_control
         Me.btn_oceanHigh_Next.ButtonColorDisabled = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(130, Byte), Integer), CType(CType(132, Byte), Integer))
         Me.btn_oceanHigh_Next.ButtonColorHover = System.Drawing.Color.FromArgb(CType(CType(59, Byte), Integer), CType(CType(122, Byte), Integer), CType(CType(87, Byte), Integer))
         Me.btn_oceanHigh_Next.ButtonColorNormal = System.Drawing.Color.FromArgb(CType(CType(90, Byte), Integer), CType(CType(162, Byte), Integer), CType(CType(214, Byte), Integer))
-        Me.btn_oceanHigh_Next.ButtonDefaultImage = CType(0, ZalneNorControls.HiFiButton.EmbeddedStruct)
+        Me.btn_oceanHigh_Next.ButtonDefaultImage = CType(0, HiFiSimControls.HiFiButton.EmbeddedStruct)
         Me.btn_oceanHigh_Next.ButtonImageDisabled = CType(resources.GetObject("btn_oceanHigh_Next.ButtonImageDisabled"), System.Drawing.Bitmap)
         Me.btn_oceanHigh_Next.ButtonImageDown = CType(resources.GetObject("btn_oceanHigh_Next.ButtonImageDown"), System.Drawing.Bitmap)
         Me.btn_oceanHigh_Next.ButtonImageNormal = CType(resources.GetObject("btn_oceanHigh_Next.ButtonImageNormal"), System.Drawing.Bitmap)
@@ -997,7 +997,7 @@ Partial Class water_control
         Me.btn_oceanHigh_Next.IconImage = Nothing
         Me.btn_oceanHigh_Next.IconPaddingX = 0
         Me.btn_oceanHigh_Next.IconPaddingY = 0
-        Me.btn_oceanHigh_Next.IconSize = CType(3, ZalneNorControls.HiFiButton.IconSizes)
+        Me.btn_oceanHigh_Next.IconSize = CType(3, HiFiSimControls.HiFiButton.IconSizes)
         Me.btn_oceanHigh_Next.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btn_oceanHigh_Next.ImagePaddingX = 0
         Me.btn_oceanHigh_Next.ImagePaddingY = 0
@@ -1045,7 +1045,7 @@ Partial Class water_control
         Me.btn_oceanMed_Previous.ButtonColorDisabled = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(130, Byte), Integer), CType(CType(132, Byte), Integer))
         Me.btn_oceanMed_Previous.ButtonColorHover = System.Drawing.Color.FromArgb(CType(CType(59, Byte), Integer), CType(CType(122, Byte), Integer), CType(CType(87, Byte), Integer))
         Me.btn_oceanMed_Previous.ButtonColorNormal = System.Drawing.Color.FromArgb(CType(CType(90, Byte), Integer), CType(CType(162, Byte), Integer), CType(CType(214, Byte), Integer))
-        Me.btn_oceanMed_Previous.ButtonDefaultImage = CType(0, ZalneNorControls.HiFiButton.EmbeddedStruct)
+        Me.btn_oceanMed_Previous.ButtonDefaultImage = CType(0, HiFiSimControls.HiFiButton.EmbeddedStruct)
         Me.btn_oceanMed_Previous.ButtonImageDisabled = CType(resources.GetObject("btn_oceanMed_Previous.ButtonImageDisabled"), System.Drawing.Bitmap)
         Me.btn_oceanMed_Previous.ButtonImageDown = CType(resources.GetObject("btn_oceanMed_Previous.ButtonImageDown"), System.Drawing.Bitmap)
         Me.btn_oceanMed_Previous.ButtonImageNormal = CType(resources.GetObject("btn_oceanMed_Previous.ButtonImageNormal"), System.Drawing.Bitmap)
@@ -1057,7 +1057,7 @@ Partial Class water_control
         Me.btn_oceanMed_Previous.IconImage = Nothing
         Me.btn_oceanMed_Previous.IconPaddingX = 0
         Me.btn_oceanMed_Previous.IconPaddingY = 0
-        Me.btn_oceanMed_Previous.IconSize = CType(3, ZalneNorControls.HiFiButton.IconSizes)
+        Me.btn_oceanMed_Previous.IconSize = CType(3, HiFiSimControls.HiFiButton.IconSizes)
         Me.btn_oceanMed_Previous.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btn_oceanMed_Previous.ImagePaddingX = 0
         Me.btn_oceanMed_Previous.ImagePaddingY = 0
@@ -1082,7 +1082,7 @@ Partial Class water_control
         Me.btn_oceanMed_Next.ButtonColorDisabled = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(130, Byte), Integer), CType(CType(132, Byte), Integer))
         Me.btn_oceanMed_Next.ButtonColorHover = System.Drawing.Color.FromArgb(CType(CType(59, Byte), Integer), CType(CType(122, Byte), Integer), CType(CType(87, Byte), Integer))
         Me.btn_oceanMed_Next.ButtonColorNormal = System.Drawing.Color.FromArgb(CType(CType(90, Byte), Integer), CType(CType(162, Byte), Integer), CType(CType(214, Byte), Integer))
-        Me.btn_oceanMed_Next.ButtonDefaultImage = CType(0, ZalneNorControls.HiFiButton.EmbeddedStruct)
+        Me.btn_oceanMed_Next.ButtonDefaultImage = CType(0, HiFiSimControls.HiFiButton.EmbeddedStruct)
         Me.btn_oceanMed_Next.ButtonImageDisabled = CType(resources.GetObject("btn_oceanMed_Next.ButtonImageDisabled"), System.Drawing.Bitmap)
         Me.btn_oceanMed_Next.ButtonImageDown = CType(resources.GetObject("btn_oceanMed_Next.ButtonImageDown"), System.Drawing.Bitmap)
         Me.btn_oceanMed_Next.ButtonImageNormal = CType(resources.GetObject("btn_oceanMed_Next.ButtonImageNormal"), System.Drawing.Bitmap)
@@ -1094,7 +1094,7 @@ Partial Class water_control
         Me.btn_oceanMed_Next.IconImage = Nothing
         Me.btn_oceanMed_Next.IconPaddingX = 0
         Me.btn_oceanMed_Next.IconPaddingY = 0
-        Me.btn_oceanMed_Next.IconSize = CType(3, ZalneNorControls.HiFiButton.IconSizes)
+        Me.btn_oceanMed_Next.IconSize = CType(3, HiFiSimControls.HiFiButton.IconSizes)
         Me.btn_oceanMed_Next.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btn_oceanMed_Next.ImagePaddingX = 0
         Me.btn_oceanMed_Next.ImagePaddingY = 0
@@ -1142,7 +1142,7 @@ Partial Class water_control
         Me.btn_oceanLow_Previous.ButtonColorDisabled = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(130, Byte), Integer), CType(CType(132, Byte), Integer))
         Me.btn_oceanLow_Previous.ButtonColorHover = System.Drawing.Color.FromArgb(CType(CType(59, Byte), Integer), CType(CType(122, Byte), Integer), CType(CType(87, Byte), Integer))
         Me.btn_oceanLow_Previous.ButtonColorNormal = System.Drawing.Color.FromArgb(CType(CType(90, Byte), Integer), CType(CType(162, Byte), Integer), CType(CType(214, Byte), Integer))
-        Me.btn_oceanLow_Previous.ButtonDefaultImage = CType(0, ZalneNorControls.HiFiButton.EmbeddedStruct)
+        Me.btn_oceanLow_Previous.ButtonDefaultImage = CType(0, HiFiSimControls.HiFiButton.EmbeddedStruct)
         Me.btn_oceanLow_Previous.ButtonImageDisabled = CType(resources.GetObject("btn_oceanLow_Previous.ButtonImageDisabled"), System.Drawing.Bitmap)
         Me.btn_oceanLow_Previous.ButtonImageDown = CType(resources.GetObject("btn_oceanLow_Previous.ButtonImageDown"), System.Drawing.Bitmap)
         Me.btn_oceanLow_Previous.ButtonImageNormal = CType(resources.GetObject("btn_oceanLow_Previous.ButtonImageNormal"), System.Drawing.Bitmap)
@@ -1154,7 +1154,7 @@ Partial Class water_control
         Me.btn_oceanLow_Previous.IconImage = Nothing
         Me.btn_oceanLow_Previous.IconPaddingX = 0
         Me.btn_oceanLow_Previous.IconPaddingY = 0
-        Me.btn_oceanLow_Previous.IconSize = CType(3, ZalneNorControls.HiFiButton.IconSizes)
+        Me.btn_oceanLow_Previous.IconSize = CType(3, HiFiSimControls.HiFiButton.IconSizes)
         Me.btn_oceanLow_Previous.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btn_oceanLow_Previous.ImagePaddingX = 0
         Me.btn_oceanLow_Previous.ImagePaddingY = 0
@@ -1179,7 +1179,7 @@ Partial Class water_control
         Me.btn_oceanLow_Next.ButtonColorDisabled = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(130, Byte), Integer), CType(CType(132, Byte), Integer))
         Me.btn_oceanLow_Next.ButtonColorHover = System.Drawing.Color.FromArgb(CType(CType(59, Byte), Integer), CType(CType(122, Byte), Integer), CType(CType(87, Byte), Integer))
         Me.btn_oceanLow_Next.ButtonColorNormal = System.Drawing.Color.FromArgb(CType(CType(90, Byte), Integer), CType(CType(162, Byte), Integer), CType(CType(214, Byte), Integer))
-        Me.btn_oceanLow_Next.ButtonDefaultImage = CType(0, ZalneNorControls.HiFiButton.EmbeddedStruct)
+        Me.btn_oceanLow_Next.ButtonDefaultImage = CType(0, HiFiSimControls.HiFiButton.EmbeddedStruct)
         Me.btn_oceanLow_Next.ButtonImageDisabled = CType(resources.GetObject("btn_oceanLow_Next.ButtonImageDisabled"), System.Drawing.Bitmap)
         Me.btn_oceanLow_Next.ButtonImageDown = CType(resources.GetObject("btn_oceanLow_Next.ButtonImageDown"), System.Drawing.Bitmap)
         Me.btn_oceanLow_Next.ButtonImageNormal = CType(resources.GetObject("btn_oceanLow_Next.ButtonImageNormal"), System.Drawing.Bitmap)
@@ -1191,7 +1191,7 @@ Partial Class water_control
         Me.btn_oceanLow_Next.IconImage = Nothing
         Me.btn_oceanLow_Next.IconPaddingX = 0
         Me.btn_oceanLow_Next.IconPaddingY = 0
-        Me.btn_oceanLow_Next.IconSize = CType(3, ZalneNorControls.HiFiButton.IconSizes)
+        Me.btn_oceanLow_Next.IconSize = CType(3, HiFiSimControls.HiFiButton.IconSizes)
         Me.btn_oceanLow_Next.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btn_oceanLow_Next.ImagePaddingX = 0
         Me.btn_oceanLow_Next.ImagePaddingY = 0
@@ -1216,7 +1216,7 @@ Partial Class water_control
         Me.btn_TropicalOceanMed_Previous.ButtonColorDisabled = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(130, Byte), Integer), CType(CType(132, Byte), Integer))
         Me.btn_TropicalOceanMed_Previous.ButtonColorHover = System.Drawing.Color.FromArgb(CType(CType(59, Byte), Integer), CType(CType(122, Byte), Integer), CType(CType(87, Byte), Integer))
         Me.btn_TropicalOceanMed_Previous.ButtonColorNormal = System.Drawing.Color.FromArgb(CType(CType(90, Byte), Integer), CType(CType(162, Byte), Integer), CType(CType(214, Byte), Integer))
-        Me.btn_TropicalOceanMed_Previous.ButtonDefaultImage = CType(0, ZalneNorControls.HiFiButton.EmbeddedStruct)
+        Me.btn_TropicalOceanMed_Previous.ButtonDefaultImage = CType(0, HiFiSimControls.HiFiButton.EmbeddedStruct)
         Me.btn_TropicalOceanMed_Previous.ButtonImageDisabled = CType(resources.GetObject("btn_TropicalOceanMed_Previous.ButtonImageDisabled"), System.Drawing.Bitmap)
         Me.btn_TropicalOceanMed_Previous.ButtonImageDown = CType(resources.GetObject("btn_TropicalOceanMed_Previous.ButtonImageDown"), System.Drawing.Bitmap)
         Me.btn_TropicalOceanMed_Previous.ButtonImageNormal = CType(resources.GetObject("btn_TropicalOceanMed_Previous.ButtonImageNormal"), System.Drawing.Bitmap)
@@ -1228,7 +1228,7 @@ Partial Class water_control
         Me.btn_TropicalOceanMed_Previous.IconImage = Nothing
         Me.btn_TropicalOceanMed_Previous.IconPaddingX = 0
         Me.btn_TropicalOceanMed_Previous.IconPaddingY = 0
-        Me.btn_TropicalOceanMed_Previous.IconSize = CType(3, ZalneNorControls.HiFiButton.IconSizes)
+        Me.btn_TropicalOceanMed_Previous.IconSize = CType(3, HiFiSimControls.HiFiButton.IconSizes)
         Me.btn_TropicalOceanMed_Previous.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btn_TropicalOceanMed_Previous.ImagePaddingX = 0
         Me.btn_TropicalOceanMed_Previous.ImagePaddingY = 0
@@ -1253,7 +1253,7 @@ Partial Class water_control
         Me.btn_TropicalOceanMed_Next.ButtonColorDisabled = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(130, Byte), Integer), CType(CType(132, Byte), Integer))
         Me.btn_TropicalOceanMed_Next.ButtonColorHover = System.Drawing.Color.FromArgb(CType(CType(59, Byte), Integer), CType(CType(122, Byte), Integer), CType(CType(87, Byte), Integer))
         Me.btn_TropicalOceanMed_Next.ButtonColorNormal = System.Drawing.Color.FromArgb(CType(CType(90, Byte), Integer), CType(CType(162, Byte), Integer), CType(CType(214, Byte), Integer))
-        Me.btn_TropicalOceanMed_Next.ButtonDefaultImage = CType(0, ZalneNorControls.HiFiButton.EmbeddedStruct)
+        Me.btn_TropicalOceanMed_Next.ButtonDefaultImage = CType(0, HiFiSimControls.HiFiButton.EmbeddedStruct)
         Me.btn_TropicalOceanMed_Next.ButtonImageDisabled = CType(resources.GetObject("btn_TropicalOceanMed_Next.ButtonImageDisabled"), System.Drawing.Bitmap)
         Me.btn_TropicalOceanMed_Next.ButtonImageDown = CType(resources.GetObject("btn_TropicalOceanMed_Next.ButtonImageDown"), System.Drawing.Bitmap)
         Me.btn_TropicalOceanMed_Next.ButtonImageNormal = CType(resources.GetObject("btn_TropicalOceanMed_Next.ButtonImageNormal"), System.Drawing.Bitmap)
@@ -1265,7 +1265,7 @@ Partial Class water_control
         Me.btn_TropicalOceanMed_Next.IconImage = Nothing
         Me.btn_TropicalOceanMed_Next.IconPaddingX = 0
         Me.btn_TropicalOceanMed_Next.IconPaddingY = 0
-        Me.btn_TropicalOceanMed_Next.IconSize = CType(3, ZalneNorControls.HiFiButton.IconSizes)
+        Me.btn_TropicalOceanMed_Next.IconSize = CType(3, HiFiSimControls.HiFiButton.IconSizes)
         Me.btn_TropicalOceanMed_Next.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btn_TropicalOceanMed_Next.ImagePaddingX = 0
         Me.btn_TropicalOceanMed_Next.ImagePaddingY = 0
@@ -1290,7 +1290,7 @@ Partial Class water_control
         Me.btn_TropicalOceanLow_Previous.ButtonColorDisabled = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(130, Byte), Integer), CType(CType(132, Byte), Integer))
         Me.btn_TropicalOceanLow_Previous.ButtonColorHover = System.Drawing.Color.FromArgb(CType(CType(59, Byte), Integer), CType(CType(122, Byte), Integer), CType(CType(87, Byte), Integer))
         Me.btn_TropicalOceanLow_Previous.ButtonColorNormal = System.Drawing.Color.FromArgb(CType(CType(90, Byte), Integer), CType(CType(162, Byte), Integer), CType(CType(214, Byte), Integer))
-        Me.btn_TropicalOceanLow_Previous.ButtonDefaultImage = CType(0, ZalneNorControls.HiFiButton.EmbeddedStruct)
+        Me.btn_TropicalOceanLow_Previous.ButtonDefaultImage = CType(0, HiFiSimControls.HiFiButton.EmbeddedStruct)
         Me.btn_TropicalOceanLow_Previous.ButtonImageDisabled = CType(resources.GetObject("btn_TropicalOceanLow_Previous.ButtonImageDisabled"), System.Drawing.Bitmap)
         Me.btn_TropicalOceanLow_Previous.ButtonImageDown = CType(resources.GetObject("btn_TropicalOceanLow_Previous.ButtonImageDown"), System.Drawing.Bitmap)
         Me.btn_TropicalOceanLow_Previous.ButtonImageNormal = CType(resources.GetObject("btn_TropicalOceanLow_Previous.ButtonImageNormal"), System.Drawing.Bitmap)
@@ -1302,7 +1302,7 @@ Partial Class water_control
         Me.btn_TropicalOceanLow_Previous.IconImage = Nothing
         Me.btn_TropicalOceanLow_Previous.IconPaddingX = 0
         Me.btn_TropicalOceanLow_Previous.IconPaddingY = 0
-        Me.btn_TropicalOceanLow_Previous.IconSize = CType(3, ZalneNorControls.HiFiButton.IconSizes)
+        Me.btn_TropicalOceanLow_Previous.IconSize = CType(3, HiFiSimControls.HiFiButton.IconSizes)
         Me.btn_TropicalOceanLow_Previous.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btn_TropicalOceanLow_Previous.ImagePaddingX = 0
         Me.btn_TropicalOceanLow_Previous.ImagePaddingY = 0
@@ -1327,7 +1327,7 @@ Partial Class water_control
         Me.btn_TropicalOceanLow_Next.ButtonColorDisabled = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(130, Byte), Integer), CType(CType(132, Byte), Integer))
         Me.btn_TropicalOceanLow_Next.ButtonColorHover = System.Drawing.Color.FromArgb(CType(CType(59, Byte), Integer), CType(CType(122, Byte), Integer), CType(CType(87, Byte), Integer))
         Me.btn_TropicalOceanLow_Next.ButtonColorNormal = System.Drawing.Color.FromArgb(CType(CType(90, Byte), Integer), CType(CType(162, Byte), Integer), CType(CType(214, Byte), Integer))
-        Me.btn_TropicalOceanLow_Next.ButtonDefaultImage = CType(0, ZalneNorControls.HiFiButton.EmbeddedStruct)
+        Me.btn_TropicalOceanLow_Next.ButtonDefaultImage = CType(0, HiFiSimControls.HiFiButton.EmbeddedStruct)
         Me.btn_TropicalOceanLow_Next.ButtonImageDisabled = CType(resources.GetObject("btn_TropicalOceanLow_Next.ButtonImageDisabled"), System.Drawing.Bitmap)
         Me.btn_TropicalOceanLow_Next.ButtonImageDown = CType(resources.GetObject("btn_TropicalOceanLow_Next.ButtonImageDown"), System.Drawing.Bitmap)
         Me.btn_TropicalOceanLow_Next.ButtonImageNormal = CType(resources.GetObject("btn_TropicalOceanLow_Next.ButtonImageNormal"), System.Drawing.Bitmap)
@@ -1339,7 +1339,7 @@ Partial Class water_control
         Me.btn_TropicalOceanLow_Next.IconImage = Nothing
         Me.btn_TropicalOceanLow_Next.IconPaddingX = 0
         Me.btn_TropicalOceanLow_Next.IconPaddingY = 0
-        Me.btn_TropicalOceanLow_Next.IconSize = CType(3, ZalneNorControls.HiFiButton.IconSizes)
+        Me.btn_TropicalOceanLow_Next.IconSize = CType(3, HiFiSimControls.HiFiButton.IconSizes)
         Me.btn_TropicalOceanLow_Next.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btn_TropicalOceanLow_Next.ImagePaddingX = 0
         Me.btn_TropicalOceanLow_Next.ImagePaddingY = 0
@@ -1364,7 +1364,7 @@ Partial Class water_control
         Me.btn_TropicalOceanHigh_Previous.ButtonColorDisabled = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(130, Byte), Integer), CType(CType(132, Byte), Integer))
         Me.btn_TropicalOceanHigh_Previous.ButtonColorHover = System.Drawing.Color.FromArgb(CType(CType(59, Byte), Integer), CType(CType(122, Byte), Integer), CType(CType(87, Byte), Integer))
         Me.btn_TropicalOceanHigh_Previous.ButtonColorNormal = System.Drawing.Color.FromArgb(CType(CType(90, Byte), Integer), CType(CType(162, Byte), Integer), CType(CType(214, Byte), Integer))
-        Me.btn_TropicalOceanHigh_Previous.ButtonDefaultImage = CType(0, ZalneNorControls.HiFiButton.EmbeddedStruct)
+        Me.btn_TropicalOceanHigh_Previous.ButtonDefaultImage = CType(0, HiFiSimControls.HiFiButton.EmbeddedStruct)
         Me.btn_TropicalOceanHigh_Previous.ButtonImageDisabled = CType(resources.GetObject("btn_TropicalOceanHigh_Previous.ButtonImageDisabled"), System.Drawing.Bitmap)
         Me.btn_TropicalOceanHigh_Previous.ButtonImageDown = CType(resources.GetObject("btn_TropicalOceanHigh_Previous.ButtonImageDown"), System.Drawing.Bitmap)
         Me.btn_TropicalOceanHigh_Previous.ButtonImageNormal = CType(resources.GetObject("btn_TropicalOceanHigh_Previous.ButtonImageNormal"), System.Drawing.Bitmap)
@@ -1376,7 +1376,7 @@ Partial Class water_control
         Me.btn_TropicalOceanHigh_Previous.IconImage = Nothing
         Me.btn_TropicalOceanHigh_Previous.IconPaddingX = 0
         Me.btn_TropicalOceanHigh_Previous.IconPaddingY = 0
-        Me.btn_TropicalOceanHigh_Previous.IconSize = CType(3, ZalneNorControls.HiFiButton.IconSizes)
+        Me.btn_TropicalOceanHigh_Previous.IconSize = CType(3, HiFiSimControls.HiFiButton.IconSizes)
         Me.btn_TropicalOceanHigh_Previous.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btn_TropicalOceanHigh_Previous.ImagePaddingX = 0
         Me.btn_TropicalOceanHigh_Previous.ImagePaddingY = 0
@@ -1401,7 +1401,7 @@ Partial Class water_control
         Me.btn_TropicalOceanHigh_Next.ButtonColorDisabled = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(130, Byte), Integer), CType(CType(132, Byte), Integer))
         Me.btn_TropicalOceanHigh_Next.ButtonColorHover = System.Drawing.Color.FromArgb(CType(CType(59, Byte), Integer), CType(CType(122, Byte), Integer), CType(CType(87, Byte), Integer))
         Me.btn_TropicalOceanHigh_Next.ButtonColorNormal = System.Drawing.Color.FromArgb(CType(CType(90, Byte), Integer), CType(CType(162, Byte), Integer), CType(CType(214, Byte), Integer))
-        Me.btn_TropicalOceanHigh_Next.ButtonDefaultImage = CType(0, ZalneNorControls.HiFiButton.EmbeddedStruct)
+        Me.btn_TropicalOceanHigh_Next.ButtonDefaultImage = CType(0, HiFiSimControls.HiFiButton.EmbeddedStruct)
         Me.btn_TropicalOceanHigh_Next.ButtonImageDisabled = CType(resources.GetObject("btn_TropicalOceanHigh_Next.ButtonImageDisabled"), System.Drawing.Bitmap)
         Me.btn_TropicalOceanHigh_Next.ButtonImageDown = CType(resources.GetObject("btn_TropicalOceanHigh_Next.ButtonImageDown"), System.Drawing.Bitmap)
         Me.btn_TropicalOceanHigh_Next.ButtonImageNormal = CType(resources.GetObject("btn_TropicalOceanHigh_Next.ButtonImageNormal"), System.Drawing.Bitmap)
@@ -1413,7 +1413,7 @@ Partial Class water_control
         Me.btn_TropicalOceanHigh_Next.IconImage = Nothing
         Me.btn_TropicalOceanHigh_Next.IconPaddingX = 0
         Me.btn_TropicalOceanHigh_Next.IconPaddingY = 0
-        Me.btn_TropicalOceanHigh_Next.IconSize = CType(3, ZalneNorControls.HiFiButton.IconSizes)
+        Me.btn_TropicalOceanHigh_Next.IconSize = CType(3, HiFiSimControls.HiFiButton.IconSizes)
         Me.btn_TropicalOceanHigh_Next.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btn_TropicalOceanHigh_Next.ImagePaddingX = 0
         Me.btn_TropicalOceanHigh_Next.ImagePaddingY = 0
@@ -1530,7 +1530,7 @@ Partial Class water_control
         Me.btn_Water2Tab.ButtonColorDisabled = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(130, Byte), Integer), CType(CType(132, Byte), Integer))
         Me.btn_Water2Tab.ButtonColorHover = System.Drawing.Color.FromArgb(CType(CType(59, Byte), Integer), CType(CType(122, Byte), Integer), CType(CType(87, Byte), Integer))
         Me.btn_Water2Tab.ButtonColorNormal = System.Drawing.Color.FromArgb(CType(CType(90, Byte), Integer), CType(CType(162, Byte), Integer), CType(CType(214, Byte), Integer))
-        Me.btn_Water2Tab.ButtonDefaultImage = CType(0, ZalneNorControls.HiFiButton.EmbeddedStruct)
+        Me.btn_Water2Tab.ButtonDefaultImage = CType(0, HiFiSimControls.HiFiButton.EmbeddedStruct)
         Me.btn_Water2Tab.ButtonImageDisabled = CType(resources.GetObject("btn_Water2Tab.ButtonImageDisabled"), System.Drawing.Bitmap)
         Me.btn_Water2Tab.ButtonImageDown = CType(resources.GetObject("btn_Water2Tab.ButtonImageDown"), System.Drawing.Bitmap)
         Me.btn_Water2Tab.ButtonImageNormal = CType(resources.GetObject("btn_Water2Tab.ButtonImageNormal"), System.Drawing.Bitmap)
@@ -1542,7 +1542,7 @@ Partial Class water_control
         Me.btn_Water2Tab.IconImage = Nothing
         Me.btn_Water2Tab.IconPaddingX = 0
         Me.btn_Water2Tab.IconPaddingY = 0
-        Me.btn_Water2Tab.IconSize = CType(3, ZalneNorControls.HiFiButton.IconSizes)
+        Me.btn_Water2Tab.IconSize = CType(3, HiFiSimControls.HiFiButton.IconSizes)
         Me.btn_Water2Tab.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btn_Water2Tab.ImagePaddingX = 0
         Me.btn_Water2Tab.ImagePaddingY = 0
