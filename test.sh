@@ -7,10 +7,13 @@ for proj in 001_FSImaging/src/FSImaging.vbproj stubs/*/*.vbproj 003_RenveNex/src
   [ -f "$proj" ] || continue
   dotnet build "$proj" -nologo -v q -clp:ErrorsOnly >/dev/null || { dotnet build "$proj" -nologo -v q -clp:ErrorsOnly; exit 1; }
 done
-runner=~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
+runnerdir=~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48
 status=0
 for dll in tests/*/bin/Debug/net48/*.Tests.dll; do
-  if [ -n "$DISPLAY" ]; then mono "$runner" "$dll" || status=1
-  else xvfb-run -a mono "$runner" "$dll" || status=1; fi
+  # The runner sits beside the tests, so the program finds its Data and Media folders there.
+  bin=$(dirname "$dll")
+  cp -n $runnerdir/* "$bin"/
+  if [ -n "${DISPLAY:-}" ]; then mono --debug "$bin/xunit.console.exe" "$dll" || status=1
+  else xvfb-run -a mono --debug "$bin/xunit.console.exe" "$dll" || status=1; fi
 done
 exit $status
