@@ -33,10 +33,95 @@ Public Class FSXE_Main
 
     Private Sub cbo_Favs_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cbo_Favs.SelectedIndexChanged
         If FSXE_Data_Class.bMainLoading Or cbo_Favs.SelectedIndex < 0 Then Return
+        PromptSave()
         FSXE_Data_Class.CurrSelName = cbo_Favs.SelectedItem.ToString
         FSXE_Texture_Set_Functions.PopCurrSetDetails()
         ReloadScreen()
     End Sub
+
+#Region "Sets"
+
+    ''' <summary>
+    ''' Asks whether to save the selected set's unsaved changes, unless the user chose to ignore them.
+    ''' </summary>
+    Private Sub PromptSave()
+        If Not FSXE_Texture_Set_Props.IsDirty Or FSXE_Data_Class.ignoreSave Then Return
+        If Ask("Save Changes", "Do you want to save the changes to " & FSXE_Data_Class.CurrSelName & "?", FSXE_Msg.eButtonStyle.YesNo, False) Then SaveSet()
+        FSXE_Texture_Set_Props.IsDirty = False
+    End Sub
+
+    Private Function Ask(ByVal title As String, ByVal message As String, ByVal buttons As FSXE_Msg.eButtonStyle, ByVal textbox As Boolean) As Boolean
+        Dim msg As New FSXE_Msg
+        msg.StartPosition = FormStartPosition.CenterScreen
+        msg.Title = title
+        msg.Message = message
+        msg.ButtonStyle = buttons
+        msg.MessageIcon = FSXE_Msg.eMessageIcon.msgQuestion
+        msg.TextboxRequired = textbox
+        msg.ShowDialog()
+        msg.Dispose()
+        Return msg.ButtonDialogResult = FSXE_Msg.eResult.OK
+    End Function
+
+    Private Sub SaveSet()
+        FSXE_Texture_Set_Functions.CreateNewSet(FSXE_Data_Class.CurrSelName, False)
+        FSXE_Texture_Set_Props.IsDirty = False
+    End Sub
+
+    Private Sub btn_save_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_save.Click
+        SaveSet()
+    End Sub
+
+    Private Sub btn_saveAs_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_saveAs.Click
+        FSXE_Data_Class.NewName = ""
+        If Not Ask("Save As", "Please enter a name for the new set", FSXE_Msg.eButtonStyle.OkCancel, True) Or FSXE_Data_Class.NewName = "" Then Return
+        FSXE_Texture_Set_Functions.CreateNewSet(FSXE_Data_Class.NewName, True)
+        FSXE_Texture_Set_Props.IsDirty = False
+        cbo_Favs.Items.Add(FSXE_Data_Class.NewName)
+        cbo_Favs.SelectedItem = FSXE_Data_Class.NewName
+    End Sub
+
+    Private Sub btn_delete_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_delete.Click
+        If Not Ask("Delete Set", "Do you want to delete " & FSXE_Data_Class.CurrSelName & "?", FSXE_Msg.eButtonStyle.YesNo, False) Then Return
+        FSXE_Texture_Set_Functions.DeleteSet(FSXE_Data_Class.CurrSelName)
+        FSXE_Texture_Set_Props.IsDirty = False
+        cbo_Favs.Items.Remove(FSXE_Data_Class.CurrSelName)
+        cbo_Favs.SelectedIndex = 0
+    End Sub
+
+    Private Sub btn_randomize_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_randomize.Click
+        FSXE_Randomize.RandomizeTextures()
+        ReloadScreen()
+    End Sub
+
+    ''' <summary>
+    ''' Installs the selected set into the simulator; InstallDone follows when the copy ends.
+    ''' </summary>
+    Private Sub btn_install_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_install.Click
+        PromptSave()
+        FSXE_Texture_Set_Functions.CopyTexturesToFSX()
+        AddHandler FSXE_Texture_Set_Functions.InstallThread.RunWorkerCompleted, AddressOf InstallDone
+    End Sub
+
+    Private Sub InstallDone(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+        If FSXE_Data_Class.fResult <> "True" Then
+            FSXE_Error_Logging.LogError(FSXE_Data_Class.fResult, "Install Theme Error!")
+            Return
+        End If
+        FSXE_Data_Class.CurrName = FSXE_Data_Class.CurrSelName
+        If FSXE_Data_Class.bLaunchFSXAfterThemeInstall Then
+            Process.Start((FSXE_Data_Class.FSXPath & "fsx.exe").Replace("\"c, IO.Path.DirectorySeparatorChar))
+            If FSXE_Data_Class.bCloseOnFSXLaunch Then Me.Close()
+        End If
+    End Sub
+
+    Private Sub FSXE_Main_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
+        PromptSave()
+        FSXE_Startup_Checks.WriteAppSettings()
+        FSXE_Install_Config.WriteInstallConfig()
+    End Sub
+
+#End Region
 
 #Region "Screens"
 

@@ -14,6 +14,8 @@ Public Class FSXE_Randomize
 
     'randomizes the current texture selection set for upgrade and testing
     Public Shared Sub RandomizeTextures()
+        ' Seeds Rnd from the clock, so that each run makes other picks.
+        VBMath.Randomize()
 
         ' The previous log is deleted so that each run's RandomizeLog.txt holds only this run's
         ' choices. Every later LogMessage call to that file therefore starts from an empty log.

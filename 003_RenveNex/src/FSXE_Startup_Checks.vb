@@ -232,6 +232,43 @@ Public Class FSXE_Startup_Checks
 
     End Sub
 
+    ''' <summary>
+    ''' Writes config.xml with the keys PopAppSettings reads, in the form it reads them.
+    ''' </summary>
+    Public Shared Sub WriteAppSettings()
+
+        Dim settings As New Dictionary(Of String, String) From {
+            {"LaunchFSXAfterThemeInstall", FSXE_Data_Class.bLaunchFSXAfterThemeInstall.ToString},
+            {"CloseOnFSXLaunch", FSXE_Data_Class.bCloseOnFSXLaunch.ToString},
+            {"CloudOutput", FSXE_Data_Class.cloudOutput.ToString},
+            {"CloudSize", FSXE_Data_Class.cloudSize.ToString},
+            {"FSXPath", FSXE_Data_Class.FSXPath},
+            {"FSXAppData", FSXE_Data_Class.FSXAppData},
+            {"CurrInstalledSet", FSXE_Data_Class.CurrName},
+            {"IgnoreSave", FSXE_Data_Class.ignoreSave.ToString},
+            {"SlideshowTransition", CInt(FSXE_Data_Class.transType).ToString},
+            {"SlideshowInterval", FSXE_Data_Class.timerInterval.ToString}}
+
+        Dim myWriter As New XmlTextWriter(FSXE_Data_Class.FSXEAppData & "\config.xml", Nothing)
+        With myWriter
+            .Formatting = Formatting.Indented
+            .WriteStartDocument()
+            .WriteStartElement("configuration")
+            .WriteStartElement("appSettings")
+            For Each setting As KeyValuePair(Of String, String) In settings
+                .WriteStartElement("add")
+                .WriteAttributeString("key", setting.Key)
+                .WriteAttributeString("value", setting.Value)
+                .WriteEndElement()
+            Next
+            .WriteEndElement()
+            .WriteEndElement()
+            .WriteEndDocument()
+        End With
+        myWriter.Close()
+
+    End Sub
+
     Private Shared Sub PopInstallProps()
 
         Call FSXE_Install_Config.ReadInstallConfig()

@@ -2001,7 +2001,7 @@ Public Class FSXE_Texture_Set_Functions
             .WriteStartElement("Files")
             .WriteElementString("Name", "flare1.bmp")
             .WriteElementString("Name", "flare2.bmp")
-            .WriteElementString("Name", "flare2.bmp")
+            .WriteElementString("Name", "flare3.bmp")
             .WriteEndElement()
             .WriteEndElement()
 

@@ -24,6 +24,8 @@ Public Class FSXE_Wx_Influenced
     Private Shared mTextureVarWeightedArray() As String
 
     Public Shared Sub InstallWxInfluenced()
+        ' Seeds Rnd from the clock, so that each run makes other picks.
+        VBMath.Randomize()
         ' Removes the previous run's log before any new entries are written.
         If IO.File.Exists((FSXE_Data_Class.FSXEAppData + "\WxInfluencedLog.txt")) = True Then
             Kill(FSXE_Data_Class.FSXEAppData + "\WxInfluencedLog.txt")

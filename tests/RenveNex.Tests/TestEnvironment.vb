@@ -90,6 +90,7 @@ Friend Module TestEnvironment
     Public Sub StartProgram(Optional ByVal configure As Action(Of XmlDocument) = Nothing)
         If FSXE_Engine.mainForm IsNot Nothing Then FSXE_Engine.mainForm.Dispose()
         FSXE_Texture_Set_Props.IsDirty = False
+        FSXE_Data_Class.installConfigTrueCount = 0
         Root = Path.Combine(Path.GetTempPath(), "renvenex-" & Guid.NewGuid().ToString("N"))
         SimDir = Root & "\fsx\"
         FSXE_Data_Class.AppPath = Root & "\app"
@@ -145,6 +146,18 @@ Friend Module TestEnvironment
         Engine = New FSXE_Engine()
         Answering(True, Sub() Engine.StartBehindLicence())
     End Sub
+
+    ''' <summary>
+    ''' Clicks Install and waits for the install to finish, answering the dialogs it opens.
+    ''' </summary>
+    Public Function Install() As List(Of String)
+        FSXE_Data_Class.fResult = Nothing
+        Return Answering(True, Sub()
+                                   FSXE_Engine.mainForm.btn_install.PerformClick()
+                                   Assert.True(WaitFor(Function() FSXE_Data_Class.fResult IsNot Nothing))
+                                   WaitFor(Function() False, 1)
+                               End Sub)
+    End Function
 
     Public Function SimFolder(ByVal location As String) As String
         Select Case location
