@@ -561,13 +561,13 @@ Partial Class airports_control
     Private Sub btn_rwy12hw_next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_rwy12hw_next.Click
         mRwy12hwDirSelectedIndex += 1
         TextureController(1)
-        PictureboxMousePointer("pic_rwy12hw")
+        PictureboxMousePointer("pic_rwy12_hw")
     End Sub
 
     Private Sub btn_rwy12hw_Previous_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_rwy12hw_Previous.Click
         mRwy12hwDirSelectedIndex -= 1
         TextureController(1)
-        PictureboxMousePointer("pic_rwy12hw")
+        PictureboxMousePointer("pic_rwy12_hw")
     End Sub
 
     ''' <summary>
@@ -576,13 +576,13 @@ Partial Class airports_control
     Private Sub btn_rwy11hw_next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_rwy11hw_next.Click
         mRwy11hwDirSelectedIndex += 1
         TextureController(3)
-        PictureboxMousePointer("pic_rwy11hw")
+        PictureboxMousePointer("pic_rwy11_hw")
     End Sub
 
     Private Sub btn_rwy11hw_Previous_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_rwy11hw_Previous.Click
         mRwy11hwDirSelectedIndex -= 1
         TextureController(3)
-        PictureboxMousePointer("pic_rwy11hw")
+        PictureboxMousePointer("pic_rwy11_hw")
     End Sub
 
     ''' <summary>

@@ -98,7 +98,7 @@ Partial Public Class airports_control
                 ind = getIndexFromText(mMenuCategory, e.ClickedItem.Text)
                 mRwy12hwDirSelectedIndex = ind
                 TextureController(1)
-                PictureboxMousePointer("pic_rwy12hw")
+                PictureboxMousePointer("pic_rwy12_hw")
             Case "RwyConcrete"
                 FSXE_Texture_Set_Props.mRwyConcrete = e.ClickedItem.Text.Trim
                 ind = getIndexFromText(mMenuCategory, e.ClickedItem.Text)
@@ -110,7 +110,7 @@ Partial Public Class airports_control
                 ind = getIndexFromText(mMenuCategory, e.ClickedItem.Text)
                 mRwy11hwDirSelectedIndex = ind
                 TextureController(3)
-                PictureboxMousePointer("pic_rwy11hw")
+                PictureboxMousePointer("pic_rwy11_hw")
             Case "RwyMarkings"
                 FSXE_Texture_Set_Props.mRwyMarks = e.ClickedItem.Text.Trim
                 ind = getIndexFromText(mMenuCategory, e.ClickedItem.Text)
