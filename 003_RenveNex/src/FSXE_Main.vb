@@ -6,6 +6,7 @@ Public Class FSXE_Main
 
     Friend skyScreen As sky_control
     Friend cloudsScreen As clouds_control
+    Friend waterScreen As water_control
     Friend airportsScreen As airports_control
     Friend roadsScreen As highways_control
     Friend soundsScreen As sounds_control
@@ -140,6 +141,7 @@ Public Class FSXE_Main
         If currentScreen Is Nothing Then Return
         If currentScreen Is skyScreen Then skyScreen.PopSelectedSky()
         If currentScreen Is cloudsScreen Then cloudsScreen.PopSelectedClouds()
+        If currentScreen Is waterScreen Then waterScreen.PopSelectedWater()
         If currentScreen Is airportsScreen Then airportsScreen.PopSelectedAirport()
         If currentScreen Is roadsScreen Then roadsScreen.PopSelectedRoadAndRail()
         If currentScreen Is soundsScreen Then soundsScreen.PopSelectedLights()
@@ -154,6 +156,11 @@ Public Class FSXE_Main
     Private Sub btn_screen_clouds_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_screen_clouds.Click
         If cloudsScreen Is Nothing Then cloudsScreen = New clouds_control
         ShowScreen(cloudsScreen)
+    End Sub
+
+    Private Sub btn_screen_water_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_screen_water.Click
+        If waterScreen Is Nothing Then waterScreen = New water_control
+        ShowScreen(waterScreen)
     End Sub
 
     Private Sub btn_screen_airports_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_screen_airports.Click

@@ -118,7 +118,7 @@ Partial Public Class water_control
 
         TextureController(6)
 
-        PictureboxMousePointer("pic_TropicalOceanLow")
+        PictureboxMousePointer("pic_tropicalOceanLow")
 
 
     End Sub
@@ -127,35 +127,35 @@ Partial Public Class water_control
         currColorTropicalOceanLowSelectedIndex += 1
 
         TextureController(6)
-        PictureboxMousePointer("pic_TropicalOceanLow")
+        PictureboxMousePointer("pic_tropicalOceanLow")
     End Sub
 
     Private Sub btn_TropicalOceanMed_Previous_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_TropicalOceanMed_Previous.Click
         currColorTropicalOceanMedSelectedIndex -= 1
 
         TextureController(7)
-        PictureboxMousePointer("pic_TropicalOceanMed")
+        PictureboxMousePointer("pic_tropicalOceanMed")
     End Sub
 
     Private Sub btn_TropicalOceanMed_Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_TropicalOceanMed_Next.Click
         currColorTropicalOceanMedSelectedIndex += 1
 
         TextureController(7)
-        PictureboxMousePointer("pic_TropicalOceanMed")
+        PictureboxMousePointer("pic_tropicalOceanMed")
     End Sub
 
     Private Sub btn_TropicalOceanHigh_Previous_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_TropicalOceanHigh_Previous.Click
         currColorTropicalOceanHighSelectedIndex -= 1
 
         TextureController(8)
-        PictureboxMousePointer("pic_TropicalOceanHigh")
+        PictureboxMousePointer("pic_tropicalOceanHigh")
     End Sub
 
     Private Sub btn_TropicalOceanHigh_Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_TropicalOceanHigh_Next.Click
         currColorTropicalOceanHighSelectedIndex += 1
 
         TextureController(8)
-        PictureboxMousePointer("pic_TropicalOceanHigh")
+        PictureboxMousePointer("pic_tropicalOceanHigh")
     End Sub
 
     ''' <summary>
@@ -199,7 +199,7 @@ Partial Public Class water_control
     ''' Fills the shared menu with the wave choices and opens it under the button. The other menu
     ''' handlers follow the same steps for their own arrays and counts.
     ''' </summary>
-    Private Sub btn_waves_menu_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btn_waves_menu_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_waves_menu.Click
 
         ' The wait cursor lasts only until Windows Forms next updates the cursor, which covers
         ' building the item list.
@@ -241,7 +241,7 @@ Partial Public Class water_control
     End Sub
 
 
-    Private Sub btn_reflection_menu_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btn_reflection_menu_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_reflection_menu.Click
 
         Cursor.Current = Cursors.WaitCursor
 
@@ -269,7 +269,7 @@ Partial Public Class water_control
 
     End Sub
 
-    Private Sub btn_inlandBlue_Menu_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btn_inlandBlue_Menu_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_inlandBlue_Menu.Click
 
         Cursor.Current = Cursors.WaitCursor
 
@@ -296,7 +296,7 @@ Partial Public Class water_control
 
     End Sub
 
-    Private Sub btn_inlandBrown_Menu_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btn_inlandBrown_Menu_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_inlandBrown_Menu.Click
 
         Cursor.Current = Cursors.WaitCursor
 
@@ -330,7 +330,7 @@ Partial Public Class water_control
 
     End Sub
 
-    Private Sub btn_oceanLow_Menu_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btn_oceanLow_Menu_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_oceanLow_Menu.Click
 
         Cursor.Current = Cursors.WaitCursor
 
@@ -358,7 +358,7 @@ Partial Public Class water_control
     End Sub
 
 
-    Private Sub btn_oceanMed_Menu_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btn_oceanMed_Menu_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_oceanMed_Menu.Click
 
         Cursor.Current = Cursors.WaitCursor
 
@@ -385,7 +385,7 @@ Partial Public Class water_control
 
     End Sub
 
-    Private Sub btn_oceanHigh_Menu_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btn_oceanHigh_Menu_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_oceanHigh_Menu.Click
 
         Cursor.Current = Cursors.WaitCursor
 
@@ -412,7 +412,7 @@ Partial Public Class water_control
 
     End Sub
 
-    Private Sub btn_TropicalOceanLow_Menu_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btn_TropicalOceanLow_Menu_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_TropicalOceanLow_Menu.Click
 
         Cursor.Current = Cursors.WaitCursor
 
@@ -439,7 +439,7 @@ Partial Public Class water_control
 
     End Sub
 
-    Private Sub btn_TropicalOceanMed_Menu_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btn_TropicalOceanMed_Menu_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_TropicalOceanMed_Menu.Click
 
         Cursor.Current = Cursors.WaitCursor
 
@@ -466,7 +466,7 @@ Partial Public Class water_control
 
     End Sub
 
-    Private Sub btn_TropicalOceanHigh_Menu_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btn_TropicalOceanHigh_Menu_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_TropicalOceanHigh_Menu.Click
 
         Cursor.Current = Cursors.WaitCursor
 
@@ -577,7 +577,7 @@ Partial Public Class water_control
                     currColorTropicalOceanLowSelectedIndex = i
 
                     TextureController(6)
-                    PictureboxMousePointer("pic_TropicalOceanLow")
+                    PictureboxMousePointer("pic_tropicalOceanLow")
 
                 Case "TropicalOceanMed"
                     FSXE_Texture_Set_Props.mWaterColorTropicalOceanMed = e.ClickedItem.Text.Trim
@@ -586,7 +586,7 @@ Partial Public Class water_control
                     currColorTropicalOceanMedSelectedIndex = i
 
                     TextureController(7)
-                    PictureboxMousePointer("pic_TropicalOceanMed")
+                    PictureboxMousePointer("pic_tropicalOceanMed")
 
 
                 Case "TropicalOceanHigh"
@@ -596,7 +596,7 @@ Partial Public Class water_control
                     currColorTropicalOceanHighSelectedIndex = i
 
                     TextureController(8)
-                    PictureboxMousePointer("pic_TropicalOceanHigh")
+                    PictureboxMousePointer("pic_tropicalOceanHigh")
 
                 Case "Reflection"
                     FSXE_Texture_Set_Props.mWaterReflection = e.ClickedItem.Text.Trim

@@ -71,11 +71,31 @@ Public Class ScreenTests
     <Theory>
     <InlineData("btn_screen_sky", "btn_sky_dusk_next", "btn_sky_dusk_previous", "btn_sky_dusk_menu", "pic_SkyDusk", "mSkyDusk", "pic_SkyDawn")>
     <InlineData("btn_screen_clouds", "btn_CirrusSct_next", "btn_CirrusSct_Previous", "btn_CirrusSct_menu", "pic_CirrusSct", "mCirrusSct", "pic_CirrusFew")>
+    <InlineData("btn_screen_water", "btn_waves_next", "btn_waves_Previous", "btn_waves_menu", "pic_waves", "mWaterWave", "pic_reflection")>
     <InlineData("btn_screen_airports", "btn_rwy12hw_next", "btn_rwy12hw_Previous", "btn_rwy12hw_menu", "pic_rwy12_hw", "mRwyAsphaltHw", "pic_rwy12")>
     <InlineData("btn_screen_roads", "btn_rail_next", "btn_rail_Previous", "btn_rail_menu", "pic_rail", "mRail", "pic_roads")>
     <InlineData("btn_screen_sounds", "btn_strobe_next", "btn_strobe_previous", "btn_strobe_menu", "pic_strobe", "mStrobe", "pic_halo")>
     Public Sub Screen_changes_a_textures_variant(ByVal screenButton As String, ByVal nextName As String, ByVal previousName As String, ByVal menuName As String, ByVal picName As String, ByVal propName As String, ByVal otherPicName As String)
         OnUi(Sub() CheckTexture(screenButton, nextName, previousName, menuName, picName, propName, otherPicName))
+    End Sub
+
+    <Fact>
+    Public Sub Water_tabs_switch_panels_and_mark_the_tropical_ocean_thumbnails()
+        OnUi(Sub()
+                 StartProgram()
+                 Dim screen As Control = ShowScreen("btn_screen_water")
+                 Assert.True(Find(screen, "pnl_water").Visible)
+                 Assert.False(Find(screen, "pnl_waterColor").Visible)
+                 CType(Find(screen, "btn_Water2Tab"), Button).PerformClick()
+                 Assert.False(Find(screen, "pnl_water").Visible)
+                 Assert.True(Find(screen, "pnl_waterColor").Visible)
+                 CType(Find(screen, "btn_TropicalOceanMed_Next"), Button).PerformClick()
+                 Assert.Equal("Variant B", FSXE_Texture_Set_Props.mWaterColorTropicalOceanMed)
+                 Assert.Equal(BorderStyle.Fixed3D, CType(Find(screen, "pic_tropicalOceanMed"), PictureBox).BorderStyle)
+                 Assert.Equal("colorTropicalOceanMed", FSXE_Data_Class.WxTextureName)
+                 Assert.Equal("Variant B", FSXE_Engine.mainForm.lbl_texture_08.Text)
+                 Assert.True(FSXE_Engine.mainForm.lbl_texture_10.Visible)
+             End Sub)
     End Sub
 
     <Fact>
