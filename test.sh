@@ -13,7 +13,7 @@ for dll in tests/*/bin/Debug/net48/*.Tests.dll; do
   # The runner sits beside the tests, so the program finds its Data and Media folders there.
   bin=$(dirname "$dll")
   cp -n $runnerdir/* "$bin"/
-  if [ -n "${DISPLAY:-}" ]; then mono --debug "$bin/xunit.console.exe" "$dll" -noappdomain || status=1
-  else xvfb-run -a mono --debug "$bin/xunit.console.exe" "$dll" -noappdomain || status=1; fi
+  if [ -n "${DISPLAY:-}" ]; then timeout 1800 mono --debug "$bin/xunit.console.exe" "$dll" -noappdomain || status=1
+  else xvfb-run -a timeout 1800 mono --debug "$bin/xunit.console.exe" "$dll" -noappdomain || status=1; fi
 done
 exit $status

@@ -4,6 +4,7 @@
 ''' </summary>
 Public Class FSXE_Main
 
+    Friend mainScreen As main_control
     Friend skyScreen As sky_control
     Friend cloudsScreen As clouds_control
     Friend waterScreen As water_control
@@ -139,6 +140,7 @@ Public Class FSXE_Main
     ''' </summary>
     Friend Sub ReloadScreen()
         If currentScreen Is Nothing Then Return
+        If currentScreen Is mainScreen Then mainScreen.LoadImages()
         If currentScreen Is skyScreen Then skyScreen.PopSelectedSky()
         If currentScreen Is cloudsScreen Then cloudsScreen.PopSelectedClouds()
         If currentScreen Is waterScreen Then waterScreen.PopSelectedWater()
@@ -146,6 +148,14 @@ Public Class FSXE_Main
         If currentScreen Is roadsScreen Then roadsScreen.PopSelectedRoadAndRail()
         If currentScreen Is soundsScreen Then soundsScreen.PopSelectedLights()
         If currentScreen Is skyEditScreen Then skyEditScreen.PopSkyEdit()
+    End Sub
+
+    ''' <summary>
+    ''' The overview screen, shown first.
+    ''' </summary>
+    Private Sub btn_screen_main_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_screen_main.Click, Me.Load
+        If mainScreen Is Nothing Then mainScreen = New main_control
+        ShowScreen(mainScreen)
     End Sub
 
     Private Sub btn_screen_sky_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_screen_sky.Click

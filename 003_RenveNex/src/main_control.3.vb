@@ -133,7 +133,7 @@ Partial Public Class main_control
     ''' Picks a random saved favourite in the main form's combo box and takes it as the new name.
     ''' With two or more favourites, the pick is never the one already selected.
     ''' </summary>
-    Private Sub btn_random_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn_random_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_random.Click
         Dim rand As New Random
         Dim minimum As Integer = 0
         ' Random.Next excludes its upper bound, so using Items.Count as the maximum gives an index

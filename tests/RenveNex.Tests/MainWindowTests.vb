@@ -91,15 +91,15 @@ Public Class MainWindowTests
     Public Sub Unsaved_changes_are_saved_when_the_user_says_yes_before_another_set_loads()
         OnUi(Sub()
                  StartProgram()
-                 FSXE_FullSetXml.CreateFullSet("Other", True)
+                 FSXE_FullSetXml.CreateFullSet("Variant B", True)
                  FSXE_FullSetXml.CreateFullSet("X Graphics Default", False)
                  FSXE_Engine.mainForm.PopFavourites()
                  FSXE_Texture_Set_Props.mMoon = "Variant B"
                  FSXE_Texture_Set_Props.IsDirty = True
-                 Dim asked As List(Of String) = Answering(True, Sub() FSXE_Engine.mainForm.cbo_Favs.SelectedItem = "Other")
+                 Dim asked As List(Of String) = Answering(True, Sub() FSXE_Engine.mainForm.cbo_Favs.SelectedItem = "Variant B")
                  Assert.Single(asked)
                  Assert.Contains("<variant>Variant B</variant>", File.ReadAllText(FSXE_Data_Class.FSXEAppData & "\sets\X Graphics Default\data.xml"))
-                 Assert.Equal("Other", FSXE_Texture_Set_Props.mMoon)
+                 Assert.Equal("Variant B", FSXE_Texture_Set_Props.mMoon)
              End Sub)
     End Sub
 

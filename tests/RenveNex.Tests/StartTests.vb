@@ -37,13 +37,13 @@ Public Class StartTests
     Public Sub Choosing_a_set_loads_its_variants()
         OnUi(Sub()
                  StartProgram()
-                 FSXE_FullSetXml.CreateFullSet("Other", True)
+                 FSXE_FullSetXml.CreateFullSet("Variant B", True)
                  FSXE_FullSetXml.CreateFullSet("X Graphics Default", False)
                  FSXE_Engine.mainForm.PopFavourites()
-                 FSXE_Engine.mainForm.cbo_Favs.SelectedItem = "Other"
-                 Assert.Equal("Other", FSXE_Data_Class.CurrSelName)
-                 Assert.Equal("Other", FSXE_Texture_Set_Props.mWaterReflection)
-                 Assert.Equal("Other", FSXE_Texture_Set_Props.mRwyAsphalt)
+                 FSXE_Engine.mainForm.cbo_Favs.SelectedItem = "Variant B"
+                 Assert.Equal("Variant B", FSXE_Data_Class.CurrSelName)
+                 Assert.Equal("Variant B", FSXE_Texture_Set_Props.mWaterReflection)
+                 Assert.Equal("Variant B", FSXE_Texture_Set_Props.mRwyAsphalt)
              End Sub)
     End Sub
 
