@@ -355,6 +355,8 @@ Public Class FSXE_Backup
 
             Next i
 
+            ' The loop never shows 100 itself; reaching it closes the progress dialog.
+            myMsg.updateProgress(100, "Restoring FSX Textures." & vbNewLine & "Please Wait.............")
             FSXE_Logging.LogMessage("Restore of backup " & backupName & " successfully completed", "restoreBackupLog.txt")
 
             Return "True"

@@ -62,6 +62,7 @@ Public Class FSXE_Engine
 
         FSXE_Startup_Checks.PopAppSettings()
         FSXE_Startup_Checks.StartupChecks()
+        If FSXE_Data_Class.bASXFileValid Then FSXE_Wx_Influenced.GetWeatherData()
 
         FSXE_Data_Class.mTimer = New Timer With {.Interval = FSXE_Data_Class.timerInterval * 1000}
 

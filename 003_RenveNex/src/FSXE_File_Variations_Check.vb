@@ -3,6 +3,8 @@ Imports RenveNex
 Public Class FSXE_File_Variations_Check
     Private Shared missingCount As Integer
     Public Shared Function CheckFiles() As Integer
+        ' Each check counts its own missing files.
+        missingCount = 0
         Dim mSetXML As New Xml.XmlDocument
         mSetXML.Load(FSXE_Data_Class.FSXEAppData & "\sets\X Graphics Default\data.xml")
         Dim catName As String

@@ -12,6 +12,7 @@ Public Class FSXE_Main
     Friend roadsScreen As highways_control
     Friend soundsScreen As sounds_control
     Friend skyEditScreen As sky_edit
+    Friend optionsScreen As options_control
     Private currentScreen As Control
 
     Public Sub New()
@@ -65,7 +66,7 @@ Public Class FSXE_Main
         Return msg.ButtonDialogResult = FSXE_Msg.eResult.OK
     End Function
 
-    Private Sub SaveSet()
+    Public Sub SaveSet()
         FSXE_Texture_Set_Functions.CreateNewSet(FSXE_Data_Class.CurrSelName, False)
         FSXE_Texture_Set_Props.IsDirty = False
     End Sub
@@ -96,10 +97,14 @@ Public Class FSXE_Main
         ReloadScreen()
     End Sub
 
+    Private Sub btn_install_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_install.Click
+        InstallSet()
+    End Sub
+
     ''' <summary>
     ''' Installs the selected set into the simulator; InstallDone follows when the copy ends.
     ''' </summary>
-    Private Sub btn_install_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_install.Click
+    Public Sub InstallSet()
         PromptSave()
         FSXE_Texture_Set_Functions.CopyTexturesToFSX()
         AddHandler FSXE_Texture_Set_Functions.InstallThread.RunWorkerCompleted, AddressOf InstallDone
@@ -115,6 +120,35 @@ Public Class FSXE_Main
             Process.Start((FSXE_Data_Class.FSXPath & "fsx.exe").Replace("\"c, IO.Path.DirectorySeparatorChar))
             If FSXE_Data_Class.bCloseOnFSXLaunch Then Me.Close()
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Edits the weather values of the texture variant shown last and writes them into WxVariants.xml.
+    ''' </summary>
+    Private Sub btn_wxValues_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_wxValues.Click
+        Dim values() As Integer = FSXE_Wx_Influenced.popWxTextureArray(FSXE_Data_Class.WxTextureCat, FSXE_Data_Class.WxTextureName, FSXE_Data_Class.WxTextureVariation, "WxVariants.xml")
+        Dim dialog As New FSXE_Update_Wx_Influenced_Dialog
+        dialog.Title = FSXE_Data_Class.WxTextureName & ": " & FSXE_Data_Class.WxTextureVariation
+        dialog.CloudCover = values(0)
+        dialog.Visibility = values(1)
+        dialog.SurfaceWind = values(2)
+        dialog.SnowIntensity = values(3)
+        dialog.RainIntensity = values(4)
+        dialog.AloftWind = values(5)
+        dialog.ShowDialog()
+        If dialog.ButtonDialogResult = FSXE_Update_Wx_Influenced_Dialog.eResult.OK Then
+            FSXE_Wx_influenced_Props.TextureCategory = FSXE_Data_Class.WxTextureCat
+            FSXE_Wx_influenced_Props.TextureType = FSXE_Data_Class.WxTextureName
+            FSXE_Wx_influenced_Props.TextureVariant = FSXE_Data_Class.WxTextureVariation
+            FSXE_Wx_influenced_Props.CloudCover = dialog.CloudCover
+            FSXE_Wx_influenced_Props.Visibility = dialog.Visibility
+            FSXE_Wx_influenced_Props.SurfaceWind = dialog.SurfaceWind
+            FSXE_Wx_influenced_Props.SnowIntensity = dialog.SnowIntensity
+            FSXE_Wx_influenced_Props.RainIntensity = dialog.RainIntensity
+            FSXE_Wx_influenced_Props.AloftWind = dialog.AloftWind
+            FSXE_WxVariants.UpdateWxVariantsXml()
+        End If
+        dialog.Dispose()
     End Sub
 
     Private Sub FSXE_Main_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
@@ -148,6 +182,7 @@ Public Class FSXE_Main
         If currentScreen Is roadsScreen Then roadsScreen.PopSelectedRoadAndRail()
         If currentScreen Is soundsScreen Then soundsScreen.PopSelectedLights()
         If currentScreen Is skyEditScreen Then skyEditScreen.PopSkyEdit()
+        If currentScreen Is optionsScreen Then optionsScreen.setTooltips()
     End Sub
 
     ''' <summary>
@@ -191,6 +226,11 @@ Public Class FSXE_Main
     Private Sub btn_screen_skyEdit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_screen_skyEdit.Click
         If skyEditScreen Is Nothing Then skyEditScreen = New sky_edit
         ShowScreen(skyEditScreen)
+    End Sub
+
+    Private Sub btn_screen_options_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_screen_options.Click
+        If optionsScreen Is Nothing Then optionsScreen = New options_control
+        ShowScreen(optionsScreen)
     End Sub
 
 #End Region

@@ -42,6 +42,9 @@ Public Class FSXE_Wx_Influenced
     ''' </summary>
     Public Shared Sub GetWeatherData()
         If File.Exists(((FSXE_Data_Class.FSXAppData + "asx-wx-info.dat"))) = True Then
+            ' The data age check in the options screen compares these with the current time.
+            FSXE_Data_Class.ASXFileDate = File.GetLastWriteTime(FSXE_Data_Class.FSXAppData + "asx-wx-info.dat")
+            FSXE_Data_Class.currFiledate = FSXE_Data_Class.ASXFileDate
             LoadASXConfig()
         End If
     End Sub
@@ -368,7 +371,7 @@ Public Class FSXE_Wx_Influenced
         strItem = popTextureProp("Road_And_Rail", "Road")
         writeToRandomizeLog("Road Variant ", strItem)
         FSXE_Texture_Set_Props.mRoads = strItem
-        FSXE_Texture_Set_Props.mRoadsHw = FSXE_Data_Class.AppPath + "\Data\Road_And_Rail\Road\"
+        FSXE_Texture_Set_Props.mRoadsPath = FSXE_Data_Class.AppPath + "\Data\Road_And_Rail\Road\"
 
         strItem = popTextureProp("Road_And_Rail", "Road_Hw")
         writeToRandomizeLog("Road Hw Variant ", strItem)

@@ -331,9 +331,10 @@ Partial Public Class options_control
         Else
             LogError(Result, "Backup Failed")
         End If
-        ' The log list is refreshed whether the backup worked or failed, so a new backup or error
-        ' log can be viewed.
+        ' The log and backup lists are refreshed whether the backup worked or failed, so a new
+        ' backup can be restored and its log or error log viewed.
         popLogsCombo()
+        popBackupsCombo()
 
     End Sub
 
@@ -385,7 +386,7 @@ Partial Public Class options_control
         fileToView = cbo_logs.Items.Item(cbo_logs.SelectedIndex)
         ' Process.Start with a .txt path opens the file in whatever program the shell has
         ' associated with that file type.
-        Process.Start(FSXEAppData & "\" & fileToView.Trim)
+        Process.Start((FSXEAppData & "\" & fileToView.Trim).Replace("\"c, IO.Path.DirectorySeparatorChar))
 
     End Sub
 

@@ -27,7 +27,7 @@ Namespace HiFiSimControls
         End Enum
 
         Public Property ButtonColorDefault As Color = SystemColors.Control
-        Public Property ButtonColorDisabled As Color = SystemColors.ControlDark
+        Public Property ButtonColorDisabled As Color = SystemColors.ControlLight
         Public Property ButtonColorHover As Color = SystemColors.ControlLight
         Public Property ButtonColorNormal As Color = SystemColors.Control
         Public Property ButtonDefaultImage As EmbeddedStruct

@@ -26,6 +26,8 @@ Friend Module TestEnvironment
                                               hostReady.Set()
                                               Application.Run()
                                           End Sub)
+            ' At the end of the run the main window closes with nobody to answer its save prompt.
+            AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() FSXE_Data_Class.ignoreSave = True
             t.SetApartmentState(Threading.ApartmentState.STA)
             t.IsBackground = True
             t.Start()
@@ -91,6 +93,7 @@ Friend Module TestEnvironment
         If FSXE_Engine.mainForm IsNot Nothing Then FSXE_Engine.mainForm.Dispose()
         FSXE_Texture_Set_Props.IsDirty = False
         FSXE_Data_Class.installConfigTrueCount = 0
+        If Root IsNot Nothing Then Directory.Delete(Root, True)
         Root = Path.Combine(Path.GetTempPath(), "renvenex-" & Guid.NewGuid().ToString("N"))
         SimDir = Root & "\fsx\"
         FSXE_Data_Class.AppPath = Root & "\app"
