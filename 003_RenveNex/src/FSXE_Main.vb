@@ -89,7 +89,7 @@ Public Class FSXE_Main
         FSXE_Texture_Set_Functions.DeleteSet(FSXE_Data_Class.CurrSelName)
         FSXE_Texture_Set_Props.IsDirty = False
         cbo_Favs.Items.Remove(FSXE_Data_Class.CurrSelName)
-        cbo_Favs.SelectedIndex = 0
+        If cbo_Favs.Items.Count > 0 Then cbo_Favs.SelectedIndex = 0
     End Sub
 
     Private Sub btn_randomize_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_randomize.Click

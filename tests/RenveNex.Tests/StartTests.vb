@@ -3,13 +3,22 @@ Imports System.Xml
 Public Class StartTests
 
     <Fact>
-    Public Sub Licence_check_refuses_and_Verify_returns_False()
+    Public Sub Start_ends_at_the_refused_licence_and_closes_the_host()
         OnUi(Sub()
-                 FSXE_Data_Class.FSXEAppData = Path.GetTempPath()
-                 Dim result As Boolean = True
-                 Dim messages As List(Of String) = Answering(True, Sub() result = License.Verify())
-                 Assert.False(result)
-                 Assert.Contains(messages, Function(m) m.Contains("invalid"))
+                 Dim configHome As String = Path.Combine(Path.GetTempPath(), "renvenex-" & Guid.NewGuid().ToString("N"))
+                 Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", configHome)
+                 FSXE_Engine.mainForm = Nothing
+                 Dim closing As Boolean = False
+                 Dim engine As FSXE_Engine = Nothing
+                 Dim messages As List(Of String) = Answering(True, Sub() engine = New FSXE_Engine(120))
+                 Assert.Contains(messages, Function(m) m.Contains("license key is invalid"))
+                 AddHandler engine.FSXE_Closing, Sub() closing = True
+                 Assert.True(WaitFor(Function() closing, 5))
+                 Assert.Equal(1.25F, FSXE_Data_Class.autoScaleSize)
+                 Assert.True(File.Exists(FSXE_Data_Class.FSXEAppData & "\config.xml"))
+                 Assert.StartsWith(configHome, FSXE_Data_Class.FSXEAppData)
+                 Assert.Null(FSXE_Engine.mainForm)
+                 Assert.False(FSXE_Engine.mSplash.Visible)
              End Sub)
     End Sub
 
