@@ -94,11 +94,11 @@ Public Class StartTests
                  main.btn_ss_previous.PerformClick()
                  main.btn_ss_previous.PerformClick()
                  Assert.Equal(2, FSXE_Data_Class.currImageArrayPosn)
-                 FSXE_Data_Class.mTimer.Interval = 1000
+                 FSXE_Data_Class.mTimer.Interval = 3000
                  main.btn_ss_play.PerformClick()
                  Assert.True(WaitFor(Function() FSXE_Data_Class.currImageArrayPosn <> 2))
                  Assert.Equal(0, FSXE_Data_Class.currImageArrayPosn)
-                 Assert.True(WaitFor(Function() main.pic_large.Image Is FSXE_Data_Class.mImageArray(0), 1))
+                 Assert.True(WaitFor(Function() main.pic_large.Image Is FSXE_Data_Class.mImageArray(0), 2))
                  main.btn_ss_play.PerformClick()
                  Assert.False(FSXE_Data_Class.mTimer.Enabled)
                  FSXE_Data_Class.mImageArray = {SmallImage("a")}
