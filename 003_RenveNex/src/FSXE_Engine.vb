@@ -103,9 +103,16 @@ Public Class FSXE_Engine
     ''' </summary>
     Public Shared Sub HideTextureTypeLabels(ByVal count As Integer)
         For i As Integer = 1 To 12
-            mainForm.Controls.Find("lbl_texture_" & i.ToString("00"), True)(0).Visible = i <= count
+            TextureTypeLabel(i).Visible = i <= count
         Next
     End Sub
+
+    ''' <summary>
+    ''' The main window's label lbl_texture_(number).
+    ''' </summary>
+    Public Shared Function TextureTypeLabel(ByVal number As Integer) As Label
+        Return mainForm.Controls.Find("lbl_texture_" & number.ToString("00"), True)(0)
+    End Function
 
     Public Shared Sub HideGlobalControls(ByVal textures As Boolean, ByVal sounds As Boolean, ByVal third As Boolean)
         mainForm.gb_texturePreview.Visible = textures

@@ -209,7 +209,7 @@ Partial Public Class water_control
 
     Private Sub WriteCurrSelectedLabels()
         For index As Integer = 0 To 9
-            Dim label As Label = FSXE_Engine.mainForm.Controls.Find("lbl_texture_" & (index + 1).ToString("00"), True)(0)
+            Dim label As Label = FSXE_Engine.TextureTypeLabel(index + 1)
             label.Text = CurrentTexture(index)
             FSXE_Engine.mainForm.mainFormTooltip.SetToolTip(label, textureNames(index) & ": " & CurrentTexture(index))
         Next

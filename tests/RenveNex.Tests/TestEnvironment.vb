@@ -167,8 +167,8 @@ Friend Module TestEnvironment
             Case "texture" : Return "Texture\"
             Case "effects" : Return "Effects\"
             Case "effects_texture" : Return "Effects\texture\"
-            Case "sounds_precip", "sound_precip" : Return "Sound\precip\"
-            Case "sounds_thunder", "sound_thunder" : Return "Sound\thunder\"
+            Case "sounds_precip" : Return "Sound\precip\"
+            Case "sounds_thunder" : Return "Sound\thunder\"
             Case Else : Return "Scenery\World\Texture\"
         End Select
     End Function
@@ -207,10 +207,5 @@ Friend Module TestEnvironment
         w.Write(16) : w.Write(CShort(1)) : w.Write(CShort(1)) : w.Write(8000) : w.Write(8000) : w.Write(CShort(1)) : w.Write(CShort(8))
         w.Write(Text.Encoding.ASCII.GetBytes("data")) : w.Write(800) : w.Write(New Byte(799) {})
         Return data.ToArray
-    End Function
-
-    Public Function FileText(ByVal windowsPath As String) As String
-        Dim p As String = windowsPath.Replace("\"c, Path.DirectorySeparatorChar)
-        Return If(File.Exists(p), File.ReadAllText(p), Nothing)
     End Function
 End Module
