@@ -10,8 +10,9 @@ Public Class Input
     ''' failure.
     ''' </summary>
     Public Shared Function Read_DXT(ByVal Infile As String, ByVal DXTType As DXT.DXT_Format) As System.Drawing.Bitmap
+        Dim openfileint As Integer = 0
         Try
-            Dim openfileint As Integer = FreeFile()
+            openfileint = FreeFile()
 
             Dim objDic As New Output.BitMapHeader
             Dim objDic2 As New Output.FSBitMapHeader
@@ -22,9 +23,9 @@ Public Class Input
             FileOpen(openfileint, Infile, OpenMode.Binary)
             FileGet(openfileint, objDic, 1)
             FileGet(openfileint, objDic2, 55)
-            ' Half a byte per pixel, so 256 by 256 gives 32768 bytes. Because "/" yields a Double,
-            ' an odd product is rounded to even when converted to Int64.
-            Dim imagesize As Int64 = (objDic.biHeight * objDic.biWidth) / 2
+            ' DXT1 takes half a byte per pixel, so 256 by 256 gives 32768 bytes, and DXT5 one byte.
+            ' Because "/" yields a Double, an odd product is rounded to even when converted to Int64.
+            Dim imagesize As Int64 = (objDic.biHeight * objDic.biWidth) / If(DXTType = DXT.DXT_Format.DXT5, 1, 2)
             Dim FinalBitMap As New System.Drawing.Bitmap(objDic.biWidth, objDic.biHeight, PixelFormat.Format32bppArgb)
 
 
@@ -37,10 +38,11 @@ Public Class Input
 
             Dim MemBytes As New IO.MemoryStream(DXTStream)
             Dim CompressedImage As Bitmap
-            CompressedImage = DXT.Convert_From_DXT_Stream(MemBytes, DXT.DXT_Format.DXT1)
+            CompressedImage = DXT.Convert_From_DXT_Stream(MemBytes, DXTType)
             Return (CompressedImage)
         Catch ex As Exception
             ' Callers must check for Nothing, since errors are reported only by the message box.
+            If openfileint <> 0 Then FileClose(openfileint)
             MsgBox("Error during DXT input function: " & ex.Message)
             Return Nothing
         End Try
@@ -49,8 +51,9 @@ Public Class Input
     ''' Same reading steps as Read_DXT, but returns the raw pixel stream.
     ''' </summary>
     Public Shared Function Read_DXT_Raw(ByVal Infile As String, ByVal DXTType As DXT.DXT_Format) As Output.RawBMPStreamStruct
+        Dim openfileint As Integer = 0
         Try
-            Dim openfileint As Integer = FreeFile()
+            openfileint = FreeFile()
 
             Dim objDic As New Output.BitMapHeader
             Dim objDic2 As New Output.FSBitMapHeader
@@ -59,7 +62,7 @@ Public Class Input
             FileOpen(openfileint, Infile, OpenMode.Binary)
             FileGet(openfileint, objDic, 1)
             FileGet(openfileint, objDic2, 55)
-            Dim imagesize As Int64 = (objDic.biHeight * objDic.biWidth) / 2
+            Dim imagesize As Int64 = (objDic.biHeight * objDic.biWidth) / If(DXTType = DXT.DXT_Format.DXT5, 1, 2)
             Dim FinalBitMap As New System.Drawing.Bitmap(objDic.biWidth, objDic.biHeight, PixelFormat.Format32bppArgb)
 
 
@@ -70,11 +73,12 @@ Public Class Input
 
             Dim MemBytes As New IO.MemoryStream(DXTStream)
             Dim CompressedImage As Output.RawBMPStreamStruct
-            CompressedImage = DXT.Convert_From_DXT_Stream_To_Raw_Stream(MemBytes, DXT.DXT_Format.DXT1)
+            CompressedImage = DXT.Convert_From_DXT_Stream_To_Raw_Stream(MemBytes, DXTType)
             Return (CompressedImage)
         Catch ex As Exception
             ' On failure an empty default structure is returned instead of Nothing, so callers
             ' cannot tell failure by a null check.
+            If openfileint <> 0 Then FileClose(openfileint)
             MsgBox("Error during DXT Raw input function: " & ex.Message)
             Dim temp As New FSImaging.Output.RawBMPStreamStruct
             Return (temp)

@@ -60,8 +60,9 @@ Public Class FSXE_Wx_Influenced
         If (Dir(strFilename) = "") Then
             Return
         End If
+        Dim FSXEIniVal As Integer = 0
         Try
-            Dim FSXEIniVal As Integer = FreeFile()
+            FSXEIniVal = FreeFile()
             FileOpen(FSXEIniVal, strFilename, OpenMode.Input, OpenAccess.Read, OpenShare.Shared)
 
             Dim strLine As String = Nothing
@@ -114,6 +115,7 @@ Public Class FSXE_Wx_Influenced
             Loop
             FileClose(FSXEIniVal)
         Catch ex As Exception
+            If FSXEIniVal <> 0 Then FileClose(FSXEIniVal)
             FSXE_Error_Logging.LogError(ex.Message, "ASX Load Wx Values Error!") 'oops
         End Try
     End Sub

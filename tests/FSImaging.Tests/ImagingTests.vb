@@ -138,7 +138,7 @@ Public Class ImagingTests
     End Sub
 
     <Fact>
-    Public Sub Read_DXT_reads_back_a_DXT1_file()
+    Public Sub Read_DXT_reads_back_a_DXT1_and_a_DXT5_file()
         Dim source As New Manipulate.RGBAndAlpha
         source.RGBImage = Gradient(128)
         Dim file As String = TempFile()
@@ -149,6 +149,12 @@ Public Class ImagingTests
         Dim raw As Output.RawBMPStreamStruct = Input.Read_DXT_Raw(file, DXT.DXT_Format.DXT1)
         Assert.Equal(128, raw.SizeX)
         Assert.Equal(image.GetPixel(90, 10).ToArgb, raw.PixelArray(90, 127 - 10))
+
+        Output.Output_DXT_Format(source, file, DXT.DXT_Format.DXT5)
+        image = Input.Read_DXT(file, DXT.DXT_Format.DXT5)
+        Assert.Equal(128, image.Width)
+        AssertClose(source.RGBImage.GetPixel(90, 10), image.GetPixel(90, 10), 24)
+        Assert.Equal(128, Input.Read_DXT_Raw(file, DXT.DXT_Format.DXT5).SizeX)
     End Sub
 
     <Fact>
