@@ -60,6 +60,7 @@ Public Class Manipulate
         imagegraphic.InterpolationMode = InterpolationMode.HighQualityBilinear
 
         imagegraphic.DrawImage(inImage, 0, 0, NewSizeX, NewSizeY)
+        imagegraphic.Dispose()
 
         Return outImage
 
@@ -78,6 +79,8 @@ Public Class Manipulate
         imagegraphic.InterpolationMode = InterpolationMode.NearestNeighbor
 
         imagegraphic.DrawImage(inImage, 0, 0, outImage.Width, outImage.Height)
+        imagegraphic.Dispose()
+        mtx.Dispose()
 
         Return outImage
 
@@ -120,6 +123,8 @@ Public Class Manipulate
         Alphagraphic.DrawImage(CumulusAlpha, destRect4, srcRect4, unitType)
         Alphagraphic.DrawImage(CumulusAlpha, destRect3, srcRect3, unitType)
         Alphagraphic.DrawImage(WispyAlpha, destRect5, srcRect5, unitType)
+        RGBgraphic.Dispose()
+        Alphagraphic.Dispose()
 
         Build_Cumulus01.RGBImage = CumulusReturnRGB
         Build_Cumulus01.AlphaImage = CumulusReturnAlpha
