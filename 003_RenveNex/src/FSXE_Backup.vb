@@ -81,7 +81,7 @@ Public Class FSXE_Backup
 
 
             'Check the backup.xml file exits.  If not created it.
-            If Not File.Exists(FSXE_Data_Class.AppPath & "\backup.xml") Then
+            If Not File.Exists(FSXE_Data_Class.FSXEBackupAppData & "\backup.xml") Then
                 CreateXML()
             End If
 
@@ -275,7 +275,7 @@ Public Class FSXE_Backup
 
         Try
             If File.Exists(FSXE_Data_Class.FSXEBackupAppData & "\restoreBackupLog.txt") Then
-                Kill(FSXE_Data_Class.FSXEAppData & "\restoreBackupLog.txt")
+                Kill(FSXE_Data_Class.FSXEBackupAppData & "\restoreBackupLog.txt")
             End If
 
             'Load the xml file 
@@ -388,12 +388,12 @@ Public Class FSXE_Backup
     Public Shared Sub CreateXML()
         ' With Nothing as the encoding, XmlTextWriter writes UTF-8 and leaves the encoding
         ' attribute out of the declaration. The file is created, or overwritten if it exists.
-        Dim xmlwrite As New XmlTextWriter(FSXE_Data_Class.FSXEAppData & "\backup.xml", Nothing) 'constructor
+        Dim xmlwrite As New XmlTextWriter(FSXE_Data_Class.FSXEBackupAppData & "\backup.xml", Nothing) 'constructor
 
         With xmlwrite
             .Indentation = 4
             .IndentChar = " "c
-            .Formatting = .Indentation
+            .Formatting = Formatting.Indented
 
             .WriteStartDocument()
             .WriteComment("This Is A List of required backup files")

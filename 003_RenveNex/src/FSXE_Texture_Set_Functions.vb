@@ -1362,7 +1362,7 @@ Public Class FSXE_Texture_Set_Functions
 
                 .Indentation = 4
                 .IndentChar = " "c
-                .Formatting = CType(.Indentation, Formatting)
+                .Formatting = Formatting.Indented
 
                 .WriteStartDocument()
                 .WriteComment("This Is The " & tsName & " Tetxure Set Data")
