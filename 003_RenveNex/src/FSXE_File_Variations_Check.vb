@@ -58,7 +58,7 @@ Public Class FSXE_File_Variations_Check
         Dim varCount2 As Integer
         ' The array grows by one per variation subfolder; with no subfolders it stays Nothing and
         ' no variation is checked.
-        For Each varSub In varDir.GetDirectories
+        For Each varSub In If(varDir.Exists, varDir.GetDirectories, New IO.DirectoryInfo() {})
             If varCount2 = 0 Then
                 ReDim varArray(0)
                 varArray(varCount2) = varSub.Name
@@ -118,7 +118,7 @@ Public Class FSXE_File_Variations_Check
                     varCheck = Nothing
                 Else
                     Dim checkPath As String = FSXE_Data_Class.AppPath & "\Data\" & catName & "\" & textureCat & "\" & varArray(q) & "\screenshots\large"
-                    For Each screenFile As String In IO.Directory.GetFiles(checkPath)
+                    For Each screenFile As String In If(IO.Directory.Exists(checkPath), IO.Directory.GetFiles(checkPath), New String() {})
                         ' Only names ending in jpg count toward the two required screenshots.
                         If Right(screenFile, 3) = "jpg" Then
                             screenCount += 1

@@ -64,6 +64,9 @@ Public Class OptionsTests
                      Dim messages As List(Of String) = Answering(True, Sub() options.btn_ValidateFiles.PerformClick())
                      Assert.Contains(messages, Function(m) m.Contains("There are 1 files missing"))
                  Next
+                 ' A variation without its large screenshots folder counts as one more.
+                 Directory.Delete(Native(FSXE_Data_Class.AppPath & "\Data\Road_And_Rail\Road\Variant B\screenshots\large"), True)
+                 Assert.Contains(Answering(True, Sub() options.btn_ValidateFiles.PerformClick()), Function(m) m.Contains("There are 2 files missing"))
                  Assert.Contains("missingFileListLog.txt", options.cbo_logs.Items.Cast(Of String))
              End Sub)
     End Sub
