@@ -52,7 +52,7 @@ Public Class FSXE_Startup_Checks
         Dim regKey As Microsoft.Win32.RegistryKey
         ' Opened writable because RunOnce is written back once the refresh succeeds. A missing
         ' RunOnce value reads as "True", so a new user gets the refresh once.
-        regKey = Registry.CurrentUser.OpenSubKey("Software\HiFi\RenveNex", True)
+        regKey = Registry.CurrentUser.CreateSubKey("Software\HiFi\RenveNex")
         If regKey.GetValue("RunOnce", "True") = "True" Then
             'run the update_set_xmls routine
             Try
@@ -64,6 +64,7 @@ Public Class FSXE_Startup_Checks
             Catch ex As Exception
             End Try
         End If
+        regKey.Close()
     End Sub
     Private Shared Sub CheckDefaultSet()
 
@@ -187,12 +188,18 @@ Public Class FSXE_Startup_Checks
         FSXE_Logging.LogMessage("Populating Current Installed Theme Value", "RenveNex_Log.txt")
         strKey = "CurrInstalledSet"
         configXmlReturn = _configXml.DocumentElement.SelectSingleNode("/configuration/appSettings/add[@key=""" + strKey + """]")
-        FSXE_Data_Class.CurrName = configXmlReturn.Attributes.GetNamedItem("value").Value
+        If configXmlReturn IsNot Nothing Then
+            FSXE_Data_Class.CurrName = configXmlReturn.Attributes.GetNamedItem("value").Value
+        End If
 
         FSXE_Logging.LogMessage("Populating Ignore Save Prompt Value", "RenveNex_Log.txt")
         strKey = "IgnoreSave"
         configXmlReturn = _configXml.DocumentElement.SelectSingleNode("/configuration/appSettings/add[@key=""" + strKey + """]")
-        FSXE_Data_Class.ignoreSave = CBool(configXmlReturn.Attributes.GetNamedItem("value").Value)
+        If configXmlReturn IsNot Nothing Then
+            FSXE_Data_Class.ignoreSave = CBool(configXmlReturn.Attributes.GetNamedItem("value").Value)
+        Else
+            FSXE_Data_Class.ignoreSave = False
+        End If
 
         FSXE_Logging.LogMessage("Populating Slide Show Transistion Value", "RenveNex_Log.txt")
         strKey = "SlideshowTransition"
@@ -221,7 +228,11 @@ Public Class FSXE_Startup_Checks
         FSXE_Logging.LogMessage("Populating Slide Show Interval Value", "RenveNex_Log.txt")
         strKey = "SlideshowInterval"
         configXmlReturn = _configXml.DocumentElement.SelectSingleNode("/configuration/appSettings/add[@key=""" + strKey + """]")
-        FSXE_Data_Class.timerInterval = CInt(configXmlReturn.Attributes.GetNamedItem("value").Value)
+        If configXmlReturn IsNot Nothing Then
+            FSXE_Data_Class.timerInterval = CInt(configXmlReturn.Attributes.GetNamedItem("value").Value)
+        Else
+            FSXE_Data_Class.timerInterval = 5
+        End If
         ' A stored interval of 0 is replaced by 5. Other values, including negatives, are kept as
         ' read.
         If FSXE_Data_Class.timerInterval = 0 Then

@@ -43,6 +43,22 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub Start_with_settings_that_lack_keys_takes_their_defaults()
+        OnUi(Sub()
+                 StartProgram(Sub(config)
+                                  For Each key As String In {"CurrInstalledSet", "IgnoreSave", "SlideshowInterval"}
+                                      Dim setting As XmlNode = config.SelectSingleNode("/configuration/appSettings/add[@key='" & key & "']")
+                                      setting.ParentNode.RemoveChild(setting)
+                                  Next
+                                  FSXE_Data_Class.CurrName = Nothing
+                              End Sub)
+                 Assert.True(FSXE_Engine.mainForm.Visible)
+                 Assert.False(FSXE_Data_Class.ignoreSave)
+                 Assert.Equal(5000, FSXE_Data_Class.mTimer.Interval)
+             End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Choosing_a_set_loads_its_variants()
         OnUi(Sub()
                  StartProgram()
