@@ -138,12 +138,12 @@ Public Class FSXE_Update_Wx_Influenced_Dialog
     End Sub
 
     ''' <summary>
-    ''' Keeps CloudCover in step with the box. Empty text gives 0, and 10 or less is taken as typed.
+    ''' Keeps CloudCover in step with the box. Empty or non-numeric text gives 0, and 10 or less is taken as typed.
     ''' Anything higher is written back as 10: typing 1 then 5 gives 1, then 15, which becomes 10.
     ''' </summary>
     Private Sub txt_AvgCloudCover_TextChanged(sender As Object, e As System.EventArgs) Handles txt_AvgCloudCover.TextChanged
         If Not bErrorTrapping Then
-            If (txt_AvgCloudCover.Text.Length > 0) Then
+            If IsNumeric(txt_AvgCloudCover.Text) Then
                 If CInt(txt_AvgCloudCover.Text.Trim) <= 10 Then
                     CloudCover = CInt(txt_AvgCloudCover.Text.Trim)
                 Else
@@ -173,7 +173,7 @@ Public Class FSXE_Update_Wx_Influenced_Dialog
     ''' </summary>
     Private Sub txt_AvgVisibility_TextChanged(sender As Object, e As System.EventArgs) Handles txt_AvgVisibility.TextChanged
         If Not bErrorTrapping Then
-            If (txt_AvgVisibility.Text.Length > 0) Then
+            If IsNumeric(txt_AvgVisibility.Text) Then
                 If CInt(txt_AvgVisibility.Text.Trim) <= 10 Then
                     Visibility = CInt(txt_AvgVisibility.Text.Trim)
                 Else
@@ -201,7 +201,7 @@ Public Class FSXE_Update_Wx_Influenced_Dialog
     ''' </summary>
     Private Sub txt_AvgSurfaceWind_TextChanged(sender As Object, e As System.EventArgs) Handles txt_AvgSurfaceWind.TextChanged
         If Not bErrorTrapping Then
-            If (txt_AvgSurfaceWind.Text.Length > 0) Then
+            If IsNumeric(txt_AvgSurfaceWind.Text) Then
                 If CInt(txt_AvgSurfaceWind.Text.Trim) <= 10 Then
                     SurfaceWind = CInt(txt_AvgSurfaceWind.Text.Trim)
                 Else
@@ -229,7 +229,7 @@ Public Class FSXE_Update_Wx_Influenced_Dialog
     ''' </summary>
     Private Sub txt_AvgAloftWind_TextChanged(sender As Object, e As System.EventArgs) Handles txt_AvgAloftWind.TextChanged
         If Not bErrorTrapping Then
-            If (txt_AvgAloftWind.Text.Length > 0) Then
+            If IsNumeric(txt_AvgAloftWind.Text) Then
                 If CInt(txt_AvgAloftWind.Text.Trim) <= 10 Then
                     AloftWind = CInt(txt_AvgAloftWind.Text.Trim)
                 Else
@@ -257,7 +257,7 @@ Public Class FSXE_Update_Wx_Influenced_Dialog
     ''' </summary>
     Private Sub txt_AvgRainIntensity_TextChanged(sender As Object, e As System.EventArgs) Handles txt_AvgRainIntensity.TextChanged
         If Not bErrorTrapping Then
-            If (txt_AvgRainIntensity.Text.Length > 0) Then
+            If IsNumeric(txt_AvgRainIntensity.Text) Then
                 If CInt(txt_AvgRainIntensity.Text.Trim) <= 10 Then
                     RainIntensity = CInt(txt_AvgRainIntensity.Text.Trim)
                 Else
@@ -285,7 +285,7 @@ Public Class FSXE_Update_Wx_Influenced_Dialog
     ''' </summary>
     Private Sub txt_AvgSnowIntensity_TextChanged(sender As Object, e As System.EventArgs) Handles txt_AvgSnowIntensity.TextChanged
         If Not bErrorTrapping Then
-            If (txt_AvgSnowIntensity.Text.Length > 0) Then
+            If IsNumeric(txt_AvgSnowIntensity.Text) Then
                 If CInt(txt_AvgSnowIntensity.Text.Trim) <= 10 Then
                     SnowIntensity = CInt(txt_AvgSnowIntensity.Text.Trim)
                 Else
