@@ -50,7 +50,7 @@ Public Class FSXE_WxVariants
             With ThisWriter
                 .Indentation = 4
                 .IndentChar = " "c
-                .Formatting = .Indentation
+                .Formatting = System.Xml.Formatting.Indented
                 .WriteStartDocument()
                 .WriteComment("This Is The Wx Related Variants Xml")
                 ' This is the root element. The sections below are written in a fixed order, each
@@ -92,12 +92,17 @@ Public Class FSXE_WxVariants
                 .WriteEndElement()
                 .WriteEndDocument()
             End With
-            ' The file is complete on disk only after Close. An exception before this point leaves
-            ' the writer open.
+            ' The file is complete on disk only after Close. If an exception occurs, the writer is
+            ' closed in Finally.
             ThisWriter.Flush()
-            ThisWriter.Close()
         Catch ex As Exception
             FSXE_Error_Logging.LogError(ex.Message, "Create Wx Variants Xml Error!")
+            If bIsUpdate = True AndAlso File.Exists(FSXE_Data_Class.FSXEAppData & "\WxVariantsCopy.xml") = True Then
+                If ThisWriter IsNot Nothing Then ThisWriter.Close()
+                File.Copy(FSXE_Data_Class.FSXEAppData & "\WxVariantsCopy.xml", FSXE_Data_Class.FSXEAppData & "\WxVariants.xml", True)
+            End If
+        Finally
+            If ThisWriter IsNot Nothing Then ThisWriter.Close()
         End Try
     End Sub
     ''' <summary>
@@ -996,12 +1001,12 @@ Public Class FSXE_WxVariants
     ''' it is the variant being edited. The element order matches WriteDefaults.
     ''' </summary>
     Private Shared Sub WriteUpdate(ByVal mywriter As XmlTextWriter, ByVal fldrName As String, ByVal category As String, ByVal texture As String)
-        Dim wCover As Integer
-        Dim wSurface As Integer
-        Dim wAloft As Integer
-        Dim wVisible As Integer
-        Dim wSnow As Integer
-        Dim wRain As Integer
+        Dim wCover As Integer = 5
+        Dim wSurface As Integer = 5
+        Dim wAloft As Integer = 5
+        Dim wVisible As Integer = 5
+        Dim wSnow As Integer = 5
+        Dim wRain As Integer = 5
         Dim tmpArray() As Integer
         ' Only the one variant being edited matches, and only when variant, category and texture
         ' all agree after trimming. It takes the live values from FSXE_Wx_influenced_Props, and
@@ -1017,8 +1022,8 @@ Public Class FSXE_WxVariants
             ' This reads from WxVariantsCopy.xml, not WxVariants.xml, because WxVariants.xml is
             ' being rewritten by the open writer while this runs.
             tmpArray = FSXE_Wx_Influenced.popWxTextureArray(category, texture, fldrName, "WxVariantsCopy.xml")
-            ' When no earlier values come back, the six locals keep their Integer default, so this
-            ' variant is written with 0 in every field, not with the 5 that WriteDefaults uses.
+            ' When no earlier values come back, the six locals keep their starting value, so this
+            ' variant is written with the 5 that WriteDefaults uses in every field.
             If tmpArray Is Nothing = False Then
                 ' popWxTextureArray returns its six values in a different order from the one the
                 ' file uses: cover, visibility, surface wind, snow, rain, aloft wind. For example,

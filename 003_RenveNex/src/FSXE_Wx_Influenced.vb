@@ -656,7 +656,7 @@ Public Class FSXE_Wx_Influenced
     ''' <summary>
     ''' Returns six values in the order cloud, visibility, surface wind, snow, rain, aloft wind.
     ''' Returns Nothing when no entry matches textureName. If the entry matches but variationName
-    ''' does not, all six are 0.
+    ''' does not, all six are 5.
     ''' </summary>
     Public Shared Function popWxTextureArray(ByVal parentNode As String, ByVal textureName As String, ByVal variationName As String, ByVal fileName As String) As Integer()
         Dim isFound As Boolean, i As Integer, foo As Integer
@@ -771,7 +771,7 @@ Public Class FSXE_Wx_Influenced
 
     ''' <summary>
     ''' Returns the first variant whose varName equals variationName exactly, with case counting.
-    ''' With no match the array stays all zeros.
+    ''' With no match every value is the 5 that a new variant gets in WxVariants.xml.
     ''' </summary>
     Private Shared Function getTextureVals(ByVal mXmlNode As XmlNode, ByVal variationName As String) As Integer()
         Dim varName As String
@@ -779,7 +779,7 @@ Public Class FSXE_Wx_Influenced
         Dim surfaceWindVal As Integer, snowIntensityVal As Integer
         Dim rainIntensityVal As Integer, aloftWindVal As Integer
         Dim i As Integer
-        Dim intArray(5) As Integer
+        Dim intArray() As Integer = {5, 5, 5, 5, 5, 5}
         For i = 0 To mXmlNode.ChildNodes.Count - 1
             Dim mVariantNode As XmlNode = mXmlNode.ChildNodes(i)
             varName = mVariantNode("varName").InnerText

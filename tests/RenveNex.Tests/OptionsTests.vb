@@ -130,6 +130,7 @@ Public Class OptionsTests
     Public Sub Weather_values_editor_writes_the_edited_values_and_keeps_the_others()
         OnUi(Sub()
                  StartProgram()
+                 Directory.CreateDirectory(Native(FSXE_Data_Class.AppPath & "\Data\Road_And_Rail\Railroad\Variant C"))
                  Dim screen As Control = ScreenTests.ShowScreen("btn_screen_roads")
                  ScreenTests.ClickPicture(ScreenTests.Find(screen, "pic_rail"))
                  Dim editor As New Timer With {.Interval = 50}
@@ -147,6 +148,10 @@ Public Class OptionsTests
                  editor.Dispose()
                  Assert.Equal({7, 5, 5, 5, 2, 5}, FSXE_Wx_Influenced.popWxTextureArray("Road_And_Rail", "Railroad", "X Graphics Default", "WxVariants.xml"))
                  Assert.Equal({5, 5, 5, 5, 5, 5}, FSXE_Wx_Influenced.popWxTextureArray("Road_And_Rail", "Railroad", "Variant B", "WxVariants.xml"))
+                 ' A variant folder that the file did not list yet gets the default values.
+                 Dim variants As New XmlDocument
+                 variants.Load(FSXE_Data_Class.FSXEAppData & "\WxVariants.xml")
+                 Assert.Equal("5", variants.SelectSingleNode("//Road_And_Rail//variant[varName='Variant C']/cloudVal").InnerText)
                  Assert.Equal({5, 5, 5, 5, 5, 5}, FSXE_Wx_Influenced.popWxTextureArray("Road_And_Rail", "Road", "X Graphics Default", "WxVariants.xml"))
              End Sub)
     End Sub
