@@ -178,6 +178,7 @@ Partial Public Class sky_control
         Dim mFont As New Font("verdana", 8, FontStyle.Bold)
 
         'register with the item click event
+        RemoveHandler mMenu.ItemClicked, AddressOf menu_ItemClicked
         AddHandler mMenu.ItemClicked, AddressOf menu_ItemClicked
 
         'menu properties

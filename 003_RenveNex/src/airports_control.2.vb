@@ -219,8 +219,9 @@ Partial Public Class airports_control
     Private Sub setupMenuDefaults()
         ' Every item in the shared menu uses this font unless the item sets its own.
         Dim defFont = New System.Drawing.Font("verdana", 8.0!, Drawing.FontStyle.Bold)
-        ' AddHandler runs on every call, so calling this more than once makes menu_ItemClicked
-        ' fire once per call for a single click. Call it once per menu.
+        ' The handler is removed first, so a single click runs menu_ItemClicked once however often
+        ' this is called.
+        RemoveHandler mMenu.ItemClicked, AddressOf menu_ItemClicked
         AddHandler mMenu.ItemClicked, AddressOf menu_ItemClicked
 
 

@@ -101,6 +101,7 @@ Public Class highways_control
     End Sub
     Private Sub setupMenuDefaults()
         Dim tFont As System.Drawing.Font = New Font("verdana", 8, FontStyle.Bold)
+        RemoveHandler mMenu.ItemClicked, AddressOf menu_ItemClicked
         AddHandler mMenu.ItemClicked, AddressOf menu_ItemClicked
         mMenu.LayoutStyle = ToolStripLayoutStyle.Table
         mMenu.BackColor = Color.LightSteelBlue
