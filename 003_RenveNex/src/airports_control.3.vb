@@ -455,8 +455,8 @@ Partial Public Class airports_control
             Case 10
                 currAirportClutter = mAirportClutterDirs(mAirportClutterDirSelectedIndex)
                 mAirportClutter = currAirportClutter
-                mThumbsArray(11) = getThumbImage(mAirportClutterPath, mAirportClutter)
-                pic_airport_clutter.Image = mThumbsArray(11)
+                mThumbsArray(10) = getThumbImage(mAirportClutterPath, mAirportClutter)
+                pic_airport_clutter.Image = mThumbsArray(10)
 
                 'load screenshots
                 GetScreenShots(currAirportClutter, mAirportClutterPath)
@@ -470,8 +470,8 @@ Partial Public Class airports_control
             Case 11
                 currAptsign = mAptsignDirs(mAptsignDirSelectedIndex)
                 mAptsign = currAptsign
-                mThumbsArray(12) = getThumbImage(mAptsignPath, mAptsign)
-                pic_aptsign.Image = mThumbsArray(12)
+                mThumbsArray(11) = getThumbImage(mAptsignPath, mAptsign)
+                pic_aptsign.Image = mThumbsArray(11)
 
                 'load screenshots
                 GetScreenShots(currAptsign, mAptsignPath)
