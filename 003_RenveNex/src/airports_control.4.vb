@@ -737,9 +737,9 @@ Partial Class airports_control
         Next
         mMenu.Width = 250
         If mMenu.PreferredSize.Height > 200 Then mMenu.Height = 200 Else mMenu.Height = mMenu.PreferredSize.Height
-        ' If a 250 px menu would pass the panel's right edge, it starts 190 px left of that edge.
-        ' With Right = 800 and x_point = 600, 850 > 800, so x_point becomes 610.
-        If x_point + 250 > pnl_runways.Right Then x_point = pnl_runways.Right - 190
+        ' If a 250 px menu would pass the panel's right edge, it starts 250 px left of that edge.
+        ' With Right = 800 and x_point = 600, 850 > 800, so x_point becomes 550.
+        If x_point + 250 > pnl_runways.Right Then x_point = pnl_runways.Right - 250
         mMenu.Show(Me, x_point, y_point)
 
     End Sub

@@ -442,9 +442,9 @@ Partial Public Class clouds_control
         End If
 
         ' The button sits near the right edge, so a 250 px menu could pass the panel's right side.
-        ' Example: Right 600 and x 400 give 650 > 600, so x becomes 410.
+        ' Example: Right 600 and x 400 give 650 > 600, so x becomes 350.
         If x + 250 > pnl_Cirrus.Right Then
-            x = pnl_Cirrus.Right - 190
+            x = pnl_Cirrus.Right - 250
         End If
         mMenu.Show(Me, x, y)
     End Sub
@@ -521,9 +521,9 @@ Partial Public Class clouds_control
         End If
 
         ' Same right-edge adjustment as for CirrusOvc, measured against pnl_Stratus. Example:
-        ' Right 500 and x 300 give 550 > 500, so x becomes 310.
+        ' Right 500 and x 300 give 550 > 500, so x becomes 250.
         If x + 250 > pnl_Stratus.Right Then
-            x = pnl_Stratus.Right - 190
+            x = pnl_Stratus.Right - 250
         End If
         mMenu.Show(Me, x, y)
     End Sub

@@ -827,9 +827,9 @@ Public Class sounds_control
         End If
         ' The spot and thunderstorm buttons sit at the right edge, so the 250-wide menu is pulled
         ' left. Button X 620 gives x 580; 580 + 250 exceeds the panel Right of 707, so x becomes
-        ' 517.
+        ' 457.
         If (x + 250) > pnl_lights.Right Then
-            x = pnl_lights.Right - 190
+            x = pnl_lights.Right - 250
         End If
 
         mMenu.Show(Me, x, y)
@@ -890,7 +890,7 @@ Public Class sounds_control
             mMenu.Height = mMenu.PreferredSize.Height
         End If
         If (x + 250) > pnl_sounds.Right Then
-            x = pnl_sounds.Right - 190
+            x = pnl_sounds.Right - 250
         End If
 
         mMenu.Show(Me, x, y)

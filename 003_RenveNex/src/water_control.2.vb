@@ -321,9 +321,9 @@ Partial Public Class water_control
 
         ' This button sits near the right edge of pnl_water, so the menu is pulled left. For
         ' example, with Right at 600 and menu_ButtonX at 380, 380 + 250 = 630 > 600, so X becomes
-        ' 410.
+        ' 350.
         If menu_ButtonX + 250 > pnl_water.Right Then
-            menu_ButtonX = pnl_water.Right - 190
+            menu_ButtonX = pnl_water.Right - 250
         End If
 
         mMenu.Show(Me, menu_ButtonX, menu_Offset)
@@ -492,7 +492,7 @@ Partial Public Class water_control
         ' Same right-edge adjustment as the inland brown menu, here measured against
         ' pnl_waterColor.
         If menu_ButtonX + 250 > pnl_waterColor.Right Then
-            menu_ButtonX = pnl_waterColor.Right - 190
+            menu_ButtonX = pnl_waterColor.Right - 250
         End If
 
         mMenu.Show(Me, menu_ButtonX, menu_Offset)
