@@ -25,7 +25,7 @@ Partial Public Class clouds_control
         ' Runs after the curr values are set, but it matches against FSXE_Texture_Set_Props
         ' directly.
         GetSelectedIndices()
-        ' Each call adds another ItemClicked handler to mMenu, and nothing here removes one. mMenu
+        ' Each call replaces the ItemClicked handler on mMenu, so only one stays attached. mMenu
         ' must already exist.
         setupMenuDefaults()
         setTooltips()
@@ -199,6 +199,7 @@ Partial Public Class clouds_control
 
         Dim mItemfont As System.Drawing.Font = New System.Drawing.Font("verdana", 8, System.Drawing.FontStyle.Bold)
 
+        RemoveHandler mMenu.ItemClicked, AddressOf Me.menu_ItemClicked
         AddHandler mMenu.ItemClicked, AddressOf Me.menu_ItemClicked
         mMenu.BackColor = System.Drawing.Color.LightSteelBlue
         mMenu.ForeColor = System.Drawing.Color.White
