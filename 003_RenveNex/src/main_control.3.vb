@@ -139,6 +139,7 @@ Partial Public Class main_control
         ' Random.Next excludes its upper bound, so using Items.Count as the maximum gives an index
         ' from 0 to Count - 1. With 5 favourites, rndval falls in 0..4.
         Dim maximum As Integer = FSXE_Engine.mainForm.cbo_Favs.Items.Count
+        If maximum = 0 Then Return
         Dim rndval As Integer = rand.Next(minimum, maximum)
 
         ' Draws again while the pick equals the current selection, so a click always moves to a
