@@ -347,6 +347,9 @@ Partial Public Class options_control
         Dim Result As String
         Dim myMsg As New FSXE_Msg
 
+        If cbo_backup.SelectedIndex < 0 Then
+            Exit Sub
+        End If
         backup = cbo_backup.Items.Item(cbo_backup.SelectedIndex)
         ' Like createBackup, this returns "True" on success and error text otherwise. The backup
         ' name is the folder name as listed in cbo_backup.
