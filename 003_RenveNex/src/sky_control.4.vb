@@ -570,9 +570,9 @@ Partial Public Class sky_control
 
         ' If a 250-wide menu would pass the panel's right edge, it is moved left. With
         ' pnl_sky.Right at 600 and the button at X 500, x starts at 460; 460 + 250 = 710 exceeds
-        ' 600, so x becomes 410.
+        ' 600, so x becomes 350.
         If (x + 250 > pnl_sky.Right) Then
-            x = pnl_sky.Right - 190
+            x = pnl_sky.Right - 250
         End If
         mMenu.Show(Me, x, y)
 
@@ -689,7 +689,7 @@ Partial Public Class sky_control
 
         ' This is the same right-edge shift as the night menu, measured against pnl_sunmoon.
         If (x + 250 > pnl_sunmoon.Right) Then
-            x = pnl_sunmoon.Right - 190
+            x = pnl_sunmoon.Right - 250
         End If
 
         mMenu.Show(Me, x, y)
