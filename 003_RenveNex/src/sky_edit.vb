@@ -63,10 +63,15 @@ Public Class sky_edit
 
         ' The adjustment runs on the full-size source, and only its result is shrunk for the
         ' preview, so every slider step reprocesses the whole image.
+        Dim oldResultBitmap As Bitmap = resultBitmap
+        Dim oldResultResizedBitmap As Bitmap = resultResizedBitmap
+
         resultBitmap = sky_Colorize.processSkyTexture(sourceImage)
         resultResizedBitmap = FSImaging.Manipulate.Resize_Sky(resultBitmap)
 
         pic_result.Image = resultResizedBitmap
+        If oldResultResizedBitmap IsNot Nothing Then oldResultResizedBitmap.Dispose()
+        If oldResultBitmap IsNot Nothing Then oldResultBitmap.Dispose()
         pic_result.Refresh()
 
     End Sub
