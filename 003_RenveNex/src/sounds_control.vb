@@ -180,6 +180,7 @@ Public Class sounds_control
         ' The font is assigned to the shared menu, so every variation list uses it.
         Dim customFont = New Font("verdana", 8, FontStyle.Bold)
 
+        RemoveHandler mMenu.ItemClicked, AddressOf Me.menu_ItemClicked
         AddHandler mMenu.ItemClicked, AddressOf Me.menu_ItemClicked
 
         ' Colours are set once here and kept across all later rebuilds of the menu items.
@@ -321,10 +322,10 @@ Public Class sounds_control
 
         FSXE_Data_Class.mSoundArray = Nothing
         FSXE_Data_Class.mSoundArray = FSXE_Texture_Set_Functions.GetSoundFileNames(value, path)
-        ' The play position is kept when it does not exceed the new list length. For example, a
+        ' The play position is kept while it is below the new list length. For example, a
         ' position of 4 with 2 new files is reset to 0. PicBoxController resets it to 0 anyway, so
         ' this only matters when the variation changes.
-        If FSXE_Data_Class.mSoundArray.Length < FSXE_Data_Class.currSoundArrayPosn Then
+        If FSXE_Data_Class.mSoundArray.Length <= FSXE_Data_Class.currSoundArrayPosn Then
             FSXE_Data_Class.currSoundArrayPosn = 0
         End If
 
