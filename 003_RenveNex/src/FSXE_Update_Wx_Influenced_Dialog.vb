@@ -35,8 +35,7 @@ Public Class FSXE_Update_Wx_Influenced_Dialog
     ''' </summary>
     Public Property CloudCover() As Integer
         Get
-            Dim _val As Integer = avgClouds
-            Return _val
+            Return avgClouds
         End Get
         Set(value As Integer)
             avgClouds = value
@@ -45,8 +44,7 @@ Public Class FSXE_Update_Wx_Influenced_Dialog
 
     Public Property Visibility() As Integer
         Get
-            Dim _val As Integer = avgVis
-            Return _val
+            Return avgVis
         End Get
         Set(value As Integer)
             avgVis = value
@@ -55,8 +53,7 @@ Public Class FSXE_Update_Wx_Influenced_Dialog
 
     Public Property SurfaceWind() As Integer
         Get
-            Dim _val As Integer = avgSuWind
-            Return _val
+            Return avgSuWind
         End Get
         Set(value As Integer)
             avgSuWind = value
@@ -65,8 +62,7 @@ Public Class FSXE_Update_Wx_Influenced_Dialog
 
     Public Property AloftWind() As Integer
         Get
-            Dim _val As Integer = avgAloftWind
-            Return _val
+            Return avgAloftWind
         End Get
         Set(value As Integer)
             avgAloftWind = value
@@ -75,8 +71,7 @@ Public Class FSXE_Update_Wx_Influenced_Dialog
 
     Public Property RainIntensity() As Integer
         Get
-            Dim _val As Integer = avgRainIntensity
-            Return _val
+            Return avgRainIntensity
         End Get
         Set(value As Integer)
             avgRainIntensity = value
@@ -85,8 +80,7 @@ Public Class FSXE_Update_Wx_Influenced_Dialog
 
     Public Property SnowIntensity() As Integer
         Get
-            Dim _val As Integer = avgSnowIntensity
-            Return _val
+            Return avgSnowIntensity
         End Get
         Set(value As Integer)
             avgSnowIntensity = value
@@ -99,8 +93,7 @@ Public Class FSXE_Update_Wx_Influenced_Dialog
     ''' </summary>
     Public Property Title() As String
         Get
-            Dim _S As String = sTitle
-            Return _S
+            Return sTitle
         End Get
         Set(ByVal Value As String)
             sTitle = Value
@@ -109,8 +102,7 @@ Public Class FSXE_Update_Wx_Influenced_Dialog
 
     Public ReadOnly Property ButtonDialogResult() As eResult
         Get
-            Dim _R As eResult = sResult
-            Return _R
+            Return sResult
         End Get
     End Property
 
