@@ -438,7 +438,7 @@ Public Class FSXE_Wx_Influenced
         Dim rainIntensWeighting As Integer, snowIntensWeighting As Integer
         Dim i As Integer
         Dim percArray() As Integer
-        Dim foo As Integer
+        Dim pickIndex As Integer
         Dim perc As Integer, variantName As String
 
         ' The seven variant arrays are filled by the popWxTextureArray call made just before this
@@ -481,8 +481,8 @@ Public Class FSXE_Wx_Influenced
                 ' Picks one slot uniformly, so each variant's chance is its copy count over the
                 ' total. Example: 9 copies of one variant and 3 of another give chances of 9 in 12
                 ' and 3 in 12. The random number is used as 1-based, hence the minus one.
-                foo = FSXE_Randomize.RandomizeSingleNumber(mTextureVarWeightedArray.Length) - 1
-                variantName = mTextureVarWeightedArray(foo)
+                pickIndex = FSXE_Randomize.RandomizeSingleNumber(mTextureVarWeightedArray.Length) - 1
+                variantName = mTextureVarWeightedArray(pickIndex)
             Else
                 ' Fallback name when there is no weighted array to draw from.
                 variantName = "X Graphics Default"
@@ -499,7 +499,7 @@ Public Class FSXE_Wx_Influenced
     ''' better matching ones. percArray must line up index for index with mTextureVarArray.
     ''' </summary>
     Private Shared Sub popVarWeightedArray(ByVal percArray() As Integer)
-        Dim i As Integer, weightVal As Integer, bar As Integer
+        Dim i As Integer, weightVal As Integer, copy As Integer
         Dim weightIdx As Integer
         If (mTextureVarArray Is Nothing) = False Then
             For i = 0 To mTextureVarArray.Length - 1
@@ -510,7 +510,7 @@ Public Class FSXE_Wx_Influenced
                         ' gives 6 (7 copies). A score from 1 to 4 gives 0 and still adds one copy.
                         ' A score of 0 adds none because of the check above.
                         weightVal = CInt(percArray(i) / 10)
-                        For bar = 0 To weightVal
+                        For copy = 0 To weightVal
                             ' weightIdx is local and starts at 0 on each call, so the first copy
                             ' replaces the array left from the previous texture instead of
                             ' appending to it.
@@ -530,69 +530,69 @@ Public Class FSXE_Wx_Influenced
     End Sub
 
     ''' <summary>
-    ''' Reorders mTextureVarWeightedArray by drawing indices without replacement. baz holds the
-    ''' indices not yet drawn and baz1 the drawing order. Each index appears exactly once in baz1,
-    ''' so the reordered array keeps the same number of copies of each variant.
+    ''' Reorders mTextureVarWeightedArray by drawing indices without replacement. undrawnIndices
+    ''' holds the indices not yet drawn and drawOrder the drawing order. Each index appears exactly
+    ''' once in drawOrder, so the reordered array keeps the same number of copies of each variant.
     ''' </summary>
     Private Shared Sub shuffleWeightedArray()
-        Dim x As Integer
-        Dim foo As Integer, bar As Integer
-        Dim baz() As Integer, dim1 As Integer, sel1 As Integer
-        Dim bar1 As Integer, baz1() As Integer
+        Dim lastIndex As Integer
+        Dim j As Integer, position As Integer
+        Dim undrawnIndices() As Integer, undrawnCount As Integer, drawnPosition As Integer
+        Dim remainingCount As Integer, drawOrder() As Integer
         Dim remainingArray() As Integer
         Dim newStringArray() As String
         If mTextureVarWeightedArray Is Nothing Then
             Exit Sub
         End If
-        For bar = 0 To mTextureVarWeightedArray.Length - 1
-            If bar = 0 Then
-                ReDim baz(0)
+        For position = 0 To mTextureVarWeightedArray.Length - 1
+            If position = 0 Then
+                ReDim undrawnIndices(0)
             Else
-                ReDim Preserve baz(bar)
+                ReDim Preserve undrawnIndices(position)
             End If
-            baz(bar) = bar
+            undrawnIndices(position) = position
         Next
-        x = mTextureVarWeightedArray.Length - 1
-        For bar = 0 To x
-            If bar = 0 Then
-                ReDim baz1(0)
+        lastIndex = mTextureVarWeightedArray.Length - 1
+        For position = 0 To lastIndex
+            If position = 0 Then
+                ReDim drawOrder(0)
             Else
-                ReDim Preserve baz1(bar)
+                ReDim Preserve drawOrder(position)
             End If
-            dim1 = baz.Length
+            undrawnCount = undrawnIndices.Length
             ' The result is used as a 1-based position, hence the minus one on the next line.
-            sel1 = FSXE_Randomize.RandomizeSingleNumber(dim1)
-            baz1(bar) = baz(sel1 - 1)
+            drawnPosition = FSXE_Randomize.RandomizeSingleNumber(undrawnCount)
+            drawOrder(position) = undrawnIndices(drawnPosition - 1)
             ' With one index left it is taken as is, and no filtering pass is needed.
-            If Not dim1 = 1 Then
-                For foo = 0 To baz.Length - 1
+            If Not undrawnCount = 1 Then
+                For j = 0 To undrawnIndices.Length - 1
                     ' Removal is by value, which is exact because every index occurs only once in
-                    ' baz.
-                    If Not baz(foo) = baz1(bar) Then
-                        If bar1 = 0 Then
-                            ReDim remainingArray(bar1)
+                    ' undrawnIndices.
+                    If Not undrawnIndices(j) = drawOrder(position) Then
+                        If remainingCount = 0 Then
+                            ReDim remainingArray(remainingCount)
                         Else
-                            ReDim Preserve remainingArray(bar1)
+                            ReDim Preserve remainingArray(remainingCount)
                         End If
-                        remainingArray(bar1) = baz(foo)
-                        bar1 += 1
+                        remainingArray(remainingCount) = undrawnIndices(j)
+                        remainingCount += 1
                     End If
                 Next
-                ' Resetting bar1 makes the next pass rebuild remainingArray from position 0.
-                bar1 = 0
-                baz = Nothing
-                ReDim baz(remainingArray.Length)
-                baz = remainingArray
+                ' Resetting remainingCount makes the next pass rebuild remainingArray from the start.
+                remainingCount = 0
+                undrawnIndices = Nothing
+                ReDim undrawnIndices(remainingArray.Length)
+                undrawnIndices = remainingArray
                 remainingArray = Nothing
             End If
         Next
-        For bar = 0 To baz1.Length - 1
-            If bar = 0 Then
+        For position = 0 To drawOrder.Length - 1
+            If position = 0 Then
                 ReDim newStringArray(0)
             Else
-                ReDim Preserve newStringArray(bar)
+                ReDim Preserve newStringArray(position)
             End If
-            newStringArray(bar) = mTextureVarWeightedArray(baz1(bar))
+            newStringArray(position) = mTextureVarWeightedArray(drawOrder(position))
         Next
         mTextureVarWeightedArray = Nothing
         mTextureVarWeightedArray = newStringArray
@@ -627,15 +627,15 @@ Public Class FSXE_Wx_Influenced
     ''' ChildNodes access throws, and InstallWxInfluenced catches it.
     ''' </summary>
     Private Shared Sub popWxTextureArray(ByVal parentNode As String, ByVal textureName As String)
-        Dim isFound As Boolean, i As Integer, foo As Integer
+        Dim isFound As Boolean, i As Integer, childIndex As Integer
         Dim mName As String, mXmlNode As XmlNode
         Dim mappingsDoc As XmlDocument = New XmlDocument()
         mappingsDoc.Load(FSXE_Data_Class.FSXEAppData + "\WxVariants.xml")
         Dim parentNodes As XmlNodeList = mappingsDoc.SelectSingleNode("Wx_Related_Variations").SelectSingleNode(parentNode).ChildNodes
 
         For i = 0 To parentNodes.Count - 1
-            For foo = 0 To parentNodes(i).ChildNodes.Count - 1
-                mName = parentNodes(i).ChildNodes(foo).InnerText
+            For childIndex = 0 To parentNodes(i).ChildNodes.Count - 1
+                mName = parentNodes(i).ChildNodes(childIndex).InnerText
                 ' Always the second child of the entry, whichever child matched the name. For an
                 ' entry with fewer than two children, XmlNodeList returns Nothing here.
                 mXmlNode = parentNodes(i).ChildNodes(1)
@@ -659,7 +659,7 @@ Public Class FSXE_Wx_Influenced
     ''' does not, all six are 5.
     ''' </summary>
     Public Shared Function popWxTextureArray(ByVal parentNode As String, ByVal textureName As String, ByVal variationName As String, ByVal fileName As String) As Integer()
-        Dim isFound As Boolean, i As Integer, foo As Integer
+        Dim isFound As Boolean, i As Integer, childIndex As Integer
         Dim mName As String, mXmlNode As XmlNode
         Dim mappingsDoc As XmlDocument = New XmlDocument()
         mappingsDoc.Load(FSXE_Data_Class.FSXEAppData + "\" + fileName)
@@ -668,8 +668,8 @@ Public Class FSXE_Wx_Influenced
         ' Starts as Nothing so a caller can tell a texture that was not found from one that was.
         intArray = Nothing
         For i = 0 To parentNodes.Count - 1
-            For foo = 0 To parentNodes(i).ChildNodes.Count - 1
-                mName = parentNodes(i).ChildNodes(foo).InnerText
+            For childIndex = 0 To parentNodes(i).ChildNodes.Count - 1
+                mName = parentNodes(i).ChildNodes(childIndex).InnerText
                 mXmlNode = parentNodes(i).ChildNodes(1)
                 If mName.Trim = textureName.Trim Then
                     FSXE_Logging.LogMessage("Wx Influenced Vals For " + mName, "WxInfluencedLog.txt")
