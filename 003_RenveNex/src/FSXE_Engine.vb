@@ -21,7 +21,7 @@ Public Class FSXE_Engine
         FSXE_Data_Class.AppPath = Application.StartupPath
         FSXE_Data_Class.FSXEAppData = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\RenveNex"
         IO.Directory.CreateDirectory(FSXE_Data_Class.FSXEAppData)
-        ' backup.xml is written to the one folder and read from the other, so both are the same.
+        ' Backups and their file list are kept in the data folder.
         FSXE_Data_Class.FSXEBackupAppData = FSXE_Data_Class.FSXEAppData
         Registry.CurrentUser.CreateSubKey("Software\HiFi\RenveNex").Close()
         If Not IO.File.Exists(FSXE_Data_Class.FSXEAppData & "\config.xml") Then
