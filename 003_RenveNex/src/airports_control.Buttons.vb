@@ -534,7 +534,7 @@ Partial Class airports_control
         PictureboxMousePointer("pic_rwymarks")
     End Sub
 
-    Private Sub btn_rwymmarkings_Previous_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_rwymarkings_Previous.Click
+    Private Sub btn_rwymarkings_Previous_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_rwymarkings_Previous.Click
         mRwyMarkingsDirSelectedIndex -= 1
         TextureController(4)
         PictureboxMousePointer("pic_rwymarks")

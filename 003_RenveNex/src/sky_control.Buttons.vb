@@ -289,7 +289,7 @@ Partial Public Class sky_control
 
     End Sub
 
-    Private Sub pic_pic_SkyDawn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pic_SkyDawn.Click
+    Private Sub pic_SkyDawn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pic_SkyDawn.Click
 
         ' Category codes run 0 to 7: dawn, day, dusk, night, sun, moon, lightning, flare. The
         ' next, previous and menu handlers pass the same numbering to TextureController.
