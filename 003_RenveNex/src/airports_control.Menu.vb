@@ -64,7 +64,7 @@ Partial Public Class airports_control
         Else
             mMenu.Height = mMenu.PreferredSize.Height
         End If
-        ' Only this menu is shifted left when its 250-pixel width would pass the panel's right
+        ' The menu is shifted left when its 250-pixel width would pass the panel's right
         ' edge. For example, with Right = 600 and mx = 400, 650 > 600, so mx becomes 350.
         If mx + 250 > Me.pnl_taxiways.Right Then mx = Me.pnl_taxiways.Right - 250
         mMenu.Show(Me, mx, my)
