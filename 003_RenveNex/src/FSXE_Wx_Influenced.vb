@@ -501,6 +501,8 @@ Public Class FSXE_Wx_Influenced
     Private Shared Sub popVarWeightedArray(ByVal percArray() As Integer)
         Dim i As Integer, weightVal As Integer, copy As Integer
         Dim weightIdx As Integer
+        ' With every score at 0 nothing is added, and the pick falls back to the default.
+        mTextureVarWeightedArray = Nothing
         If (mTextureVarArray Is Nothing) = False Then
             For i = 0 To mTextureVarArray.Length - 1
                 If percArray Is Nothing = False Then
@@ -511,9 +513,8 @@ Public Class FSXE_Wx_Influenced
                         ' A score of 0 adds none because of the check above.
                         weightVal = CInt(percArray(i) / 10)
                         For copy = 0 To weightVal
-                            ' weightIdx is local and starts at 0 on each call, so the first copy
-                            ' replaces the array left from the previous texture instead of
-                            ' appending to it.
+                            ' weightIdx is local and starts at 0 on each call, so the array is
+                            ' built afresh for each texture.
                             If weightIdx = 0 Then
                                 ReDim mTextureVarWeightedArray(0)
                             Else
@@ -632,6 +633,8 @@ Public Class FSXE_Wx_Influenced
         Dim mappingsDoc As XmlDocument = New XmlDocument()
         mappingsDoc.Load(FSXE_Data_Class.FSXEAppData + "\WxVariants.xml")
         Dim parentNodes As XmlNodeList = mappingsDoc.SelectSingleNode("Wx_Related_Variations").SelectSingleNode(parentNode).ChildNodes
+        ' A texture with no entry or no kept variant leaves no list, and the pick falls back to the default.
+        mTextureVarArray = Nothing
 
         For i = 0 To parentNodes.Count - 1
             For childIndex = 0 To parentNodes(i).ChildNodes.Count - 1

@@ -110,8 +110,14 @@ Public Class OptionsTests
                  StartProgram()
                  Dim options As options_control = ShowOptions()
                  FavourVariantB()
+                 ' Road highways' variants all score zero, so none of the previous texture's picks may leak in.
+                 Dim variants As New XmlDocument
+                 variants.Load(FSXE_Data_Class.FSXEAppData & "\WxVariants.xml")
+                 Dim highwayB As XmlNode = variants.SelectSingleNode("//Folder[Name='Road_Hw']//variant[varName='Variant B']")
+                 highwayB.ParentNode.RemoveChild(highwayB)
+                 variants.Save(FSXE_Data_Class.FSXEAppData & "\WxVariants.xml")
                  Directory.CreateDirectory(FSXE_Data_Class.FSXAppData)
-                 File.WriteAllText(FSXE_Data_Class.FSXAppData & "asx-wx-info.dat", "[Weather]" & vbLf & "AvgCloudCover=0" & vbLf & "AvgAloftWindSpeed=0" & vbLf & "AvgSurfaceWindSpeed=0" & vbLf & "AvgSnowIntensity=0" & vbLf & "AvgRainIntensity=0" & vbLf & "AvgSurfaceVis=0" & vbLf)
+                 File.WriteAllText(FSXE_Data_Class.FSXAppData & "asx-wx-info.dat", "[Weather]" & vbLf & "SkyscapeMode=True" & vbLf & "AvgCloudCover=0" & vbLf & "AvgAloftWindSpeed=0" & vbLf & "AvgSurfaceWindSpeed=0" & vbLf & "AvgSnowIntensity=0" & vbLf & "AvgRainIntensity=0" & vbLf & "AvgSurfaceVis=0" & vbLf)
                  FSXE_Data_Class.fResult = Nothing
                  Answering(True, Sub()
                                      options.btn_InstallWxInfluenced.PerformClick()
@@ -121,6 +127,9 @@ Public Class OptionsTests
                  Assert.Equal(File.GetLastWriteTime(FSXE_Data_Class.FSXAppData & "asx-wx-info.dat"), FSXE_Data_Class.ASXFileDate)
                  Assert.Equal("Variant B", FSXE_Texture_Set_Props.mRoads)
                  Assert.Equal(FSXE_Data_Class.AppPath & "\Data\Road_And_Rail\Road\", FSXE_Texture_Set_Props.mRoadsPath)
+                 ' Skyscape mode keeps no variant of cirrus_few here, and every road highway variant scores zero.
+                 Assert.Equal("X Graphics Default", FSXE_Texture_Set_Props.mCirrusFew)
+                 Assert.Equal("X Graphics Default", FSXE_Texture_Set_Props.mRoadsHw)
                  Assert.Contains("<variant>Variant B</variant>", File.ReadAllText(FSXE_Data_Class.FSXEAppData & "\sets\X Graphics Default\data.xml"))
                  Assert.Equal(File.ReadAllBytes(Native(FSXE_Data_Class.AppPath & "\Data\Road_And_Rail\Road\Variant B\hiway_1_lane_su.bmp")), File.ReadAllBytes(Native(SimDir & "Scenery\World\Texture\hiway_1_lane_su.bmp")))
              End Sub)
