@@ -1,4 +1,4 @@
-Imports System.Xml
+﻿Imports System.Xml
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -26,8 +26,13 @@ Friend Module TestEnvironment
                                               hostReady.Set()
                                               Application.Run()
                                           End Sub)
-            ' At the end of the run the main window closes with nobody to answer its save prompt.
-            AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() FSXE_Data_Class.ignoreSave = True
+            ' At the end of the run the message loop ends before the runtime aborts its thread mid-paint;
+            ' the main window then closes with nobody to answer its save prompt.
+            AddHandler AppDomain.CurrentDomain.ProcessExit, Sub()
+                                                                FSXE_Data_Class.ignoreSave = True
+                                                                host.BeginInvoke(New MethodInvoker(AddressOf Application.ExitThread))
+                                                                t.Join(10000)
+                                                            End Sub
             t.SetApartmentState(Threading.ApartmentState.STA)
             t.IsBackground = True
             t.Start()
