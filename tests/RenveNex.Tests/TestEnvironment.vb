@@ -1,4 +1,4 @@
-﻿Imports System.Xml
+Imports System.Xml
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
